@@ -1,0 +1,4 @@
+Partial Class eDACDCPowerCalculatorF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class
