@@ -9,6 +9,7 @@ Partial Public Class eDMainF
     Private Sub eDMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.SuspendLayout()
         eDProcessTimer.Start()
+        eDActivityTimer.Start()
         Me.Width = Screen.PrimaryScreen.Bounds.Width - 10
         Me.Height = Screen.PrimaryScreen.Bounds.Height - 10
         Me.StartPosition = FormStartPosition.Manual
@@ -41,7 +42,7 @@ Partial Public Class eDMainF
             eDCalculator.Visible = False
         End If
         eDKNPowerCalculator.SelectedPage.Controls.Add(eDACDCPowerCalculatorF.eDKNPowerCalculator)
-        If eDPanelGlobal.dradaRioMainSettingTable.Rows(0)("Add Form") = "Open Tool In New Tab" Then
+        If eDPanelGlobal.dradaRioMainSettingTable.Rows(0)("Add Form") = "Open Tools In New Tab" Then
             eDTabSelectionT.SelectedIndex = 0
         Else
             eDTabSelectionT.SelectedIndex = 1
@@ -184,6 +185,9 @@ Partial Public Class eDMainF
             ' against it.
             eDPanelGlobal.dradaRioMainSettingTable.Rows(0)("Add Form") = eDTabSelectionT.Text
             eDPanelGlobal.dradaRioMainSettingTable.Rows(0)("Add Icon") = eDTabControlTextT.Text
+            eDPanelGlobal.dradaRioJoinDataBase()
+            eDPanelGlobal.dradaRioDataTableStore(eDPanelGlobal.dradaRioMainSettingTable, eDPanelGlobal.dradaRioMDBConnection)
+            eDPanelGlobal.dradaRioSplitDataBase()
             eDPanelGlobal.dradaRioTaskDLG(eDPanelGlobal.dradaRioErrorMsgHeader(11), "Settings Saved Succesfully", MessageBoxIcon.Question, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)
         End If
 
@@ -207,7 +211,7 @@ Partial Public Class eDMainF
 
     Private Sub eDKRGBFileRegistryB_Click(sender As System.Object, e As System.EventArgs) Handles eDKRGBFileRegistryB.Click
         ' An empty result from the registry check means ".eDPanel" is not registered yet.
-        If eDPanelGlobal.dradaRioFileExtensionRegistryCheck(".eDPanel") = "" Then
+        If eDPanelGlobal.dradaRioFileExtensionRegistryCheck("eDPanel") = "" Then
             If eDPanelGlobal.dradaRioFileExtensionRegister() = True Then
                 eDPanelGlobal.dradaRioTaskDLG(eDPanelGlobal.dradaRioErrorMsgHeader(11), "File Extension Registered Successfully", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)
             Else

@@ -188,6 +188,12 @@ Module eDPanelGlobal
                 dradaRioDefaultReportDir = dradaRioDirectoryTable.Rows(0).Item("DefaultReportDirectory")
             End If
 
+            If dradaRioDirectoryTable.Rows(0).Item("UserBackupDirectory") = "" Then
+                dradaRioDefaultBackUpDir = dradaRioDefaultProgramDir
+            Else
+                dradaRioDefaultBackUpDir = dradaRioDirectoryTable.Rows(0).Item("UserBackupDirectory")
+            End If
+
 
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(2), ex.Message, MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "Close", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", Nothing, "Data Integration Error : Contact Software Administrator", "www.velmenia.com", MessageBoxIcon.Asterisk)
