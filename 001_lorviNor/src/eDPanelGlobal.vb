@@ -810,9 +810,9 @@ Module eDPanelGlobal
     Public Sub lorviNorCubicleReader()
 
         dradaRioPanelCubicleTable = dradaRioDataTableRead("Cubicle Defination", dradaRioCubicleMDBConnection)
-        ' The file is opened with FileShare.None and the stream is not kept. While that handle
-        ' lives, no other process can open the library.
-        File.Open(dradaRioDefaultProgramDir & "\dradaRioCubicleLibrary.eDB", FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+        ' The exclusive open fails while another process holds the library. The handle is closed at
+        ' once, so the program's own copies (new project, backup, restore) still reach the file.
+        File.Open(dradaRioDefaultProgramDir & "\dradaRioCubicleLibrary.eDB", FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
 
         ' The flag is set only after the table has been filled. A True value therefore means the
         ' data is complete.
@@ -825,7 +825,7 @@ Module eDPanelGlobal
         dradaRioProjectPanelGATable = dradaRioDataTableRead("Panel GA", dradaRioProjectPanelGAMDBConnection)
         ' The exclusive open works as in the cubicle reader. The flag is set only after the table
         ' is filled.
-        File.Open(dradaRioDefaultProgramDir & "\dradaRioProjectPanelGA.eDB", FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+        File.Open(dradaRioDefaultProgramDir & "\dradaRioProjectPanelGA.eDB", FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
 
         dradaRioProjectPanelGADatasetLoaded = True
 
