@@ -88,6 +88,16 @@ Public Module eDTestKit
         End SyncLock
     End Function
 
+    ''' <summary>Lays fresh data files beside the program, as the build makes them.</summary>
+    Public Sub Fresh()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        For Each eDFile In Directory.GetFiles(Path.Combine(eDProgramDir, "pristine"))
+            File.Copy(eDFile, Path.Combine(eDProgramDir, Path.GetFileName(eDFile)), True)
+        Next
+        File.Delete(Path.Combine(eDProgramDir, "lorviNor.eDB"))
+    End Sub
+
     ''' <summary>Pumps the UI thread's messages until the condition holds.</summary>
     Public Sub WaitFor(eDCondition As Func(Of Boolean), Optional eDSeconds As Integer = 20)
         Dim eDUntil = Date.Now.AddSeconds(eDSeconds)
