@@ -138,7 +138,7 @@ Partial Public Class eDCubicleLibraryF
     ''' A single stream exists per form instance. Reusing it keeps its previous Position and length
     ''' unless they are reset first.
     ''' </summary>
-    Dim eDMemoryStream As New IO.MemoryStream
+    Dim eDMemoryStream As New System.IO.MemoryStream
     Dim eDFileStream As Stream
     Dim eDDrawingData() As Byte
     Dim eDRow As DataRow
