@@ -20,6 +20,7 @@ Module lorviNorData
             Call New OleDbCommand(File.ReadAllText(eDSql), eDConnection).ExecuteNonQuery()
             eDConnection.Close()
         Next
+        If Not File.Exists(Path.Combine(eDArgs(0), "lorviNor.sql")) Then Return ' another program's data (lorviNorSetup's)
         File.WriteAllText(Path.Combine(eDOut, "lorviNor.eDMRU"), "")
 
         eDPanelGlobal.dradaRioDefaultProgramDir = eDOut

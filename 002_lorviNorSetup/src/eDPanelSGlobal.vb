@@ -435,7 +435,7 @@ Module eDPanelSGlobal
 
             Dim eDIconFile As FileInfo = Nothing
             Dim eDAppFile As New FileInfo(eDDestinationLocation + "\lorviNor\lorviNor.exe")
-            eDIconFile = New FileInfo(eDDestinationLocation + "\dradaRio\lorviNor.exe")
+            eDIconFile = New FileInfo(eDDestinationLocation + "\lorviNor\lorviNor.exe")
             If eDIconFile.Exists = False Then
                 Throw New ArgumentException("Icon file does not exist", "iconPath")
             End If
@@ -470,7 +470,7 @@ Module eDPanelSGlobal
 
         Try
             eDEnCryptDecrypt = New eDCrypt.eDCrypt
-            eDEnCryptDecrypt.eDEncryptFile(eDFileName, eDTempFileName, "ENCRYPTION_PASSWORD_PLACEHOLDER")
+            eDEnCryptDecrypt.eDEncryptFile(eDFileName, eDTempFileName, "<file-encryption-key>")
             File.Delete(eDFileName)
             File.Copy(eDTempFileName, eDFileName)
             File.Delete(eDTempFileName)
@@ -492,7 +492,7 @@ Module eDPanelSGlobal
     Public Sub dradaRioDecryptFile(ByVal eDFileName As String, ByVal eDTempFileName As String)
         Try
             eDEnCryptDecrypt = New eDCrypt.eDCrypt
-            eDEnCryptDecrypt.eDDecryptFile(eDFileName, eDTempFileName, "ENCRYPTION_PASSWORD_PLACEHOLDER")
+            eDEnCryptDecrypt.eDDecryptFile(eDFileName, eDTempFileName, "<file-encryption-key>")
             File.Delete(eDFileName)
             File.Copy(eDTempFileName, eDFileName)
             File.Delete(eDTempFileName)

@@ -325,7 +325,7 @@ Public Class eDSMainSetup
         eDInstallProcessMsg.Text = eDInstallProcessMsg.Text & vbCrLf & "Registering File Extensions (.eDPanel)..."
         ' An empty string from the check means no handler is registered yet. Registration receives
         ' the install root, not the lorviNor subfolder, and a failure here is only logged.
-        If dradaRioFileExtensionRegistryCheck(".eDPanel") = "" Then
+        If dradaRioFileExtensionRegistryCheck("eDPanel") = "" Then
             If dradaRioFileExtensionRegister(eDInstallLocationT.Text) Then
                 eDInstallProcessMsg.Text = eDInstallProcessMsg.Text & "Done"
             Else
