@@ -164,6 +164,7 @@ Namespace ComponentFactory.Krypton.Navigator
             mBarBack.Controls.Add(mBar)
             mHeader.Controls.Add(mTitle)
             mHeader.Controls.Add(mHeaderSpecs)
+            AddHandler mClient.Layout, Sub() FitPage()
             Controls.Add(mClient)
             Controls.Add(mBarBack)
             Controls.Add(mHeader)
@@ -199,9 +200,15 @@ Namespace ComponentFactory.Krypton.Navigator
             End Set
         End Property
 
-        Public Overrides Sub EndInit()
+        Protected Overrides Sub OnEndInit()
             Relayout()
             RaiseEvent Initialized(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>Sizes the selected page to the client area, once that has its real size: not while the
+        ''' designer sets the pages up, so that their children anchor to the page size the designer gives.</summary>
+        Private Sub FitPage()
+            If Not Initializing Then mSelected?.SetBounds(0, 0, mClient.ClientSize.Width, mClient.ClientSize.Height)
         End Sub
 
         ''' <summary>Puts the pages, the page buttons and the button specs where the mode shows them.</summary>
@@ -212,12 +219,10 @@ Namespace ComponentFactory.Krypton.Navigator
             If Not shown.Contains(mSelected) Then mSelected = shown.FirstOrDefault()
             For Each p As KryptonPage In Pages
                 p.Navigator = Me
-                If p.Parent IsNot mClient Then
-                    p.Dock = DockStyle.Fill
-                    mClient.Controls.Add(p)
-                End If
+                If p.Parent IsNot mClient Then mClient.Controls.Add(p)
                 p.Display(p Is mSelected)
             Next
+            If IsHandleCreated Then FitPage()
             Dim withHeader As Boolean = mMode = NavigatorMode.HeaderGroup OrElse mMode = NavigatorMode.HeaderBarCheckButtonHeaderGroup
             Dim withBar As Boolean = mMode = NavigatorMode.BarCheckButtonGroupOutside OrElse mMode = NavigatorMode.HeaderBarCheckButtonHeaderGroup
             mClient.BorderStyle = If(mMode = NavigatorMode.Panel, BorderStyle.None, BorderStyle.FixedSingle)

@@ -537,7 +537,7 @@ Namespace ComponentFactory.Krypton.Ribbon
             End Set
         End Property
 
-        Public Overrides Sub EndInit()
+        Protected Overrides Sub OnEndInit()
             Relayout()
         End Sub
 

@@ -317,11 +317,21 @@ Namespace ComponentFactory.Krypton.Toolkit
             Return Color.Empty
         End Function
 
+        ''' <summary>The palette painted with: this panel's own, else that of the nearest panel around it that has one.</summary>
+        Private Function Mode() As PaletteMode
+            Dim c As Control = Me
+            While c IsNot Nothing
+                If TypeOf c Is PalettePanel AndAlso DirectCast(c, PalettePanel).PaletteMode <> PaletteMode.Global Then Return DirectCast(c, PalettePanel).PaletteMode
+                c = c.Parent
+            End While
+            Return PaletteMode.Global
+        End Function
+
         Public Overrides Property BackColor As Color
             Get
                 If Not mBack.IsEmpty Then Return mBack
                 Dim own As Color = OwnBackColor()
-                Return If(own.IsEmpty, KryptonManager.PaletteColor(PaletteMode, Part), own)
+                Return If(own.IsEmpty, KryptonManager.PaletteColor(Mode(), Part), own)
             End Get
             Set(value As Color)
                 mBack = value
@@ -331,17 +341,26 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public Overrides Property ForeColor As Color
             Get
-                Return If(Part = 1, KryptonManager.PaletteColor(PaletteMode, 2), MyBase.ForeColor)
+                Return If(Part = 1, KryptonManager.PaletteColor(Mode(), 2), MyBase.ForeColor)
             End Get
             Set(value As Color)
                 MyBase.ForeColor = value
             End Set
         End Property
 
+        ''' <summary>True between the designer's BeginInit and EndInit.</summary>
+        Friend Initializing As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            Initializing = True
         End Sub
 
-        Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Initializing = False
+            OnEndInit()
+        End Sub
+
+        Protected Overridable Sub OnEndInit()
         End Sub
     End Class
 
