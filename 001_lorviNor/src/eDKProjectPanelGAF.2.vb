@@ -14,7 +14,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' eDPanelBOMDG, and the screen switches to editing. Whatever was shown before is cleared
     ''' first, so a failed or cancelled open leaves an empty pad and grid.
     ''' </summary>
-    Private Sub OpenPanelB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OpenPanelB_Click(sender As System.Object, e As System.EventArgs) Handles OpenPanelB.Click
 
         'Clear Previous Panel
 
@@ -171,7 +171,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' Deletes the selected panel's record, drawing and BOM together, after confirmation, then
     ''' writes the table back and refreshes the list.
     ''' </summary>
-    Private Sub DeletePanelB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub DeletePanelB_Click(sender As System.Object, e As System.EventArgs) Handles DeletePanelB.Click
 
         'No Database Table Data
 
@@ -213,7 +213,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' Saves the open panel's drawing and BOM into its record, using the name shown in eDPanelName,
     ''' even if the list selection has since changed.
     ''' </summary>
-    Private Sub eDPanelSaveB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub eDPanelSaveB_Click(sender As System.Object, e As System.EventArgs) Handles eDPanelSaveB.Click
 
         'No Database Table Data
 
@@ -319,7 +319,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' <summary>
     ''' Closes the editing view, asking first whenever the unsaved mark is set.
     ''' </summary>
-    Private Sub eDPanelEditCancelB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub eDPanelEditCancelB_Click(sender As System.Object, e As System.EventArgs) Handles eDPanelEditCancelB.Click
 
         'Check For Save
 
@@ -340,7 +340,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' Exports the BOM as stored in the database to a chosen .xlsx file. Edits in the grid that
     ''' have not been saved are not included.
     ''' </summary>
-    Private Sub eDExportToExcelB_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub eDExportToExcelB_Click(sender As System.Object, e As System.EventArgs) Handles ExportToExcelPanelB.Click
 
         'No Database Table Data
 

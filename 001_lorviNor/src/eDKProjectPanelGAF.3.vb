@@ -29,7 +29,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' <summary>
     ''' Writes the panel's stored drawing bytes unchanged to a file the user picks.
     ''' </summary>
-    Private Sub eDExportToDWGB_Click(sender As Object, e As EventArgs)
+    Private Sub eDExportToDWGB_Click(sender As Object, e As EventArgs) Handles ExportToDWGPanelB.Click
         If ProjectPanelListDG.SelectedRows.Count <= 0 Then
             eDPanelGlobal.dradaRioTaskDLG(eDPanelGlobal.dradaRioErrorMsgHeader(2), "Select Panel ID", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)
             Exit Sub
@@ -61,7 +61,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' Adds the selected library cubicle under the typed ID. The drawing block and every BOM row it
     ''' creates carry that ID upper-cased, so later lookups and deletes can match on it.
     ''' </summary>
-    Private Sub eDInsertCubicleB_Click(sender As Object, e As EventArgs)
+    Private Sub eDInsertCubicleB_Click(sender As Object, e As EventArgs) Handles eDInsertCubicleB.Click
         eDKDWPanelGA.SelectedPage = eDDRGB
         Dim eDCubicleSelectForServer As String
         Dim iCount As Integer
@@ -220,13 +220,13 @@ Partial Public Class eDKProjectPanelGAF
             End If
         End If
     End Sub
-    Private Sub eDSelectCD_Click(sender As Object, e As EventArgs)
+    Private Sub eDSelectCD_Click(sender As Object, e As EventArgs) Handles eDSelectCD.Click
         ' The flag must be set before Close, because closing returns control to eDBlockScale,
         ' which reads it at once.
         eDCubicleDimensionChange = True
         eDPopUpForm.Close()
     End Sub
-    Private Sub eDCloseCD_Click(sender As Object, e As EventArgs)
+    Private Sub eDCloseCD_Click(sender As Object, e As EventArgs) Handles eDCloseCD.Click
         eDCubicleDimensionChange = False
         eDPopUpForm.Close()
     End Sub
@@ -252,23 +252,23 @@ Partial Public Class eDKProjectPanelGAF
     End Sub
 #End Region
 #Region "Cubical Library Flyout"
-    Private Sub eDCubicleLibHG_Click(sender As Object, e As EventArgs)
+    Private Sub eDCubicleLibHG_Click(sender As Object, e As EventArgs) Handles eDCubicleLibraryB.Click
         eDCubicalFlyout.Show()
     End Sub
-    Private Sub eDCubicalFlyPanelClose_Click(sender As Object, e As EventArgs)
+    Private Sub eDCubicalFlyPanelClose_Click(sender As Object, e As EventArgs) Handles eDCubicalFlyPanelClose.Click
         eDCubicalFlyout.Close()
     End Sub
 #End Region
 #Region "Panel List Flyout"
-    Private Sub eDPanelListB_Click(sender As Object, e As EventArgs)
+    Private Sub eDPanelListB_Click(sender As Object, e As EventArgs) Handles eDPanelOpenB.Click
         eDPanelListFlyout.Show()
     End Sub
-    Private Sub eDPanelListFlyPanelClose_Click(sender As Object, e As EventArgs)
+    Private Sub eDPanelListFlyPanelClose_Click(sender As Object, e As EventArgs) Handles eDCancelPanelB.Click
         eDPanelListFlyout.Close()
     End Sub
 #End Region
 #Region "Cubicle Catagory Select Index Changed"
-    Private Sub FeederCatagoryT_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub FeederCatagoryT_SelectedIndexChanged(sender As Object, e As EventArgs) Handles eDCubicleCategoryT.SelectedIndexChanged
         Dim eDRecordCount As Integer
         If eDCubicleCategoryT.Text = "" Then Exit Sub
         eDPanelGlobal.dradaRioRecordRow = eDPanelGlobal.dradaRioPanelCubicleTable.Select("[Cubicle Category]='" & Replace(eDCubicleCategoryT.Text, "'", "''") & "'")
@@ -295,7 +295,7 @@ Partial Public Class eDKProjectPanelGAF
             eDPanelBOMDG.Rows.Clear()
         End If
     End Sub
-    Private Sub eDBOMAddRows_Click(sender As Object, e As EventArgs)
+    Private Sub eDBOMAddRows_Click(sender As Object, e As EventArgs) Handles eDBOMAddRows.Click
         Dim i As Integer
         If IsNumeric(eDBOMAddRowsValue.Text) = True Then
             ' IsNumeric gates the count. Zero or a negative number adds no rows.
@@ -305,12 +305,12 @@ Partial Public Class eDKProjectPanelGAF
             Next
         End If
     End Sub
-    Private Sub eDBOMFlyPanelDeleteRows_Click(sender As Object, e As EventArgs)
+    Private Sub eDBOMFlyPanelDeleteRows_Click(sender As Object, e As EventArgs) Handles eDBOMDeleteAllRows.Click
         If eDPanelGlobal.dradaRioTaskDLG(eDPanelGlobal.dradaRioErrorMsgHeader(8), "Delete All Rows ?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             eDPanelBOMDG.Rows.Clear()
         End If
     End Sub
-    Private Sub eDBOMDeleteSelectedRows_Click(sender As Object, e As EventArgs)
+    Private Sub eDBOMDeleteSelectedRows_Click(sender As Object, e As EventArgs) Handles eDBOMDeleteSelectedRows.Click
         If eDPanelBOMDG.SelectedRows.Count <= 0 Then Exit Sub
         ' The selected rows are copied out first, because removing rows changes SelectedRows while
         ' it is being walked.
@@ -320,13 +320,13 @@ Partial Public Class eDKProjectPanelGAF
             eDPanelBOMDG.Rows.Remove(gridRowArray(eDCount))
         Next
     End Sub
-    Private Sub eDBOMInsertRow_Click(sender As Object, e As EventArgs)
+    Private Sub eDBOMInsertRow_Click(sender As Object, e As EventArgs) Handles eDBOMInsertRow.Click
         If eDPanelBOMDG.SelectedRows.Count <= 0 Then Exit Sub
     End Sub
 
 #End Region
 #Region "Paste From Excel"
-    Private Sub eDPanelBOMDG_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub eDPanelBOMDG_KeyDown(sender As Object, e As KeyEventArgs) Handles eDPanelBOMDG.KeyDown
         ' Matching Modifiers exactly to Control means Ctrl+Shift+V does not paste.
         If e.Modifiers = Keys.Control Then
             If e.KeyCode = Keys.V Then    ' For CTRL-V to Paste From Excel
@@ -339,7 +339,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' Clipboard text is split into lines and tab-separated cells, as Excel copies them. The walk
     ''' stops at the last grid column or row.
     ''' </summary>
-    Private Sub eDBOMPasteFromExcel_Click(sender As Object, e As EventArgs)
+    Private Sub eDBOMPasteFromExcel_Click(sender As Object, e As EventArgs) Handles eDBOMPasteFromExcel.Click
         Try
             Dim eDStr As String
             Dim eDCellRows() As String
@@ -372,7 +372,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' Both branches set every property because the grid reuses cell elements. A setting left unset
     ''' in one branch could carry over from the other.
     ''' </summary>
-    Private Sub eDPanelBOMDG_ViewCellFormatting(sender As Object, e As Telerik.WinControls.UI.CellFormattingEventArgs)
+    Private Sub eDPanelBOMDG_ViewCellFormatting(sender As Object, e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles eDPanelBOMDG.ViewCellFormatting
         If TypeOf e.CellElement Is Telerik.WinControls.UI.GridHeaderCellElement Then
             CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawBorder = True
             CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True

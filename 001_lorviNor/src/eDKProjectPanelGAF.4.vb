@@ -1,0 +1,123 @@
+Imports System.IO
+
+Partial Public Class eDKProjectPanelGAF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+#Region "Panel GA View"
+
+    ''' <summary>
+    ''' Prepares the view for the project eDOpenProject has just read into
+    ''' dradaRioProjectPanelGATable: the panel list, the drawing pad, the cubicle categories and the
+    ''' scale pop-up. The form lives on between projects, so each step can run again.
+    ''' </summary>
+    Public Sub eDKWPanel_Load()
+        eDProjectCalculationRetrieve()
+        If Not eDDrawingPanel.Controls.Contains(eDDrawingPad) Then
+            eDDrawingPanel.Controls.Add(eDDrawingPad)
+            AddHandler eDDrawingPad.eDBlockDeleted, AddressOf eDDeletedCubicleBlockLocal
+        End If
+        ' The library is read on a worker thread at start; the categories need it complete.
+        eDThreadPanelCubicleLoad.Join()
+        eDCubicleCategoryT.Items.Clear()
+        eDCubicleNameListDG.Rows.Clear()
+        If dradaRioPanelCubicleTable.Rows.Count > 0 Then
+            dradaRioGetDistinctTableColumnData(eDCubicleCategoryT, dradaRioPanelCubicleTable, "Cubicle Category")
+        End If
+        eDPopUpForm.Controls.Add(eDCubicleScalePanel)
+        eDPanelCloseScene()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the project's panels, one row a panel.
+    ''' </summary>
+    Private Sub eDProjectCalculationRetrieve()
+        ProjectPanelListDG.Rows.Clear()
+        For Each eDPanelRow As DataRow In dradaRioProjectPanelGATable.Rows
+            ProjectPanelListDG.Rows.Add(eDPanelRow("Panel ID"), eDPanelRow("Design By"), eDPanelRow("Revision No"), eDPanelRow("Revision Date"))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The opened panel's drawing page with its save, close and cubicle buttons.
+    ''' </summary>
+    Private Sub eDPanelEditingScene()
+        eDPanelListFlyout.Close()
+        eDPanelSaveB.Visible = True
+        eDPanelEditCancelB.Visible = True
+        eDCubicleLibraryB.Visible = True
+        eDKDWPanelGA.SelectedPage = eDDRGB
+    End Sub
+
+    ''' <summary>
+    ''' Back to the panel list: the pad and the BOM are emptied and nothing is open.
+    ''' </summary>
+    Private Sub eDPanelCloseScene()
+        Lcad.DrwNew(eDDrawingPad.eDBDraw, "", eDDrawingPad.eDBWind)
+        eDPanelBOMDG.Rows.Clear()
+        eDKDWPanelGA.Tag = ""
+        eDPanelName.ExtraText = "None"
+        PanelIDT.Text = ""
+        PanelIDT.Enabled = True
+        eDPanelSaveB.Visible = False
+        eDPanelEditCancelB.Visible = False
+        eDCubicleLibraryB.Visible = False
+        eDCubicalFlyout.Close()
+        eDKDWPanelGA.SelectedPage = eDDRGB
+        eDPanelListFlyout.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Lays out the hidden spreadsheet that BOM workbooks pass through: the header row and
+    ''' eDRows rows in all, the rest empty. A "PanelGA" sheet holds a panel's BOM with the Feeder
+    ''' ID in column A; a "Cubicle" sheet holds one cubicle's material rows, Rating first.
+    ''' </summary>
+    Private Sub eDArrangeExcel(ByVal eDRows As Integer, ByVal eDKind As String)
+        Dim eDHeaders() As String = {"Rating", "Name", "Specification", "Make", "Cat No", "Qty"}
+        If eDKind = "PanelGA" Then eDHeaders = {"Feeder ID", "Feeder Rating", "Feeder Name", "Specification", "Make", "Cat No", "Qty"}
+        eDWorkSheet = eDSpreadSheet.CurrentWorksheet
+        eDWorkSheet.Rows = 1
+        eDWorkSheet.Rows = eDRows
+        eDWorkSheet.Columns = eDHeaders.Length
+        For eDColumn As Integer = 0 To eDHeaders.Length - 1
+            eDWorkSheet.Cells(Chr(65 + eDColumn) & "1").Data = eDHeaders(eDColumn)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Adds a panel from the title fields to the project and stores it, as the other panel
+    ''' buttons do. The Panel ID must be given and new to the project.
+    ''' </summary>
+    Private Sub NewPanelB_Click(sender As Object, e As EventArgs) Handles NewPanelB.Click
+        If PanelIDT.Text = "" Then
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Enter Panel ID", MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        If dradaRioProjectPanelGATable.Select("[Panel ID] = '" & Replace(PanelIDT.Text, "'", "''") & "'").Length > 0 Then
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Panel ID Already Exist. Enter Unique Panel ID", MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, PanelIDT.Text, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Dim eDPanelRow As DataRow = dradaRioProjectPanelGATable.NewRow
+        eDPanelRow("Panel ID") = PanelIDT.Text
+        eDPanelRow("Design By") = DesignByT.Text
+        eDPanelRow("Revision No") = RevisionNoT.Text
+        eDPanelRow("Revision Date") = RevisionDateT.Value
+        eDPanelRow("Remarks") = RemarksT.Text
+        dradaRioProjectPanelGATable.Rows.Add(eDPanelRow)
+        dradaRioDataTableStore(dradaRioProjectPanelGATable, dradaRioProjectPanelGAMDBConnection)
+        dradaRioProjectPanelGATable = dradaRioDataTableRead("Panel GA", dradaRioProjectPanelGAMDBConnection)
+        eDProjectCalculationRetrieve()
+        PanelIDT.Text = ""
+    End Sub
+
+    Private Sub eDKProjectPanelGAF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If eDKDWPanelGA.Tag = "*" Then
+            If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Close Panel Data Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton",
+                              "NoCommandButton", "NoCheckBox", False, Nothing, eDPanelName.ExtraText, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
+                e.Cancel = True
+            End If
+        End If
+    End Sub
+
+#End Region
+
+End Class
