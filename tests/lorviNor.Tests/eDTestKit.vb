@@ -60,7 +60,7 @@ Public Module eDTestKit
         If Not eDAnswers.TryPeek(eDCaption) Then Return
         For Each eDForm As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
             If Not eDForm.Visible OrElse Not eDForm.Modal Then Continue For
-            Dim eDButton = eDAll(eDForm).OfType(Of ButtonBase).FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = eDCaption)
+            Dim eDButton = eDAll(eDForm).OfType(Of Button).FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = eDCaption)
             If eDButton Is Nothing Then Continue For
             SyncLock eDSeen
                 eDSeen.Add(eDForm.Text & " | " & String.Join(" | ", eDAll(eDForm).Select(Function(c) c.Text).Where(Function(t) t <> "")))
