@@ -1,4 +1,0 @@
-Partial Class eDACDCPowerCalculatorF
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
