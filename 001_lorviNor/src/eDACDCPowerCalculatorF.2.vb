@@ -124,8 +124,10 @@ Partial Public Class eDACDCPowerCalculatorF
                     ' Sum of the quadrature (sine) components. NPF holds it only until the next
                     ' line.
                     NPF.Value = RPhA.Value * Math.Sin(RPhPFAngle.Value * Math.PI / 180) + YPhA.Value * Math.Sin(YPhPFAngle.Value * Math.PI / 180) + BPhA.Value * Math.Sin(BPhPFAngle.Value * Math.PI / 180)
-                    NPF.Value = Math.Cos(Math.Atan(NPF.Value / NeutralA.Value) * 180 / Math.PI)
-                    NeutralA.Value = NeutralA.Value * NeutralA.Value + NPF.Value * NPF.Value
+                    ' The PF is the cosine of the neutral current's angle (in radians), and the
+                    ' magnitude is its in-phase part divided by that PF.
+                    NPF.Value = Math.Cos(Math.Atan(NPF.Value / NeutralA.Value))
+                    NeutralA.Value = Math.Abs(NeutralA.Value) / NPF.Value
                     ' The magnitude is shown to two decimals and the PF to three.
                     eDKP.Text = "Magnitude: " & (NeutralA.Value).ToString("#######0.##") & " PF:" & (NPF.Value).ToString("#0.###")
                 End If

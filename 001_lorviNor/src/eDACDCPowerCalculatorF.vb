@@ -32,8 +32,9 @@ Partial Public Class eDACDCPowerCalculatorF
         ' on the page are never validated here.
         For Each eDD As DoubleInput In eDPage.Controls.OfType(Of DoubleInput)
             ' Disabled inputs are skipped, so power factor fields switched off by PFT pass even
-            ' when they hold zero; zero counts as invalid, not just negatives.
-            If eDD.Enabled And eDD.Value <= 0 Then
+            ' when they hold zero; zero counts as invalid, not just negatives, except on the neutral
+            ' current page, where a phase may carry no current (an empty input still fails there).
+            If eDD.Enabled And (eDD.Value < 0 Or eDD.Value = 0 And (eDPage IsNot eDKPNeutralCurrent Or eDD.Text = "")) Then
                 Return False
             End If
         Next
