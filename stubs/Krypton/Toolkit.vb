@@ -277,7 +277,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     ''' <summary>Shared helpers of the stand-ins: tooltips, flat buttons and the designers' text styles.</summary>
     Friend Module KryptonShared
-        Friend ReadOnly Tips As New ToolTip
+        Friend ReadOnly Tips As New ToolTip With {.ShowAlways = True}
 
         Friend Sub SetTip(c As Control, title As String, body As String)
             Dim t As String = String.Join(vbCrLf, {title, body}.Where(Function(s) Not String.IsNullOrEmpty(s)))
