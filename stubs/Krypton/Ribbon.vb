@@ -93,7 +93,7 @@ Namespace ComponentFactory.Krypton.Ribbon
 
         Private Sub Sync()
             View.Image = mImage
-            View.Text = If(mImage Is Nothing, mText, "")
+            View.Text = mText
             View.Enabled = mEnabled
             View.Visible = mVisible
             SetTip(View, If(mTipTitle, mText), mTipBody)

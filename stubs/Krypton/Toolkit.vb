@@ -512,7 +512,8 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
 
         Private Sub Sync()
-            View.Text = (mText & " " & mExtraText).Trim()
+            ' The art is blank here, so a button without text shows its tooltip to be seen at all.
+            View.Text = If((mText & mExtraText).Trim() = "", mTipBody, (mText & " " & mExtraText).Trim())
             View.Image = mImage
             View.Visible = mVisible
             View.Enabled = mEnabled <> ButtonEnabled.False

@@ -1,4 +1,5 @@
 Imports System.Collections.Concurrent
+Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
@@ -12,12 +13,13 @@ Imports System.Threading
 Public Module eDTestKit
 
     Public ReadOnly eDProgramDir As String = My.Application.Info.DirectoryPath
-    ''' <summary>Captions to click, in order, on the next modal dialogs that show them.</summary>
-    Public ReadOnly eDAnswers As New ConcurrentQueue(Of String)
+    ''' <summary>What to do on the next modal dialogs, in order: a caption to click, or an Action(Of Form).</summary>
+    Public ReadOnly eDAnswers As New ConcurrentQueue(Of Object)
     ''' <summary>The texts of each dialog answered, one string a dialog.</summary>
     Public ReadOnly eDSeen As New List(Of String)
     Private ReadOnly eDQueue As New BlockingCollection(Of Action)
     Private eDUiThread As Thread
+    Private Const eDAny As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
 
     Public Sub OnUi(eDWork As Action)
         SyncLock eDQueue
@@ -51,34 +53,41 @@ Public Module eDTestKit
         Loop
     End Sub
 
-    Private Function eDAll(eDParent As Control) As IEnumerable(Of Control)
-        Return eDParent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(eDAll(c)))
+    Public Function All(eDParent As Control) As IEnumerable(Of Control)
+        Return eDParent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(All(c)))
     End Function
 
+    ''' <summary>Answers the newest modal dialog that the next answer fits.</summary>
     Private Sub eDAnswer(sender As Object, e As EventArgs)
-        Dim eDCaption As String = Nothing
-        If Not eDAnswers.TryPeek(eDCaption) Then Return
+        Dim eDNext As Object = Nothing
+        If Not eDAnswers.TryPeek(eDNext) Then Return
         For Each eDForm As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
             If Not eDForm.Visible OrElse Not eDForm.Modal Then Continue For
-            Dim eDButton = eDAll(eDForm).OfType(Of Button).FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = eDCaption)
+            Dim eDText = eDForm.Text & " | " & String.Join(" | ", All(eDForm).Select(Function(c) c.Text).Where(Function(t) t <> ""))
+            If TypeOf eDNext Is Action(Of Form) Then
+                eDAnswers.TryDequeue(eDNext)
+                CType(eDNext, Action(Of Form))(eDForm)
+                Return
+            End If
+            Dim eDButton = All(eDForm).OfType(Of Button).FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = eDNext)
             If eDButton Is Nothing Then Continue For
             SyncLock eDSeen
-                eDSeen.Add(eDForm.Text & " | " & String.Join(" | ", eDAll(eDForm).Select(Function(c) c.Text).Where(Function(t) t <> "")))
+                eDSeen.Add(eDText)
             End SyncLock
-            eDAnswers.TryDequeue(eDCaption)
+            eDAnswers.TryDequeue(eDNext)
             eDButton.PerformClick()
             Return
         Next
     End Sub
 
-    ''' <summary>Queues the captions to click and forgets the dialogs seen before.</summary>
-    Public Sub Answer(ParamArray eDCaptions() As String)
+    ''' <summary>Queues the answers and forgets the dialogs seen before.</summary>
+    Public Sub Answer(ParamArray eDNext() As Object)
         While eDAnswers.TryDequeue(Nothing) : End While
         SyncLock eDSeen
             eDSeen.Clear()
         End SyncLock
-        For Each eDCaption In eDCaptions
-            eDAnswers.Enqueue(eDCaption)
+        For Each eDItem In eDNext
+            eDAnswers.Enqueue(eDItem)
         Next
     End Sub
 
@@ -87,6 +96,54 @@ Public Module eDTestKit
             Return eDSeen.Any(Function(s) s.Contains(eDText))
         End SyncLock
     End Function
+
+    ''' <summary>The program's main window (its default instance).</summary>
+    Public Function eDMain() As eDMainF
+        Return lorviNor.My.MyProject.Forms.eDMainF
+    End Function
+
+    ''' <summary>
+    ''' Starts the program as its Sub Main does after the single-instance check: the database and
+    ''' libraries read, then the main window, until the status bar says Ready. A first run reports
+    ''' that no backup is made yet; that report is answered.
+    ''' </summary>
+    Public Sub Start(Optional eDFresh As Boolean = True)
+        If eDFresh Then Fresh()
+        Answer("Ok")
+        dradaRioGlobalsInitialisation()
+        eDMain.Show()
+        WaitFor(Function() eDMain.eDSBReady.Text = "Ready")
+    End Sub
+
+    ''' <summary>Ends the main window without its exit question.</summary>
+    Public Sub Finish()
+        eDMain.Dispose()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A control or field of the program, Private ones too, by name.</summary>
+    Public Function Prop(eDObject As Object, eDName As String) As Object
+        Dim eDProperty = eDObject.GetType.GetProperty(eDName, eDAny)
+        If eDProperty IsNot Nothing Then Return eDProperty.GetValue(eDObject)
+        Return eDObject.GetType.GetField(eDName, eDAny).GetValue(eDObject)
+    End Function
+
+    ''' <summary>Calls a method of the program, Private ones too, by name.</summary>
+    Public Function Invoke(eDObject As Object, eDName As String, ParamArray eDArgs() As Object) As Object
+        Return eDObject.GetType.GetMethod(eDName, eDAny).Invoke(eDObject, eDArgs)
+    End Function
+
+    ''' <summary>Raises an item's Click event as a user's click on it does.</summary>
+    Public Sub RaiseClick(eDItem As Object)
+        Dim eDType = eDItem.GetType
+        Dim eDField As FieldInfo = Nothing
+        While eDField Is Nothing
+            eDField = eDType.GetField("ClickEvent", eDAny)
+            eDType = eDType.BaseType
+        End While
+        Dim eDHandler = CType(eDField.GetValue(eDItem), [Delegate])
+        If eDHandler IsNot Nothing Then eDHandler.DynamicInvoke(eDItem, EventArgs.Empty)
+    End Sub
 
     ''' <summary>Lays fresh data files beside the program, as the build makes them.</summary>
     Public Sub Fresh()
