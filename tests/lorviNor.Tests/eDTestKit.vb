@@ -19,6 +19,8 @@ Public Module eDTestKit
     Public ReadOnly eDSeen As New List(Of String)
     Private ReadOnly eDQueue As New BlockingCollection(Of Action)
     Private eDUiThread As Thread
+    Private eDWaiting As Date = Date.Now
+    Private ReadOnly eDUnexpected As New List(Of String)
     Private Const eDAny As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
 
     Public Sub OnUi(eDWork As Action)
@@ -33,7 +35,9 @@ Public Module eDTestKit
         Dim eDDone As New ManualResetEventSlim
         eDQueue.Add(Sub()
                         Try
+                            eDUnexpected.Clear()
                             eDWork()
+                            If eDUnexpected.Count > 0 Then Throw New InvalidOperationException("Unanswered: " & String.Join(" // ", eDUnexpected))
                         Catch ex As Exception
                             eDError = ExceptionDispatchInfo.Capture(ex)
                         End Try
@@ -57,15 +61,27 @@ Public Module eDTestKit
         Return eDParent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(All(c)))
     End Function
 
-    ''' <summary>Answers the newest modal dialog that the next answer fits.</summary>
+    ''' <summary>
+    ''' Answers the newest modal dialog that the next answer fits. A dialog that nothing answers
+    ''' for ten seconds is closed and kept in eDUnexpected, which fails the test.
+    ''' </summary>
     Private Sub eDAnswer(sender As Object, e As EventArgs)
         Dim eDNext As Object = Nothing
-        If Not eDAnswers.TryPeek(eDNext) Then Return
+        Dim eDModal = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.Modal).ToList
+        If eDModal.Count = 0 Then eDWaiting = Date.Now
+        eDAnswers.TryPeek(eDNext)
+        If Date.Now > eDWaiting.AddSeconds(10) Then
+            eDUnexpected.Add(eDDialogText(eDModal.Last))
+            eDModal.Last.Close()
+            eDWaiting = Date.Now
+        End If
+        If eDNext Is Nothing Then Return
         For Each eDForm As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
             If Not eDForm.Visible OrElse Not eDForm.Modal Then Continue For
-            Dim eDText = eDForm.Text & " | " & String.Join(" | ", All(eDForm).Select(Function(c) c.Text).Where(Function(t) t <> ""))
+            Dim eDText = eDDialogText(eDForm)
             If TypeOf eDNext Is Action(Of Form) Then
                 eDAnswers.TryDequeue(eDNext)
+                eDWaiting = Date.Now
                 CType(eDNext, Action(Of Form))(eDForm)
                 Return
             End If
@@ -75,10 +91,15 @@ Public Module eDTestKit
                 eDSeen.Add(eDText)
             End SyncLock
             eDAnswers.TryDequeue(eDNext)
+            eDWaiting = Date.Now
             eDButton.PerformClick()
             Return
         Next
     End Sub
+
+    Private Function eDDialogText(eDForm As Form) As String
+        Return eDForm.Text & " | " & String.Join(" | ", All(eDForm).Select(Function(c) c.Text).Where(Function(t) t <> ""))
+    End Function
 
     ''' <summary>Queues the answers and forgets the dialogs seen before.</summary>
     Public Sub Answer(ParamArray eDNext() As Object)
@@ -115,9 +136,14 @@ Public Module eDTestKit
         WaitFor(Function() eDMain.eDSBReady.Text = "Ready")
     End Sub
 
-    ''' <summary>Ends the main window without its exit question.</summary>
+    ''' <summary>Closes the main window as a user does, answering its exit question.</summary>
     Public Sub Finish()
-        eDMain.Dispose()
+        Answer("OK")
+        eDMain.Close()
+        ' The forms whose views the main window held went with it; the next start makes new ones.
+        lorviNor.My.MyProject.Forms.eDACDCPowerCalculatorF = Nothing
+        lorviNor.My.MyProject.Forms.eDKProjectPanelGAF = Nothing
+        lorviNor.My.MyProject.Forms.eDCubicleLibraryF = Nothing
         Application.DoEvents()
     End Sub
 
@@ -153,6 +179,35 @@ Public Module eDTestKit
             File.Copy(eDFile, Path.Combine(eDProgramDir, Path.GetFileName(eDFile)), True)
         Next
         File.Delete(Path.Combine(eDProgramDir, "lorviNor.eDB"))
+        File.Delete(Path.Combine(eDProgramDir, "dradaRio.eDT"))
+    End Sub
+
+    ''' <summary>A new folder holding the program and fresh data files, for a run of its own.</summary>
+    Public Function ProgramCopy() As String
+        Dim eDDir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath, Path.GetRandomFileName)).FullName
+        For Each eDFile In Directory.GetFiles(eDProgramDir).Concat(Directory.GetFiles(Path.Combine(eDProgramDir, "pristine")))
+            File.Copy(eDFile, Path.Combine(eDDir, Path.GetFileName(eDFile)), True)
+        Next
+        Return eDDir
+    End Function
+
+    ''' <summary>Starts the program as the README does, in its own process.</summary>
+    Public Function RunProgram(eDDir As String, ParamArray eDArgs() As String) As Process
+        Dim eDStart As New ProcessStartInfo("mono", String.Join(" ", {"lorviNor.exe"}.Concat(eDArgs.Select(Function(a) """" & a & """")))) With {.WorkingDirectory = eDDir, .UseShellExecute = False}
+        eDStart.EnvironmentVariables("MONO_IOMAP") = "all"
+        Return Process.Start(eDStart)
+    End Function
+
+    ''' <summary>Waits until a window of a program run on its own shows the text (a regular expression).</summary>
+    Public Sub UserSees(eDText As String)
+        Dim eDSearch = Process.Start(New ProcessStartInfo("timeout", "60 xdotool search --sync --name """ & eDText & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        eDSearch.WaitForExit()
+        Assert.True(eDSearch.ExitCode = 0, "Not shown: " & eDText)
+    End Sub
+
+    ''' <summary>Presses a key as a user at the keyboard does.</summary>
+    Public Sub Press(eDKey As String)
+        Process.Start(New ProcessStartInfo("xdotool", "key " & eDKey) With {.UseShellExecute = False}).WaitForExit()
     End Sub
 
     ''' <summary>Pumps the UI thread's messages until the condition holds.</summary>
