@@ -250,7 +250,7 @@ Partial Public Class eDKProjectPanelGAF
             ' This local array hides the field of the same name, so the field keeps the last bytes
             ' read on open.
             Dim eDDrawingByteData As Byte()
-            ReDim eDDrawingByteData(eDDrawingFileStream.Length)
+            ReDim eDDrawingByteData(eDDrawingFileStream.Length - 1)
             eDDrawingFileStream.Read(eDDrawingByteData, 0, eDDrawingFileStream.Length)
             eDDrawingFileStream.Close()
 
@@ -292,7 +292,7 @@ Partial Public Class eDKProjectPanelGAF
 
                 Dim eDExcelFileStream As New FileStream(dradaRioDefaultProgramDir + "\eDPanelGATemp.xlsx", FileMode.Open, FileAccess.Read)
                 Dim eDExcelByteData As Byte()
-                ReDim eDExcelByteData(eDExcelFileStream.Length)
+                ReDim eDExcelByteData(eDExcelFileStream.Length - 1)
                 eDExcelFileStream.Read(eDExcelByteData, 0, eDExcelFileStream.Length)
                 eDExcelFileStream.Close()
 

@@ -1494,8 +1494,8 @@ Module eDPanelGlobal
         Dim eDKeyName() As String
         Dim eDI As Integer
 
-        ' Every HKEY_CLASSES_ROOT subkey is scanned for an exact, case-sensitive match of "." plus
-        ' the extension.
+        ' Every HKEY_CLASSES_ROOT subkey is scanned for "." plus the extension, ignoring case as the
+        ' registry does.
         eDKeyName = Microsoft.Win32.Registry.ClassesRoot.GetSubKeyNames
         For eDI = 0 To eDKeyName.Length - 1
             eDkeyNameForExt = eDKeyName(eDI)
@@ -1504,7 +1504,7 @@ Module eDPanelGlobal
             If String.IsNullOrEmpty(eDkeyNameForExt) Then
                 Continue For
             End If
-            If eDkeyNameForExt.CompareTo("." & eDfileExtension) = 0 Then
+            If String.Compare(eDkeyNameForExt, "." & eDfileExtension, True) = 0 Then
                 If Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(eDkeyNameForExt).GetValue("").ToString.Length = 0 Then
                     Exit For
                 End If

@@ -408,7 +408,7 @@ Module eDPanelSGlobal
         For Each eDSubKeyName In Microsoft.Win32.Registry.ClassesRoot.GetSubKeyNames
             If String.IsNullOrEmpty(eDSubKeyName) = True Then
                 Continue For
-            ElseIf eDSubKeyName.CompareTo("." + eDfileExtension) = Nothing Then
+            ElseIf String.Compare(eDSubKeyName, "." + eDfileExtension, True) = Nothing Then
                 If Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString.Length = Nothing Then
                     Exit For
                 ElseIf eDExtensionResult.Length = Nothing Then

@@ -173,6 +173,11 @@ Namespace DevComponents.DotNetBar.Controls
         ' The designers ask for owner drawing the vendor did itself; the stand-in keeps normal drawing.
         Public Shadows Property DrawMode As DrawMode
 
+        ' Items show (and sort by) their FormatString text.
+        Public Sub New()
+            FormattingEnabled = True
+        End Sub
+
         Public Overrides Function ToString() As String
             Return Text
         End Function

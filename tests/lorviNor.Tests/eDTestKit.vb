@@ -82,7 +82,7 @@ Public Module eDTestKit
             If TypeOf eDNext Is Action(Of Form) Then
                 eDAnswers.TryDequeue(eDNext)
                 eDWaiting = Date.Now
-                CType(eDNext, Action(Of Form))(eDForm)
+                eDForm.BeginInvoke(eDNext, eDForm)
                 Return
             End If
             Dim eDButton = All(eDForm).OfType(Of Button).FirstOrDefault(Function(b) b.Visible AndAlso b.Text.Replace("&", "") = eDNext)
@@ -92,7 +92,8 @@ Public Module eDTestKit
             End SyncLock
             eDAnswers.TryDequeue(eDNext)
             eDWaiting = Date.Now
-            eDButton.PerformClick()
+            ' Clicked after this tick, so a dialog the click opens gets answers of its own.
+            eDForm.BeginInvoke(New Action(AddressOf eDButton.PerformClick))
             Return
         Next
     End Sub
@@ -112,6 +113,11 @@ Public Module eDTestKit
         Next
     End Sub
 
+    ''' <summary>Fails unless a dialog answered since the last Answer showed the text.</summary>
+    Public Sub Saw(eDText As String)
+        Assert.True(Seen(eDText), "Not seen: " & eDText & " in: " & String.Join(" // ", eDSeen))
+    End Sub
+
     Public Function Seen(eDText As String) As Boolean
         SyncLock eDSeen
             Return eDSeen.Any(Function(s) s.Contains(eDText))
@@ -129,8 +135,16 @@ Public Module eDTestKit
     ''' that no backup is made yet; that report is answered.
     ''' </summary>
     Public Sub Start(Optional eDFresh As Boolean = True)
+        If eDMain.Visible Then Finish()
+        ' The forms whose views a closed main window held went with it; this start makes new ones.
+        lorviNor.My.MyProject.Forms.eDMainF = Nothing
+        lorviNor.My.MyProject.Forms.eDACDCPowerCalculatorF = Nothing
+        lorviNor.My.MyProject.Forms.eDKProjectPanelGAF = Nothing
+        lorviNor.My.MyProject.Forms.eDCubicleLibraryF = Nothing
         If eDFresh Then Fresh()
-        Answer("Ok")
+        ' A first run reports the missing backup; a later one also finds lorviNor.eDMRU gone, since
+        ' closing with no recent project deletes it.
+        Answer("Ok", "Ok")
         dradaRioGlobalsInitialisation()
         eDMain.Show()
         WaitFor(Function() eDMain.eDSBReady.Text = "Ready")
@@ -140,10 +154,6 @@ Public Module eDTestKit
     Public Sub Finish()
         Answer("OK")
         eDMain.Close()
-        ' The forms whose views the main window held went with it; the next start makes new ones.
-        lorviNor.My.MyProject.Forms.eDACDCPowerCalculatorF = Nothing
-        lorviNor.My.MyProject.Forms.eDKProjectPanelGAF = Nothing
-        lorviNor.My.MyProject.Forms.eDCubicleLibraryF = Nothing
         Application.DoEvents()
     End Sub
 
