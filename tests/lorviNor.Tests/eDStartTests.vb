@@ -25,12 +25,13 @@ Public Class eDStartTests
     Public Sub Start_WithoutTheProgramDatabaseSaysSoAndEnds()
         Dim eDDir = ProgramCopy()
         File.Delete(Path.Combine(eDDir, "lorviNor.eDB.1"))
-        Using eDRun = RunProgram(eDDir)
-            UserSees("Essential \(Program\) Files Are Missing")
+        Using eDScreen As New OwnScreen
+            Dim eDRun = eDScreen.Run(eDDir)
+            eDScreen.Sees("Essential \(Program\) Files Are Missing")
             ' Yes asks for the backup, which is not there: that is said, and the program ends.
-            Press("Return")
-            UserSees("BackUp Data Is Not Available")
-            Press("Return")
+            eDScreen.Press("Return")
+            eDScreen.Sees("BackUp Data Is Not Available")
+            eDScreen.Press("Return")
             Assert.True(eDRun.WaitForExit(30000))
         End Using
     End Sub
@@ -38,17 +39,16 @@ Public Class eDStartTests
     <Fact>
     Public Sub SecondInstance_IsRefusedWhileOneRuns()
         Dim eDDir = ProgramCopy()
-        Using eDFirst = RunProgram(eDDir)
-            UserSees("BackUp Is Not Created")
-            Press("Return")
-            UserSees("Recent Projects")
-            Using eDSecond = RunProgram(eDDir)
-                UserSees("Another Instance Of dradaRio Is Already Running")
-                Press("Return")
-                Assert.True(eDSecond.WaitForExit(30000))
-            End Using
+        Using eDScreen As New OwnScreen
+            Dim eDFirst = eDScreen.Run(eDDir)
+            eDScreen.Sees("BackUp Is Not Created")
+            eDScreen.Press("Return")
+            eDScreen.Sees("Recent Projects")
+            Dim eDSecond = eDScreen.Run(eDDir)
+            eDScreen.Sees("Another Instance Of dradaRio Is Already Running")
+            eDScreen.Press("Return")
+            Assert.True(eDSecond.WaitForExit(30000))
             Assert.False(eDFirst.HasExited)
-            eDFirst.Kill()
         End Using
     End Sub
 

@@ -201,25 +201,6 @@ Public Module eDTestKit
         Return eDDir
     End Function
 
-    ''' <summary>Starts the program as the README does, in its own process.</summary>
-    Public Function RunProgram(eDDir As String, ParamArray eDArgs() As String) As Process
-        Dim eDStart As New ProcessStartInfo("mono", String.Join(" ", {"lorviNor.exe"}.Concat(eDArgs.Select(Function(a) """" & a & """")))) With {.WorkingDirectory = eDDir, .UseShellExecute = False}
-        eDStart.EnvironmentVariables("MONO_IOMAP") = "all"
-        Return Process.Start(eDStart)
-    End Function
-
-    ''' <summary>Waits until a window of a program run on its own shows the text (a regular expression).</summary>
-    Public Sub UserSees(eDText As String)
-        Dim eDSearch = Process.Start(New ProcessStartInfo("timeout", "60 xdotool search --sync --name """ & eDText & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        eDSearch.WaitForExit()
-        Assert.True(eDSearch.ExitCode = 0, "Not shown: " & eDText)
-    End Sub
-
-    ''' <summary>Presses a key as a user at the keyboard does.</summary>
-    Public Sub Press(eDKey As String)
-        Process.Start(New ProcessStartInfo("xdotool", "key " & eDKey) With {.UseShellExecute = False}).WaitForExit()
-    End Sub
-
     ''' <summary>Pumps the UI thread's messages until the condition holds.</summary>
     Public Sub WaitFor(eDCondition As Func(Of Boolean), Optional eDSeconds As Integer = 20)
         Dim eDUntil = Date.Now.AddSeconds(eDSeconds)
@@ -231,3 +212,57 @@ Public Module eDTestKit
     End Sub
 
 End Module
+
+''' <summary>
+''' A screen of its own (an Xvfb server) for the program run in its own process, as the README
+''' starts it, so its windows and the keys pressed there don't mix with the test's own.
+''' </summary>
+Public Class OwnScreen
+    Implements IDisposable
+
+    Private ReadOnly eDDisplay As String
+    Private ReadOnly eDServer As Process
+    Private ReadOnly eDRuns As New List(Of Process)
+
+    Public Sub New()
+        Dim eDNumber = 200
+        While File.Exists("/tmp/.X11-unix/X" & eDNumber)
+            eDNumber += 1
+        End While
+        eDDisplay = ":" & eDNumber
+        eDServer = Process.Start(New ProcessStartInfo("Xvfb", eDDisplay & " -screen 0 1280x1024x24 -nolisten tcp") With {.UseShellExecute = False})
+        WaitFor(Function() File.Exists("/tmp/.X11-unix/X" & eDNumber))
+    End Sub
+
+    Private Function eDOn(eDFile As String, eDArgs As String) As ProcessStartInfo
+        Dim eDStart As New ProcessStartInfo(eDFile, eDArgs) With {.UseShellExecute = False}
+        eDStart.EnvironmentVariables("DISPLAY") = eDDisplay
+        eDStart.EnvironmentVariables("MONO_IOMAP") = "all"
+        Return eDStart
+    End Function
+
+    Public Function Run(eDDir As String) As Process
+        Dim eDStart = eDOn(Path.Combine(eDDir, "lorviNor"), "lorviNor.exe")
+        eDStart.WorkingDirectory = eDDir
+        eDRuns.Add(Process.Start(eDStart))
+        Return eDRuns.Last
+    End Function
+
+    ''' <summary>Waits until a window shows the text (a regular expression).</summary>
+    Public Sub Sees(eDText As String)
+        Dim eDSearch = Process.Start(eDOn("timeout", "60 xdotool search --sync --name """ & eDText & """"))
+        eDSearch.WaitForExit()
+        Assert.True(eDSearch.ExitCode = 0, "Not shown: " & eDText)
+    End Sub
+
+    Public Sub Press(eDKey As String)
+        Process.Start(eDOn("xdotool", "key " & eDKey)).WaitForExit()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each eDRun In eDRuns.Append(eDServer)
+            If Not eDRun.HasExited Then eDRun.Kill()
+        Next
+    End Sub
+
+End Class
