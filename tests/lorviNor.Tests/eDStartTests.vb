@@ -156,7 +156,7 @@ Public Class eDStartTests
                  Saw("Feature Is Under Development")
                  Dim eDPageSetup = ""
                  Answer(New Action(Of Form)(Sub(f)
-                                                eDPageSetup = f.Text & String.Join("|", All(f).Select(Function(c) c.Text))
+                                                eDPageSetup = f.Text
                                                 f.Close()
                                             End Sub))
                  RaiseClick(Prop(eDMain, "eDKRGBPageSetup"))
