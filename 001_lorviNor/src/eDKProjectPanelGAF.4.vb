@@ -109,6 +109,19 @@ Partial Public Class eDKProjectPanelGAF
         PanelIDT.Text = ""
     End Sub
 
+    ''' <summary>
+    ''' The view leaving the main window (the project closed) takes its flyouts with it.
+    ''' </summary>
+    Private Sub eDKDWPanelGA_ParentChanged(sender As Object, e As EventArgs) Handles eDKDWPanelGA.ParentChanged
+        ' Looked at once the move is over: a view moving into the main window passes through no parent.
+        If eDKDWPanelGA.Parent IsNot Nothing Then Exit Sub
+        eDMainF.BeginInvoke(New Action(Sub()
+                                           If eDKDWPanelGA.Parent IsNot Nothing Then Exit Sub
+                                           eDPanelListFlyout.Close()
+                                           eDCubicalFlyout.Close()
+                                       End Sub))
+    End Sub
+
     Private Sub eDKProjectPanelGAF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If eDKDWPanelGA.Tag = "*" Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Close Panel Data Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton",

@@ -17,6 +17,7 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class Flyout
         Inherits Component
         Private Popup As Form
+        Private WithEvents Waiting As New Timer With {.Interval = 100}
         Public Property Content As Control
         Public Property TargetControl As Control
         Public Property Parent As Control
@@ -41,6 +42,13 @@ Namespace DevComponents.DotNetBar.Controls
         Public Sub Show(target As Control)
             If Content Is Nothing Then Exit Sub
             If target IsNot Nothing Then TargetControl = target
+            Dim shown = TargetControl?.FindForm()
+            If TargetControl IsNot Nothing AndAlso (shown Is Nothing OrElse Not shown.Visible OrElse Not TargetControl.Visible) Then
+                ' A target not on screen yet (its view about to be put in a window): shown once it is.
+                Waiting.Start()
+                Exit Sub
+            End If
+            Waiting.Stop()
             If Popup Is Nothing OrElse Popup.IsDisposed Then
                 Popup = New Form With {.Name = "Flyout", .FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual}
             End If
@@ -59,10 +67,15 @@ Namespace DevComponents.DotNetBar.Controls
         End Sub
 
         Public Sub Close()
+            Waiting.Stop()
             If Popup Is Nothing OrElse Not Popup.Visible Then Exit Sub
             Dim e As New FormClosingEventArgs(CloseReason.UserClosing, False)
             RaiseEvent FlyoutClosing(Me, e)
             If Not e.Cancel Then Popup.Hide()
+        End Sub
+
+        Private Sub Waiting_Tick(sender As Object, e As EventArgs) Handles Waiting.Tick
+            Show()
         End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)

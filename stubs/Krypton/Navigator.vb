@@ -165,6 +165,7 @@ Namespace ComponentFactory.Krypton.Navigator
             mHeader.Controls.Add(mTitle)
             mHeader.Controls.Add(mHeaderSpecs)
             AddHandler mClient.Layout, Sub() FitPage()
+            AddHandler mClient.Paint, Sub(o, e) If mClient.Padding.Left > 0 Then ControlPaint.DrawBorder(e.Graphics, mClient.ClientRectangle, Color.Black, ButtonBorderStyle.Solid)
             Controls.Add(mClient)
             Controls.Add(mBarBack)
             Controls.Add(mHeader)
@@ -208,7 +209,8 @@ Namespace ComponentFactory.Krypton.Navigator
         ''' <summary>Sizes the selected page to the client area, once that has its real size: not while the
         ''' designer sets the pages up, so that their children anchor to the page size the designer gives.</summary>
         Private Sub FitPage()
-            If Not Initializing Then mSelected?.SetBounds(0, 0, mClient.ClientSize.Width, mClient.ClientSize.Height)
+            Dim b As Integer = mClient.Padding.Left
+            If Not Initializing Then mSelected?.SetBounds(b, b, mClient.ClientSize.Width - 2 * b, mClient.ClientSize.Height - 2 * b)
         End Sub
 
         ''' <summary>Puts the pages, the page buttons and the button specs where the mode shows them.</summary>
@@ -225,7 +227,10 @@ Namespace ComponentFactory.Krypton.Navigator
             If IsHandleCreated Then FitPage()
             Dim withHeader As Boolean = mMode = NavigatorMode.HeaderGroup OrElse mMode = NavigatorMode.HeaderBarCheckButtonHeaderGroup
             Dim withBar As Boolean = mMode = NavigatorMode.BarCheckButtonGroupOutside OrElse mMode = NavigatorMode.HeaderBarCheckButtonHeaderGroup
-            mClient.BorderStyle = If(mMode = NavigatorMode.Panel, BorderStyle.None, BorderStyle.FixedSingle)
+            ' A border painted, not BorderStyle: Mono remakes a panel's window when that changes, and
+            ' the remade child windows lose their z-order (the start page's labels came over a view).
+            mClient.Padding = New Padding(If(mMode = NavigatorMode.Panel, 0, 1))
+            mClient.Invalidate()
             mHeader.Visible = withHeader
             mBarBack.Visible = withBar
             mTitle.Text = If(mSelected Is Nothing, "", If(mSelected.TextTitle = "", mSelected.Text, mSelected.TextTitle))
@@ -238,7 +243,8 @@ Namespace ComponentFactory.Krypton.Navigator
                     AddHandler mPageButtons(p).Click, Sub() SelectedPage = page
                 End If
                 Dim b As System.Windows.Forms.Button = mPageButtons(p)
-                b.Text = p.Text
+                ' The art is blank here, so a page without text shows its tooltip to be seen at all.
+                b.Text = If(p.Text = "", p.ToolTipBody, p.Text)
                 b.Image = p.ImageSmall
                 ShowSelected(b, p Is mSelected)
                 SetTip(b, p.ToolTipTitle, p.ToolTipBody)

@@ -284,9 +284,10 @@ Namespace ComponentFactory.Krypton.Toolkit
             Tips.SetToolTip(c, If(t = "", Nothing, t))
         End Sub
 
-        Friend Function FlatButton() As Button
-            Dim b As New Button With {.FlatStyle = FlatStyle.Flat, .AutoSize = True, .Margin = New Padding(1),
-                .TextImageRelation = TextImageRelation.ImageBeforeText, .UseMnemonic = False, .TabStop = False}
+        Friend Function FlatButton(Optional b As Button = Nothing) As Button
+            b = If(b, New Button)
+            b.FlatStyle = FlatStyle.Flat : b.AutoSize = True : b.Margin = New Padding(1)
+            b.TextImageRelation = TextImageRelation.ImageBeforeText : b.UseMnemonic = False : b.TabStop = False
             b.FlatAppearance.BorderSize = 0
             Return b
         End Function
@@ -492,7 +493,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits Component
         Private mText As String = "", mExtraText As String = "", mImage As Image, mVisible As Boolean = True
         Private mEnabled As ButtonEnabled, mTipTitle As String, mTipBody As String
-        Friend ReadOnly View As Button = FlatButton()
+        Friend ReadOnly View As Button = FlatButton(New SpecButton)
         Public Event Click As EventHandler
         Public Property ToolTipImage As Image
         Public Property ToolTipStyle As LabelStyle
@@ -591,6 +592,24 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Property
     End Class
 
+    ''' <summary>A button spec's view: squeezed (AutoEllipsis), its text stays on one line, cut short.</summary>
+    Friend Class SpecButton
+        Inherits Button
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Not AutoEllipsis Then MyBase.OnPaint(e) : Return
+            e.Graphics.Clear(If(ClientRectangle.Contains(PointToClient(MousePosition)), SystemColors.ControlLight, BackColor))
+            Dim t As String = Text
+            While t.Length > 1 AndAlso e.Graphics.MeasureString(t & "…", Font).Width > Width - 2
+                t = t.Remove(t.Length - 1)
+            End While
+            Using f As New StringFormat(StringFormatFlags.NoWrap) With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center},
+                    b As New SolidBrush(If(Enabled, ForeColor, SystemColors.GrayText))
+                e.Graphics.DrawString(If(t = Text, t, t.TrimEnd() & "…"), Font, b, ClientRectangle, f)
+            End Using
+        End Sub
+    End Class
+
     Public Class ButtonSpecAny
         Inherits ButtonSpec
     End Class
@@ -618,6 +637,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             Dim bar As New PalettePanel With {.Part = 1, .Dock = DockStyle.Top, .Height = 26}
             bar.Controls.Add(mPrimary)
             bar.Controls.Add(mSpecs)
+            AddHandler bar.Layout, Sub() FitSpecs(bar.ClientSize.Width)
             Controls.Add(Panel)
             Controls.Add(mSecondary)
             Controls.Add(bar)
@@ -654,6 +674,20 @@ Namespace ComponentFactory.Krypton.Toolkit
             mSpecs.Controls.Clear()
             For Each s As ButtonSpec In ButtonSpecs
                 mSpecs.Controls.Add(s.View)
+            Next
+        End Sub
+
+        ''' <summary>Buttons wider in all than the header share its width (the narrow ones keep theirs),
+        ''' their text cut short with an ellipsis, so that every one stays on screen.</summary>
+        Private Sub FitSpecs(room As Integer)
+            Dim views = ButtonSpecs.Where(Function(s) s.Visible).Select(Function(s) s.View).OrderBy(Function(b) b.GetPreferredSize(Size.Empty).Width).ToList()
+            Dim fits As Boolean = views.Sum(Function(b) b.GetPreferredSize(Size.Empty).Width + 2) <= room
+            For i As Integer = 0 To views.Count - 1
+                Dim w As Integer = Math.Min(views(i).GetPreferredSize(Size.Empty).Width, room \ (views.Count - i) - 2)
+                views(i).AutoSize = fits
+                views(i).AutoEllipsis = Not fits
+                If Not fits Then views(i).Size = New Size(Math.Max(w, 8), 24)
+                room -= views(i).Width + 2
             Next
         End Sub
 
