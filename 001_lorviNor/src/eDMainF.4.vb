@@ -63,6 +63,8 @@ Partial Public Class eDMainF
         ' nothing, although the project name has already been set.
         If Me.Tag <> "" Then
             eDPanelGlobal.dradaRioProjectName = Me.Tag
+            ' The recent list is read first, so the project opened joins it as the newest.
+            eDRecentProjectInitialise()
             Select Case System.IO.Path.GetExtension(Me.Tag)
                 Case ".eDTool"
                     eDOpenProject("Tools")

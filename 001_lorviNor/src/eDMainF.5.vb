@@ -363,6 +363,8 @@ Partial Public Class eDMainF
 
     Private Sub eDRecentProjectInitialise()
         eDMRUPath = dradaRioDefaultProgramDir + "\lorviNor.eDMRU"
+        ' Read afresh: a project given at start has already read it (and joined it).
+        eDMRU.Clear()
         ' A missing file only raises a message and startup goes on with an empty list. The file is
         ' recreated the first time a project is added.
         If Not File.Exists(eDMRUPath) Then
