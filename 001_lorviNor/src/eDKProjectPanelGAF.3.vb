@@ -242,8 +242,8 @@ Partial Public Class eDKProjectPanelGAF
             ' valid after RemoveAt.
             For eDRowCount = eDPanelBOMDG.Rows.Count - 1 To 0 Step -1
                 ' CompareTo is case-sensitive here. Rows match only when Feeder_ID equals the
-                ' block name exactly.
-                If eDPanelBOMDG.Rows(eDRowCount).Cells("Feeder_ID").Value.ToString.CompareTo(eDDrawingPad.eDDeletedBlockName.ToString) = 0 Then
+                ' block name exactly; a row with no ID (added blank) reads as "".
+                If (eDPanelBOMDG.Rows(eDRowCount).Cells("Feeder_ID").Value & "").CompareTo(eDDrawingPad.eDDeletedBlockName.ToString) = 0 Then
                     eDPanelBOMDG.Rows.RemoveAt(eDRowCount)
                 End If
             Next eDRowCount
@@ -350,7 +350,7 @@ Partial Public Class eDKProjectPanelGAF
             Dim eDRowAddColIndex As Integer
 
             eDStr = Clipboard.GetText
-            eDCellRows = eDStr.Split(vbCrLf)
+            eDCellRows = eDStr.Split(vbCrLf.ToCharArray)
             For eDcellRowCount = 0 To eDCellRows.Length - 1
                 If eDCellRows(eDcellRowCount) <> "" Then
                     eDcellCols = eDCellRows(eDcellRowCount).Split(vbTab)
@@ -358,6 +358,7 @@ Partial Public Class eDKProjectPanelGAF
                     For eDcellRowTempCount As Integer = 0 To eDcellCols.Length - 1
                         If eDcellColCount > eDPanelBOMDG.ColumnCount - 1 Then Exit For
                         If eDLoadRowCount > eDPanelBOMDG.Rows.Count - 1 Then Exit Sub
+                        eDPanelBOMDG.Rows(eDLoadRowCount).Cells(eDcellColCount).Value = eDcellCols(eDcellRowTempCount)
                         eDcellColCount = eDcellColCount + 1
                     Next
                     eDLoadRowCount = eDLoadRowCount + 1

@@ -855,7 +855,7 @@ Partial Class eDKProjectPanelGAF
         Me.eDPanelBOMDG.MasterTemplate.AllowAddNewRow = False
         Me.eDPanelBOMDG.MasterTemplate.AllowCellContextMenu = False
         Me.eDPanelBOMDG.MasterTemplate.AllowDeleteRow = False
-        Me.eDPanelBOMDG.MasterTemplate.AllowEditRow = False
+        Me.eDPanelBOMDG.MasterTemplate.AllowEditRow = True
         Me.eDPanelBOMDG.MasterTemplate.AllowSearchRow = True
         Me.eDPanelBOMDG.MasterTemplate.AutoSizeColumnsMode = Telerik.WinControls.UI.GridViewAutoSizeColumnsMode.Fill
         Me.eDPanelBOMDG.MasterTemplate.ClipboardCopyMode = Telerik.WinControls.UI.GridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText

@@ -127,7 +127,7 @@ Namespace Telerik.WinControls.UI
         Inherits GridViewDataColumn
     End Class
 
-    ''' <summary>A row of the grid; Cells("column name") is the DataGridView cell, whose Value is read and written.</summary>
+    ''' <summary>A row of the grid; Cells("column name") or Cells(index) is the DataGridView cell, whose Value is read and written.</summary>
     Public Class GridViewRowInfo
         Friend ReadOnly Row As DataGridViewRow
         Private ReadOnly Grid As DataGridView
@@ -140,6 +140,12 @@ Namespace Telerik.WinControls.UI
         Public ReadOnly Property Cells(name As String) As DataGridViewCell
             Get
                 Return Row.Cells(Grid.Columns(name).Index)
+            End Get
+        End Property
+
+        Public ReadOnly Property Cells(index As Integer) As DataGridViewCell
+            Get
+                Return Row.Cells(index)
             End Get
         End Property
     End Class
