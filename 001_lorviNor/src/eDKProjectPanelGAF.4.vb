@@ -24,6 +24,10 @@ Partial Public Class eDKProjectPanelGAF
             dradaRioGetDistinctTableColumnData(eDCubicleCategoryT, dradaRioPanelCubicleTable, "Cubicle Category")
         End If
         eDPopUpForm.Controls.Add(eDCubicleScalePanel)
+        ' The last rows (the cubicle list, the new length) take their table's spare height, as .NET
+        ' gives it; Mono gives it to the empty row above and squeezes or cuts them.
+        TableLayoutPanel1.RowStyles(4) = New RowStyle(SizeType.Percent, 100)
+        TableLayoutPanel2.RowStyles(4) = New RowStyle(SizeType.Percent, 100)
         eDPanelCloseScene()
     End Sub
 

@@ -63,8 +63,9 @@ Partial Public Class eDMainF
         ' nothing, although the project name has already been set.
         If Me.Tag <> "" Then
             eDPanelGlobal.dradaRioProjectName = Me.Tag
-            ' The recent list is read first, so the project opened joins it as the newest.
-            eDRecentProjectInitialise()
+            ' A project's recent list is read first, so the project opened joins it as the newest
+            ' (the designer's Tag, "Data Modified", opens nothing).
+            If {".eDTool", ".eDSLD", ".eDPanel"}.Contains(System.IO.Path.GetExtension(Me.Tag)) Then eDRecentProjectInitialise()
             Select Case System.IO.Path.GetExtension(Me.Tag)
                 Case ".eDTool"
                     eDOpenProject("Tools")

@@ -13,7 +13,8 @@ Namespace DevComponents.DotNetBar.Controls
     End Enum
 
     ''' <summary>Show puts Content in a borderless top-level window beside TargetControl (to its
-    ''' right, kept on screen); Close raises FlyoutClosing first and hides the window.</summary>
+    ''' right, kept on screen), once TargetControl is in a window on screen; Close raises
+    ''' FlyoutClosing first and hides the window.</summary>
     Public Class Flyout
         Inherits Component
         Private Popup As Form
@@ -43,8 +44,8 @@ Namespace DevComponents.DotNetBar.Controls
             If Content Is Nothing Then Exit Sub
             If target IsNot Nothing Then TargetControl = target
             Dim shown = TargetControl?.FindForm()
-            If TargetControl IsNot Nothing AndAlso (shown Is Nothing OrElse Not shown.Visible OrElse Not TargetControl.Visible) Then
-                ' A target not on screen yet (its view about to be put in a window): shown once it is.
+            If TargetControl IsNot Nothing AndAlso (shown Is Nothing OrElse Not shown.Visible) Then
+                ' A target in no window on screen yet (its view about to be put in one): shown once it is.
                 Waiting.Start()
                 Exit Sub
             End If
@@ -57,7 +58,12 @@ Namespace DevComponents.DotNetBar.Controls
             Content.Location = New Point(1, 1)
             Content.Visible = True
             Popup.ClientSize = Content.Size + New Size(2, 2)
-            Dim r = If(TargetControl IsNot Nothing AndAlso TargetControl.IsHandleCreated, TargetControl.RectangleToScreen(TargetControl.ClientRectangle), New Rectangle(Cursor.Position, Size.Empty))
+            ' Beside the target, or at the corner of its nearest ancestor on screen (a page not shown).
+            Dim t = TargetControl
+            While t IsNot Nothing AndAlso Not (t.Visible AndAlso t.IsHandleCreated)
+                t = t.Parent
+            End While
+            Dim r = If(t Is Nothing, New Rectangle(Cursor.Position, Size.Empty), If(t Is TargetControl, t.RectangleToScreen(t.ClientRectangle), New Rectangle(t.PointToScreen(Point.Empty), Size.Empty)))
             Dim area = Screen.FromRectangle(r).WorkingArea
             Popup.Location = New Point(Math.Max(area.Left, Math.Min(r.Right + 2, area.Right - Popup.Width)), Math.Max(area.Top, Math.Min(r.Top, area.Bottom - Popup.Height)))
             Dim owner = If(TargetControl IsNot Nothing, TargetControl.FindForm(), If(Parent IsNot Nothing, Parent.FindForm(), Nothing))

@@ -638,6 +638,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             bar.Controls.Add(mPrimary)
             bar.Controls.Add(mSpecs)
             AddHandler bar.Layout, Sub() FitSpecs(bar.ClientSize.Width)
+            AddHandler bar.SizeChanged, Sub() FitSpecs(bar.ClientSize.Width)
             Controls.Add(Panel)
             Controls.Add(mSecondary)
             Controls.Add(bar)
@@ -680,14 +681,16 @@ Namespace ComponentFactory.Krypton.Toolkit
         ''' <summary>Buttons wider in all than the header share its width (the narrow ones keep theirs),
         ''' their text cut short with an ellipsis, so that every one stays on screen.</summary>
         Private Sub FitSpecs(room As Integer)
-            Dim views = ButtonSpecs.Where(Function(s) s.Visible).Select(Function(s) s.View).OrderBy(Function(b) b.GetPreferredSize(Size.Empty).Width).ToList()
-            Dim fits As Boolean = views.Sum(Function(b) b.GetPreferredSize(Size.Empty).Width + 2) <= room
+            ' A button's own width from its text and image (what Mono reports follows the size it was given).
+            Dim ownWidth = Function(b As Button) TextRenderer.MeasureText(b.Text, b.Font).Width + If(b.Image Is Nothing, 0, b.Image.Width + 4) + 12
+            Dim views = ButtonSpecs.Where(Function(s) s.Visible).Select(Function(s) s.View).OrderBy(ownWidth).ToList()
             For i As Integer = 0 To views.Count - 1
-                Dim w As Integer = Math.Min(views(i).GetPreferredSize(Size.Empty).Width, room \ (views.Count - i) - 2)
-                views(i).AutoSize = fits
-                views(i).AutoEllipsis = Not fits
-                If Not fits Then views(i).Size = New Size(Math.Max(w, 8), 24)
-                room -= views(i).Width + 2
+                Dim own As Integer = ownWidth(views(i))
+                Dim w As Integer = Math.Max(Math.Min(own, room \ (views.Count - i) - 2), 8)
+                views(i).AutoSize = False
+                views(i).AutoEllipsis = w < own
+                views(i).Size = New Size(w, 24)
+                room -= w + 2
             Next
         End Sub
 
