@@ -24,6 +24,10 @@ Partial Public Class eDKProjectPanelGAF
             dradaRioGetDistinctTableColumnData(eDCubicleCategoryT, dradaRioPanelCubicleTable, "Cubicle Category")
         End If
         eDPopUpForm.Controls.Add(eDCubicleScalePanel)
+        ' The last rows (the cubicle list, the new length) take their table's spare height, as .NET
+        ' gives it; Mono gives it to the empty row above and squeezes or cuts them.
+        TableLayoutPanel1.RowStyles(4) = New RowStyle(SizeType.Percent, 100)
+        TableLayoutPanel2.RowStyles(4) = New RowStyle(SizeType.Percent, 100)
         eDPanelCloseScene()
     End Sub
 
@@ -107,6 +111,19 @@ Partial Public Class eDKProjectPanelGAF
         dradaRioProjectPanelGATable = dradaRioDataTableRead("Panel GA", dradaRioProjectPanelGAMDBConnection)
         eDProjectCalculationRetrieve()
         PanelIDT.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' The view leaving the main window (the project closed) takes its flyouts with it.
+    ''' </summary>
+    Private Sub eDKDWPanelGA_ParentChanged(sender As Object, e As EventArgs) Handles eDKDWPanelGA.ParentChanged
+        ' Looked at once the move is over: a view moving into the main window passes through no parent.
+        If eDKDWPanelGA.Parent IsNot Nothing Then Exit Sub
+        eDMainF.BeginInvoke(New Action(Sub()
+                                           If eDKDWPanelGA.Parent IsNot Nothing Then Exit Sub
+                                           eDPanelListFlyout.Close()
+                                           eDCubicalFlyout.Close()
+                                       End Sub))
     End Sub
 
     Private Sub eDKProjectPanelGAF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
