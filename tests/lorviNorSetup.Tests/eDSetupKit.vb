@@ -235,7 +235,7 @@ End Module
 Public Class eDCleanUp
     Implements IDisposable
     Public Sub Dispose() Implements IDisposable.Dispose
+        If Not eDDisplayHold.HasExited Then eDDisplayHold.Kill()
         Directory.Delete(eDTemp, True)
-        eDDisplayHold.Kill()
     End Sub
 End Class
