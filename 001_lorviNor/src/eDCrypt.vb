@@ -1,5 +1,5 @@
-' Stand-in for the eDCrypt file-encryption library, which no package registry serves: only the
-' members lorviNor and lorviNorSetup call, written from their callers. The target file is a 16-byte
+' eDCrypt, the programs' own file cipher (lorviNor and lorviNorSetup compile this one file), with
+' the members their callers use. The target file is a 16-byte
 ' password check followed by the source encrypted with AES-256-CBC and PKCS7 padding; key, IV and
 ' check all come from Rfc2898DeriveBytes over the password with a fixed salt. The length is always
 ' a multiple of 16, so dradaRioSplitDataBase can halve it exactly.

@@ -78,7 +78,7 @@ Partial Public Class eDCubicleLibraryF
     ''' <summary>Empties eDPad and eDSheet, then shows eDRecord's stored drawing and BOM there.</summary>
     Private Sub eDCubicleShow(eDRecord As DataRow, eDPad As eDDrgPad, eDSheet As ReoGridControl)
         Lcad.DrwNew(eDPad.eDBDraw, "", eDPad.eDBWind)
-        eDArrangeExcel(eDSheet, 1)
+        dradaRioArrangeExcel(eDSheet, 1, "Cubicle")
         If eDRecord Is Nothing Then Exit Sub
         Try
             ' The stored bytes go through temp files because LiteCAD and ReoGrid load from a path.
@@ -94,21 +94,6 @@ Partial Public Class eDCubicleLibraryF
         Catch ex As Exception
             eDMessage(2, ex.Message, MessageBoxIcon.Error)
         End Try
-    End Sub
-
-    ''' <summary>
-    ''' Lays out a BOM sheet: the header row Rating, Name, Specification, Make, Cat No, Qty (columns
-    ''' A to F, as the Panel GA cubicle insert reads them) and eDRows rows in all, the rest empty.
-    ''' </summary>
-    Private Sub eDArrangeExcel(eDSheet As ReoGridControl, eDRows As Integer)
-        Dim eDHeaders() As String = {"Rating", "Name", "Specification", "Make", "Cat No", "Qty"}
-        eDWorkSheet = eDSheet.CurrentWorksheet
-        eDWorkSheet.Rows = 1
-        eDWorkSheet.Rows = eDRows
-        eDWorkSheet.Columns = eDHeaders.Length
-        For eDi = 0 To eDHeaders.Length - 1
-            eDWorkSheet.Cells(Chr(65 + eDi) & "1").Data = eDHeaders(eDi)
-        Next
     End Sub
 
     ''' <summary>
@@ -161,7 +146,7 @@ Partial Public Class eDCubicleLibraryF
     ''' <summary>An empty drawing and BOM sheet for a cubicle named in eDCubicleNameT when saved.</summary>
     Private Sub eDCubicleNewB_Click(sender As Object, e As EventArgs) Handles eDCubicleNewB.Click, eDCubicleNewCM.Click
         Lcad.DrwNew(eDDrawingPad.eDBDraw, "", eDDrawingPad.eDBWind)
-        eDArrangeExcel(eDSpreadSheet, 1 + Val(eDBOMAddRowsValue.Text))
+        dradaRioArrangeExcel(eDSpreadSheet, 1 + Val(eDBOMAddRowsValue.Text), "Cubicle")
         eDRecordNo = 0
         eDCubicleNameT.Text = ""
         eDCubicleScene(True, "New")
@@ -244,7 +229,7 @@ Partial Public Class eDCubicleLibraryF
     End Sub
 
     Private Sub eDBOMDeleteRows_Click(sender As Object, e As EventArgs) Handles eDBOMDeleteRows.Click, eDBOMFlyPanelDeleteRows.Click
-        If eDMessage(8, "Delete All Rows ?", MessageBoxIcon.Question, True) = DialogResult.Yes Then eDArrangeExcel(eDSpreadSheet, 1)
+        If eDMessage(8, "Delete All Rows ?", MessageBoxIcon.Question, True) = DialogResult.Yes Then dradaRioArrangeExcel(eDSpreadSheet, 1, "Cubicle")
     End Sub
 
 End Class

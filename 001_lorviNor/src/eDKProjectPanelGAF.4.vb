@@ -15,6 +15,11 @@ Partial Public Class eDKProjectPanelGAF
         If Not eDDrawingPanel.Controls.Contains(eDDrawingPad) Then
             eDDrawingPanel.Controls.Add(eDDrawingPad)
             AddHandler eDDrawingPad.eDBlockDeleted, AddressOf eDDeletedCubicleBlockLocal
+            eDPopUpForm.Controls.Add(eDCubicleScalePanel)
+            ' The last rows (the cubicle list, the new length) take their table's spare height, as
+            ' .NET gives it; Mono gives it to the empty row above and squeezes or cuts them.
+            TableLayoutPanel1.RowStyles(4) = New RowStyle(SizeType.Percent, 100)
+            TableLayoutPanel2.RowStyles(4) = New RowStyle(SizeType.Percent, 100)
         End If
         ' The library is read on a worker thread at start; the categories need it complete.
         eDThreadPanelCubicleLoad.Join()
@@ -23,11 +28,6 @@ Partial Public Class eDKProjectPanelGAF
         If dradaRioPanelCubicleTable.Rows.Count > 0 Then
             dradaRioGetDistinctTableColumnData(eDCubicleCategoryT, dradaRioPanelCubicleTable, "Cubicle Category")
         End If
-        eDPopUpForm.Controls.Add(eDCubicleScalePanel)
-        ' The last rows (the cubicle list, the new length) take their table's spare height, as .NET
-        ' gives it; Mono gives it to the empty row above and squeezes or cuts them.
-        TableLayoutPanel1.RowStyles(4) = New RowStyle(SizeType.Percent, 100)
-        TableLayoutPanel2.RowStyles(4) = New RowStyle(SizeType.Percent, 100)
         eDPanelCloseScene()
     End Sub
 
@@ -70,21 +70,8 @@ Partial Public Class eDKProjectPanelGAF
         eDPanelListFlyout.Show()
     End Sub
 
-    ''' <summary>
-    ''' Lays out the hidden spreadsheet that BOM workbooks pass through: the header row and
-    ''' eDRows rows in all, the rest empty. A "PanelGA" sheet holds a panel's BOM with the Feeder
-    ''' ID in column A; a "Cubicle" sheet holds one cubicle's material rows, Rating first.
-    ''' </summary>
     Private Sub eDArrangeExcel(ByVal eDRows As Integer, ByVal eDKind As String)
-        Dim eDHeaders() As String = {"Rating", "Name", "Specification", "Make", "Cat No", "Qty"}
-        If eDKind = "PanelGA" Then eDHeaders = {"Feeder ID", "Feeder Rating", "Feeder Name", "Specification", "Make", "Cat No", "Qty"}
-        eDWorkSheet = eDSpreadSheet.CurrentWorksheet
-        eDWorkSheet.Rows = 1
-        eDWorkSheet.Rows = eDRows
-        eDWorkSheet.Columns = eDHeaders.Length
-        For eDColumn As Integer = 0 To eDHeaders.Length - 1
-            eDWorkSheet.Cells(Chr(65 + eDColumn) & "1").Data = eDHeaders(eDColumn)
-        Next
+        dradaRioArrangeExcel(eDSpreadSheet, eDRows, eDKind)
     End Sub
 
     ''' <summary>

@@ -852,6 +852,23 @@ Module eDPanelGlobal
 
     End Function
 
+    ''' <summary>
+    ''' Lays out the hidden spreadsheet that BOM workbooks pass through: the header row and eDRows
+    ''' rows in all, the rest empty. A "PanelGA" sheet holds a panel's BOM with the Feeder ID in
+    ''' column A; a "Cubicle" sheet holds one cubicle's material rows, Rating first (A to F).
+    ''' </summary>
+    Public Sub dradaRioArrangeExcel(ByVal eDSheet As unvell.ReoGrid.ReoGridControl, ByVal eDRows As Integer, ByVal eDKind As String)
+        Dim eDHeaders() As String = {"Rating", "Name", "Specification", "Make", "Cat No", "Qty"}
+        If eDKind = "PanelGA" Then eDHeaders = {"Feeder ID", "Feeder Rating", "Feeder Name", "Specification", "Make", "Cat No", "Qty"}
+        Dim eDWorkSheet As unvell.ReoGrid.Worksheet = eDSheet.CurrentWorksheet
+        eDWorkSheet.Rows = 1
+        eDWorkSheet.Rows = eDRows
+        eDWorkSheet.Columns = eDHeaders.Length
+        For eDColumn As Integer = 0 To eDHeaders.Length - 1
+            eDWorkSheet.Cells(Chr(65 + eDColumn) & "1").Data = eDHeaders(eDColumn)
+        Next
+    End Sub
+
     Public Sub dradaRioDataTableStore(ByVal eDDataTable As DataTable, ByVal eDConnection As OleDb.OleDbConnection)
 
         If Not eDDataTable.IsInitialized Then
