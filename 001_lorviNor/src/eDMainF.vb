@@ -55,6 +55,9 @@ Partial Public Class eDMainF
     Public Sub New()
         ' This call is required by the designer.
         InitializeComponent()
+        ' End skips FormClosed, so the tray icon is hidden as the process exits, on the ending
+        ' thread; left to the shutdown finalizer, Mono's X11 driver waits there forever.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() eDNIconTray.Visible = False
     End Sub
 
     'Form overrides dispose to clean up the component list.
