@@ -1,5 +1,5 @@
 ' Stand-in for the My.Resources module Visual Studio generates from My Project/Resources.resx (the original art is not
-' available): the two images lorviNor reads, as blank placeholders written by tools/mkresx.py.
+' available): the two images lorviNor reads, as blank placeholders.
 Namespace My.Resources
     <Global.System.Diagnostics.DebuggerNonUserCode(), Global.System.Runtime.CompilerServices.CompilerGenerated(), Global.Microsoft.VisualBasic.HideModuleName()>
     Friend Module Resources
