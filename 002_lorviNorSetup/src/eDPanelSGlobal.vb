@@ -527,7 +527,7 @@ Module eDPanelSGlobal
                 End If
                 File.Copy(eDSourceLocation + "\lorviNor\lorviNor.eDB.1", eDDestinationLocation + "\lorviNor\lorviNor.eDB.1.bak", True)
                 File.Copy(eDSourceLocation + "\lorviNor\lorviNor.eDB.2", eDDestinationLocation + "\lorviNor\lorviNor.eDB.2.bak", True)
-                File.Copy(eDSourceLocation + "\lorviNor\dradaRioCubicleLibrary.eDB", eDDestinationLocation + "\lorviNor\dradaRioCubicleLibrary.bak", True)
+                File.Copy(eDSourceLocation + "\lorviNor\dradaRioCubicleLibrary.eDB", eDDestinationLocation + "\lorviNor\lorviNor.bak", True)
                 File.Copy(eDSourceLocation + "\lorviNor\dradaRioProjectPanelGA.eDB", eDDestinationLocation + "\lorviNor\dradaRioProjectPanelGA.bak", True)
                 Using eDStreamWriter As StreamWriter = New StreamWriter(eDSourceLocation + "\lorviNor.eDT", True)
                     eDStreamWriter.WriteLine(eDDestinationLocation + "\lorviNor")

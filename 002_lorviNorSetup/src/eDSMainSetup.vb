@@ -466,13 +466,13 @@ Public Class eDSMainSetup
             'Update Options
             dradaRioDBCommand = New OleDbCommand("Update [Options] set DefaultLibraryDirectory = @DefaultLibraryDirectory,DefaultProjectDirectory=@DefaultProjectDirectory,DefaultProgramDirectory=@DefaultProgramDirectory,DefaultReportDirectory=@DefaultReportDirectory,UserBackupDirectory=@UserBackupDirectory where PID = 1", dradaRioMainConnection)
             ' The same positional binding applies here. Library, project, program and report
-            ' folders all become "<install>\dradaRio", and the backup folder becomes
-            ' "<backup>\dradaRio". Neither is the lorviNor folder the files were unpacked to.
+            ' folders all become "<install>\dradaRio", not the lorviNor folder the files were
+            ' unpacked to; the backup folder is "<backup>\lorviNor", where dradaRioCreateBackUp wrote.
             dradaRioDBCommand.Parameters.AddWithValue("@DefaultLibraryDirectory", eDInstallLocationT.Text & "\dradaRio")
             dradaRioDBCommand.Parameters.AddWithValue("@DefaultProjectDirectory", eDInstallLocationT.Text & "\dradaRio")
             dradaRioDBCommand.Parameters.AddWithValue("@DefaultProgramDirectory", eDInstallLocationT.Text & "\dradaRio")
             dradaRioDBCommand.Parameters.AddWithValue("@DefaultReportDirectory", eDInstallLocationT.Text & "\dradaRio")
-            dradaRioDBCommand.Parameters.AddWithValue("@UserBackupDirectory", eDBackUpLocationT.Text & "\dradaRio")
+            dradaRioDBCommand.Parameters.AddWithValue("@UserBackupDirectory", eDBackUpLocationT.Text & "\lorviNor")
             dradaRioDBCommand.ExecuteNonQuery()
 
             ' Closed before the split so this connection no longer holds the database file open.

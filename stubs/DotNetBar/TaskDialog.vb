@@ -109,7 +109,7 @@ Namespace DevComponents.DotNetBar
             head.Controls.Add(New Label With {.Name = "Header", .Text = info.Header, .AutoSize = True, .MaximumSize = New Size(340, 0), .Padding = New Padding(0, 8, 0, 0),
                 .Font = New Font(SystemFonts.MessageBoxFont.FontFamily, 11, FontStyle.Bold), .ForeColor = Color.Navy})
             body.Controls.Add(head)
-            body.Controls.Add(New Label With {.Name = "Text", .Text = info.Text, .AutoSize = True, .MaximumSize = New Size(380, 0), .Padding = New Padding(0, 6, 0, 6)})
+            body.Controls.Add(New Label With {.Name = "Text", .Text = info.Text, .UseMnemonic = False, .AutoSize = True, .MaximumSize = New Size(380, 0), .Padding = New Padding(0, 6, 0, 6)})
             For Each c In If(info.Buttons, New Command() {})
                 Dim cmd = c
                 Dim b As New Button With {.Text = cmd.Text, .Name = cmd.Text, .Width = 380, .Height = 30, .TextAlign = ContentAlignment.MiddleLeft}

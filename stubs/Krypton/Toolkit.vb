@@ -515,6 +515,8 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private Sub Sync()
             ' The art is blank here, so a button without text shows its tooltip to be seen at all.
             View.Text = If((mText & mExtraText).Trim() = "", mTipBody, (mText & " " & mExtraText).Trim())
+            ' Nor one with no tooltip either: it is framed, as a flat button shows.
+            View.FlatAppearance.BorderSize = If(String.IsNullOrEmpty(View.Text), 1, 0)
             View.Image = mImage
             View.Visible = mVisible
             View.Enabled = mEnabled <> ButtonEnabled.False

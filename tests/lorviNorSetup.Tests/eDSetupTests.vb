@@ -45,14 +45,11 @@ Public Class eDSetupTests
         Return dradaRioDataTableRead("Licensee", eDConnection).Rows(0)
     End Function
 
-    ''' <summary>Starts lorviNor in the folder as the README does and opens its About box, which must show the texts.</summary>
-    Private Sub AboutShows(eDDir As String, ParamArray eDTexts() As String)
+    ''' <summary>Starts lorviNor in the folder as the README does; the user goes through its first screens, then its About box must show the texts.</summary>
+    Private Sub AboutShows(eDDir As String, eDFirstScreens As Action, ParamArray eDTexts() As String)
         Using eDRun = Run(eDDir, "lorviNor.exe")
             Try
-                ' The setup records <backup>\dradaRio as the backup folder but writes the backup to
-                ' <backup>\lorviNor, so the program's first run reports the folder missing.
-                UserSees("BackUp Folder Is Not Found")
-                Press("Return")
+                eDFirstScreens()
                 UserSees("Recent Projects")
                 UserClicks("^Support$")
                 UserClicks("^About$")
@@ -174,17 +171,26 @@ Public Class eDSetupTests
                  Assert.Contains("Exec=" & eDProgram & "/lorviNor.exe", eDShortcut)
                  Assert.Equal("dradaRio Project Tools", Registry.ClassesRoot.OpenSubKey(".eDPanel").GetValue(""))
                  Assert.Contains(eDProgram, Registry.ClassesRoot.OpenSubKey("lorviNor Project Files\shell\open\command").GetValue("").ToString.Replace("\", "/"))
-                 For Each eDName In {"lorviNor.eDB.1.bak", "lorviNor.eDB.2.bak", "dradaRioCubicleLibrary.bak", "dradaRioProjectPanelGA.bak"}
+                 For Each eDName In {"lorviNor.eDB.1.bak", "lorviNor.eDB.2.bak", "lorviNor.bak", "dradaRioProjectPanelGA.bak"}
                      Assert.True(File.Exists(Path.Combine(eDBackUp, "lorviNor", eDName)), eDName)
                  Next
              End Sub)
     End Sub
 
     <Fact>
-    Public Sub Install_TheProgramStartsThereAndItsAboutBoxShowsTheLicensee()
+    Public Sub Install_TheProgramStartsThereFindsTheBackUpMakesOneAndItsAboutBoxShowsTheLicensee()
         Dim eDInstall = ""
         OnUi(Sub() eDInstall = Install(NewDir()))
-        AboutShows(Path.Combine(eDInstall, "lorviNor"), "Licensed To : VELMENIA", "SETUP TEST CITY")
+        AboutShows(Path.Combine(eDInstall, "lorviNor"),
+                   Sub()
+                       UserSees("BackUp Checking\.\.\.Ok")
+                       UserClicks("^Setting$")
+                       UserClicks("^BackUp$")
+                       UserSees("Creating BackUp Of Program & Library Data\?")
+                       Press("Return")
+                       UserSees("BackUp Created at .*lorviNor$")
+                       Press("Return")
+                   End Sub, "Licensed To : VELMENIA", "SETUP TEST CITY")
     End Sub
 
     <Fact>
@@ -255,6 +261,7 @@ Public Class eDSetupTests
             UserSees("^dradaRio - Setup$")
             Press("Escape")
             UserSees("Exit SetUp\?")
+            UserSees("^User Input Error$")
             Press("Return")
             Assert.True(eDRun.WaitForExit(30000))
         End Using
@@ -282,7 +289,12 @@ Public Class eDSetupTests
                  Assert.Equal("trip@velmenia.example", eDLicensee("EmailID"))
                  Assert.Equal(eDInstall, eDLicensee("Installation Drive Name").ToString.Replace("\", "/"))
              End Sub)
-        AboutShows(eDProgram, "Licensed To : ROUND TRIP LTD", "trip@velmenia.example")
+        ' No backup was made into the folder recorded, so the program's first run reports it missing.
+        AboutShows(eDProgram,
+                   Sub()
+                       UserSees("BackUp Folder Is Not Found")
+                       Press("Return")
+                   End Sub, "Licensed To : ROUND TRIP LTD", "trip@velmenia.example")
     End Sub
 
 End Class

@@ -1,5 +1,5 @@
 ' The My.Application code Visual Studio generates from Application.myapp: eDSMainSetup is the startup
-' form, and the application ends when it closes.
+' form, and the application ends when it closes. The dialog headers are set before the form loads.
 Namespace My
 
     Partial Friend Class MyApplication
@@ -15,6 +15,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
+            dradaRioErrorMsgHeaderInitialisation()
             Me.MainForm = Global.lorviNorSetup.eDSMainSetup
         End Sub
 
