@@ -91,6 +91,10 @@ Namespace Telerik.WinControls.UI
     Public Class GridViewDataColumn
         Inherits DataGridViewTextBoxColumn
 
+        Public Sub New()
+            CellTemplate = New GridViewCell
+        End Sub
+
         Public Property MinWidth As Integer
             Get
                 Return MinimumWidth
@@ -125,6 +129,16 @@ Namespace Telerik.WinControls.UI
 
     Public Class GridViewTextBoxColumn
         Inherits GridViewDataColumn
+    End Class
+
+    ''' <summary>A cell that, as the grid's do, starts no edit on a Ctrl chord (Mono's text cell does, and
+    ''' its editor then takes the keys, Ctrl+V too), so the chord reaches the grid's KeyDown.</summary>
+    Friend Class GridViewCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function KeyEntersEditMode(e As KeyEventArgs) As Boolean
+            Return Not e.Control AndAlso MyBase.KeyEntersEditMode(e)
+        End Function
     End Class
 
     ''' <summary>A row of the grid; Cells("column name") or Cells(index) is the DataGridView cell, whose Value is read and written.</summary>
@@ -328,6 +342,14 @@ Namespace Telerik.WinControls.UI
                 Format(New GridHeaderCellElement, c.HeaderCell.Style)
             Next
         End Sub
+
+        ''' <summary>A key's release starts no edit (Mono's grid starts one there): it raises KeyUp only.</summary>
+        Protected Overrides Function ProcessKeyEventArgs(ByRef m As Message) As Boolean
+            If m.Msg <> &H101 Then Return MyBase.ProcessKeyEventArgs(m)
+            Dim e As New KeyEventArgs(CType(m.WParam.ToInt32(), Keys) Or ModifierKeys)
+            OnKeyUp(e)
+            Return e.Handled
+        End Function
 
         Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
             MyBase.OnCellFormatting(e)

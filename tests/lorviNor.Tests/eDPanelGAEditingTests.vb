@@ -223,8 +223,13 @@ Public Class eDPanelGAEditingTests
                  eDForm.eDBOMDeleteSelectedRows.PerformClick()
                  Assert.Equal(2, eDGrid.Rows.Count)
                  Clipboard.SetText("F9" & vbTab & "63A" & vbTab & "MCCB" & vbCrLf & "F9" & vbTab & "10A" & vbCrLf)
-                 Invoke(eDGrid, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.V))
-                 Assert.Equal({"F9|63A|MCCB||||", "F9|10A|||||"}, BOM(eDForm))
+                 ' Ctrl+V pressed and let go on the keyboard, the pointer over the grid, as a user does:
+                 ' it pastes, and no cell is left in editing.
+                 eDGrid.Focus()
+                 Dim eDKeys = Process.Start("xdotool", "mousemove --window " & eDGrid.Handle.ToString & " 5 30 key ctrl+v")
+                 WaitFor(Function() eDKeys.HasExited)
+                 WaitFor(Function() BOM(eDForm).SequenceEqual({"F9|63A|MCCB||||", "F9|10A|||||"}))
+                 Assert.False(eDGrid.IsCurrentCellInEditMode)
                  Answer("Yes")
                  eDForm.eDBOMDeleteAllRows.PerformClick()
                  Saw("Delete All Rows ?")
