@@ -49,7 +49,12 @@ Public Class eDPanelGAEditingTests
         Click(eDForm.OpenPanelB)
     End Sub
 
+    ''' <summary>
+    ''' Picks the row whose first cell reads eDText once the list is on screen, as a user does: a list
+    ''' shown later (the panel list's flyout waits for the view) sets its first row current then.
+    ''' </summary>
     Private Shared Sub Pick(eDGrid As DataGridView, eDText As String)
+        WaitFor(Function() eDGrid.Visible)
         eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = eDText).Cells(0)
     End Sub
 

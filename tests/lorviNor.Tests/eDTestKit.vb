@@ -96,11 +96,17 @@ Public Class OwnScreen
         Return eDRuns.Last
     End Function
 
-    ''' <summary>Waits until a window shows the text (a regular expression).</summary>
+    ''' <summary>Waits until a window on screen (mapped: a key pressed then reaches it) shows the text (a regular expression).</summary>
     Public Sub Sees(eDText As String)
-        Dim eDSearch = Process.Start(eDOn("timeout", "60 xdotool search --sync --name """ & eDText & """"))
-        eDSearch.WaitForExit()
-        Assert.True(eDSearch.ExitCode = 0, "Not shown: " & eDText)
+        ' xdotool gives up on an X error when a window goes while it searches, so it tries again for a minute.
+        Dim eDUntil = Date.Now.AddSeconds(60)
+        Do
+            Dim eDSearch = Process.Start(eDOn("xdotool", "search --onlyvisible --name """ & eDText & """"))
+            eDSearch.WaitForExit()
+            If eDSearch.ExitCode = 0 Then Return
+            Assert.True(Date.Now < eDUntil, "Not shown: " & eDText)
+            Threading.Thread.Sleep(250)
+        Loop
     End Sub
 
     Public Sub Press(eDKey As String)

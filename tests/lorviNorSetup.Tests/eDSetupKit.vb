@@ -81,9 +81,9 @@ Public Module eDSetupKit
         Return Process.Start(eDStart)
     End Function
 
-    ''' <summary>Waits until a window (or control) of a program run on its own shows the text (a regular expression).</summary>
+    ''' <summary>Waits until a window (or control) of a program run on its own is on screen showing the text (a regular expression).</summary>
     Public Sub UserSees(eDText As String)
-        Dim eDFound = eDXdo("search --name """ & eDText & """")
+        Dim eDFound = eDXdo("search --onlyvisible --name """ & eDText & """")
         Assert.True(eDFound IsNot Nothing, "Not shown: " & eDText)
         eDSeenWindow = eDFound.Split(CChar(vbLf))(0)
     End Sub
