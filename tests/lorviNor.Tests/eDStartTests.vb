@@ -53,6 +53,23 @@ Public Class eDStartTests
     End Sub
 
     <Fact>
+    Public Sub Exit_ThroughTheTrayMenuAsksAndOKEndsTheProgram()
+        Using eDScreen As New OwnScreen
+            Dim eDRun = eDScreen.Run(ProgramCopy())
+            eDScreen.Sees("BackUp Is Not Created")
+            eDScreen.Press("Return")
+            eDScreen.Sees("Recent Projects")
+            ' Its last item, Exit lorviNor, chosen with the keys.
+            eDScreen.OpensTrayMenu()
+            eDScreen.Press("Up")
+            eDScreen.Press("Return")
+            eDScreen.Sees("Exit dradaRio")
+            eDScreen.Press("Return")
+            Assert.True(eDRun.WaitForExit(30000))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Exit_AsksAndCancelKeepsTheProgram()
         OnUi(Sub()
                  Start()

@@ -63,7 +63,8 @@ End Module
 
 ''' <summary>
 ''' A screen of its own (an Xvfb server) for the program run in its own process, as the README
-''' starts it, so its windows and the keys pressed there don't mix with the test's own.
+''' starts it, so its windows and the keys pressed there don't mix with the test's own; a system
+''' tray (trayer) holds the program's tray icon, as on a desktop.
 ''' </summary>
 Public Class OwnScreen
     Implements IDisposable
@@ -80,6 +81,7 @@ Public Class OwnScreen
         eDDisplay = ":" & eDNumber
         eDServer = Process.Start(New ProcessStartInfo("Xvfb", eDDisplay & " -screen 0 1280x1024x24 -nolisten tcp") With {.UseShellExecute = False})
         WaitFor(Function() File.Exists("/tmp/.X11-unix/X" & eDNumber))
+        eDRuns.Add(Process.Start(eDOn("trayer", "")))
     End Sub
 
     Private Function eDOn(eDFile As String, eDArgs As String) As ProcessStartInfo
@@ -107,6 +109,11 @@ Public Class OwnScreen
             Assert.True(Date.Now < eDUntil, "Not shown: " & eDText)
             Threading.Thread.Sleep(250)
         Loop
+    End Sub
+
+    ''' <summary>Opens the tray icon's menu as a user does, with a right click on the icon (the first in the tray).</summary>
+    Public Sub OpensTrayMenu()
+        Process.Start(eDOn("xdotool", "search --sync --name ""^panel$"" mousemove --window %1 12 12 click 3")).WaitForExit()
     End Sub
 
     Public Sub Press(eDKey As String)
