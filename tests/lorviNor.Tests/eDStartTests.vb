@@ -168,6 +168,7 @@ Public Class eDStartTests
                  Answer("OK")
                  RaiseClick(Prop(eDMain, "eDKRGBAbout"))
                  Saw("JP BELNONIX")
+                 Saw("Version 1.0.0 (25-05-2022)")
                  Answer("Ok")
                  RaiseClick(Prop(eDMain, "eDKRGBSupport"))
                  Saw("Feature Is Under Development")
