@@ -94,8 +94,8 @@ Public Module eDSetupKit
     End Sub
 
     ' xdotool gives up on an X error when a window goes while it searches, so it tries again for a minute.
-    Private Function eDXdo(eDArgs As String) As String
-        Dim eDUntil = Date.Now.AddSeconds(60)
+    Private Function eDXdo(eDArgs As String, Optional eDSeconds As Integer = 60) As String
+        Dim eDUntil = Date.Now.AddSeconds(eDSeconds)
         Do
             Dim eDRun = Process.Start(New ProcessStartInfo("xdotool", eDArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
             Dim eDOut = eDRun.StandardOutput.ReadToEnd
@@ -105,6 +105,18 @@ Public Module eDSetupKit
             Thread.Sleep(250)
         Loop
     End Function
+
+    ''' <summary>
+    ''' Presses a key on the window last seen until the text shows: a window just put on screen takes
+    ''' keys only once Mono has made it the active one, a moment later that nothing outside shows.
+    ''' </summary>
+    Public Sub PressUntilSees(eDKey As String, eDText As String)
+        Dim eDUntil = Date.Now.AddSeconds(60)
+        Do
+            Press(eDKey)
+        Loop Until eDXdo("search --onlyvisible --name """ & eDText & """", 2) IsNot Nothing OrElse Date.Now > eDUntil
+        UserSees(eDText)
+    End Sub
 
     ''' <summary>Presses a key as a user at the keyboard does, on the window last seen (X gives the keys to the window under the pointer otherwise).</summary>
     Public Sub Press(eDKey As String)
