@@ -515,7 +515,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private Sub Sync()
             ' The art is blank here, so a button without text shows its tooltip to be seen at all.
             View.Text = If((mText & mExtraText).Trim() = "", mTipBody, (mText & " " & mExtraText).Trim())
-            ' Nor one with no tooltip either: it is framed, as a flat button shows.
+            ' One with no tooltip either is framed, as a flat button shows, so it is seen too.
             View.FlatAppearance.BorderSize = If(String.IsNullOrEmpty(View.Text), 1, 0)
             View.Image = mImage
             View.Visible = mVisible
