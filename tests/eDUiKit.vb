@@ -152,6 +152,23 @@ Public Module eDUiKit
         If eDHandler IsNot Nothing Then eDHandler.DynamicInvoke(eDItem, EventArgs.Empty)
     End Sub
 
+    ''' <summary>
+    ''' Runs xdotool (eDStart) until it succeeds and gives its output, or Nothing after eDSeconds:
+    ''' xdotool gives up on an X error when a window goes while it searches.
+    ''' </summary>
+    Public Function Xdo(eDStart As ProcessStartInfo, Optional eDSeconds As Integer = 60) As String
+        eDStart.UseShellExecute = False : eDStart.RedirectStandardOutput = True : eDStart.RedirectStandardError = True
+        Dim eDUntil = Date.Now.AddSeconds(eDSeconds)
+        Do
+            Dim eDRun = Process.Start(eDStart)
+            Dim eDOut = eDRun.StandardOutput.ReadToEnd
+            eDRun.WaitForExit()
+            If eDRun.ExitCode = 0 Then Return eDOut
+            If Date.Now > eDUntil Then Return Nothing
+            Thread.Sleep(250)
+        Loop
+    End Function
+
     ''' <summary>Pumps the UI thread's messages until the condition holds.</summary>
     Public Sub WaitFor(eDCondition As Func(Of Boolean), Optional eDSeconds As Integer = 20)
         Dim eDUntil = Date.Now.AddSeconds(eDSeconds)

@@ -100,15 +100,7 @@ Public Class OwnScreen
 
     ''' <summary>Waits until a window on screen (mapped: a key pressed then reaches it) shows the text (a regular expression).</summary>
     Public Sub Sees(eDText As String)
-        ' xdotool gives up on an X error when a window goes while it searches, so it tries again for a minute.
-        Dim eDUntil = Date.Now.AddSeconds(60)
-        Do
-            Dim eDSearch = Process.Start(eDOn("xdotool", "search --onlyvisible --name """ & eDText & """"))
-            eDSearch.WaitForExit()
-            If eDSearch.ExitCode = 0 Then Return
-            Assert.True(Date.Now < eDUntil, "Not shown: " & eDText)
-            Threading.Thread.Sleep(250)
-        Loop
+        Assert.True(Xdo(eDOn("xdotool", "search --onlyvisible --name """ & eDText & """")) IsNot Nothing, "Not shown: " & eDText)
     End Sub
 
     ''' <summary>Opens the tray icon's menu as a user does, with a right click on the icon (the first in the tray).</summary>

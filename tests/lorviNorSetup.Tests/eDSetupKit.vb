@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' The setup's side of the kit (the one UI thread and the dialog answers are eDUiKit's): a private
 ''' registry, desktop and Program Files folder in a temp folder, with the .NET key recorded by the
@@ -93,17 +91,8 @@ Public Module eDSetupKit
         Assert.True(eDXdo("search --onlyvisible --name """ & eDText & """ mousemove --window %1 5 5 click 1") IsNot Nothing, "Not clicked: " & eDText)
     End Sub
 
-    ' xdotool gives up on an X error when a window goes while it searches, so it tries again for a minute.
     Private Function eDXdo(eDArgs As String, Optional eDSeconds As Integer = 60) As String
-        Dim eDUntil = Date.Now.AddSeconds(eDSeconds)
-        Do
-            Dim eDRun = Process.Start(New ProcessStartInfo("xdotool", eDArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-            Dim eDOut = eDRun.StandardOutput.ReadToEnd
-            eDRun.WaitForExit()
-            If eDRun.ExitCode = 0 Then Return eDOut
-            If Date.Now > eDUntil Then Return Nothing
-            Thread.Sleep(250)
-        Loop
+        Return Xdo(New ProcessStartInfo("xdotool", eDArgs), eDSeconds)
     End Function
 
     ''' <summary>
