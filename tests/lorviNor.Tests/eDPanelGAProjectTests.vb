@@ -163,12 +163,15 @@ Public Class eDPanelGAProjectTests
                  Start()
                  NewProject(NewFolder, "Plant5")
                  Assert.True(eDMain.eDKRibbon.MinimizedMode)
+                 ' Closed with the panel list on screen, as a user sees it.
+                 WaitFor(Function() PanelGA.eDPanelListFlyPanel.Visible, 5)
                  PanelGA.eDKDWPanelGA.Tag = "*"
                  Answer("No")
                  RaiseClick(Prop(eDMain, "eDKCMClose"))
                  Saw("Drawing Is Modified. Save && Exit...?")
                  Assert.False(ViewShown())
-                 Assert.False(PanelGA.eDPanelListFlyPanel.Visible)
+                 ' The view's flyouts close once the view has left the window, on the next message.
+                 WaitFor(Function() Not PanelGA.eDPanelListFlyPanel.Visible, 5)
                  Assert.False(eDMain.eDKRibbon.MinimizedMode)
                  Assert.True(Prop(eDMain, "eDKRTProject").Visible)
                  Assert.Equal("dradaRio - No Project", eDMain.Text)
