@@ -104,6 +104,9 @@ Module eDPanelSGlobal
         Dim eDTDInfo As DevComponents.DotNetBar.TaskDialogInfo
         eDTDInfo = New DevComponents.DotNetBar.TaskDialogInfo
 
+        RemoveHandler dradaRioCommand1.Executed, AddressOf dradaRioComm1_Executed
+        RemoveHandler dradaRioCommand2.Executed, AddressOf dradaRioComm2_Executed
+        RemoveHandler dradaRioCommand3.Executed, AddressOf dradaRioComm3_Executed
         AddHandler dradaRioCommand1.Executed, AddressOf dradaRioComm1_Executed
         AddHandler dradaRioCommand2.Executed, AddressOf dradaRioComm2_Executed
         AddHandler dradaRioCommand3.Executed, AddressOf dradaRioComm3_Executed
@@ -315,35 +318,47 @@ Module eDPanelSGlobal
             dradaRioMainConnection.Close()
         End If
         dradaRioEncryptFile(eDDestinationPath + "\lorviNor.eDB", eDDestinationPath + "\eDTemp.eD")
-        dradaRioStreamReader = New StreamReader(eDDestinationPath + "\lorviNor.eDB")
-        dradaRioStreamWriter = New StreamWriter(eDDestinationPath + "\\lorviNor.eDB.1")
-        For i As Long = 0 To Convert.ToInt64(dradaRioStreamReader.BaseStream.Length / 2) - 1
-            dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
-        Next
-        dradaRioStreamWriter.Close()
-        dradaRioStreamWriter = New StreamWriter(eDDestinationPath + "\\lorviNor.eDB.2")
-        For i As Long = 0 To Convert.ToInt64(dradaRioStreamReader.BaseStream.Length / 2) - 1
-            dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
-        Next
-        dradaRioStreamWriter.Close()
-        dradaRioStreamReader.Close()
+        Try
+            dradaRioStreamReader = New StreamReader(eDDestinationPath + "\lorviNor.eDB")
+            dradaRioStreamWriter = New StreamWriter(eDDestinationPath + "\\lorviNor.eDB.1")
+            For i As Long = 0 To Convert.ToInt64(dradaRioStreamReader.BaseStream.Length / 2) - 1
+                dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
+            Next
+            dradaRioStreamWriter.Close()
+            dradaRioStreamWriter = New StreamWriter(eDDestinationPath + "\\lorviNor.eDB.2")
+            For i As Long = 0 To Convert.ToInt64(dradaRioStreamReader.BaseStream.Length / 2) - 1
+                dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
+            Next
+            dradaRioStreamWriter.Close()
+            dradaRioStreamReader.Close()
+        Finally
+            ' An IO error on the way leaves neither file open.
+            If dradaRioStreamWriter IsNot Nothing Then dradaRioStreamWriter.Close()
+            If dradaRioStreamReader IsNot Nothing Then dradaRioStreamReader.Close()
+        End Try
         File.Delete(eDDestinationPath + "\lorviNor.eDB")
     End Sub
 
     Public Sub dradaRioJoinDatabase(ByVal eDDestinationPath As String)
 
-        dradaRioStreamWriter = New StreamWriter(eDDestinationPath + "\lorviNor.eDB")
-        dradaRioStreamReader = New StreamReader(eDDestinationPath + "\lorviNor.eDB.1")
-        For i As Long = 0 To dradaRioStreamReader.BaseStream.Length - 1
-            dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
-        Next
-        dradaRioStreamReader.Close()
-        dradaRioStreamReader = New StreamReader(eDDestinationPath + "\lorviNor.eDB.2")
-        For i As Long = 0 To dradaRioStreamReader.BaseStream.Length - 1
-            dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
-        Next
-        dradaRioStreamReader.Close()
-        dradaRioStreamWriter.Close()
+        Try
+            dradaRioStreamWriter = New StreamWriter(eDDestinationPath + "\lorviNor.eDB")
+            dradaRioStreamReader = New StreamReader(eDDestinationPath + "\lorviNor.eDB.1")
+            For i As Long = 0 To dradaRioStreamReader.BaseStream.Length - 1
+                dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
+            Next
+            dradaRioStreamReader.Close()
+            dradaRioStreamReader = New StreamReader(eDDestinationPath + "\lorviNor.eDB.2")
+            For i As Long = 0 To dradaRioStreamReader.BaseStream.Length - 1
+                dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
+            Next
+            dradaRioStreamReader.Close()
+            dradaRioStreamWriter.Close()
+        Finally
+            ' An IO error on the way leaves neither file open.
+            If dradaRioStreamWriter IsNot Nothing Then dradaRioStreamWriter.Close()
+            If dradaRioStreamReader IsNot Nothing Then dradaRioStreamReader.Close()
+        End Try
         File.Delete(eDDestinationPath + "\lorviNor.eDB.1")
         File.Delete(eDDestinationPath + "\lorviNor.eDB.2")
         dradaRioDecryptFile(eDDestinationPath + "\lorviNor.eDB", eDDestinationPath + "\eDTemp.eD")
@@ -385,8 +400,8 @@ Module eDPanelSGlobal
             Dim eDDirectoryInfo As New DirectoryInfo(eDFolderLocation)
             Dim eDDirectorySecurity As DirectorySecurity = eDDirectoryInfo.GetAccessControl()
             eDDirectorySecurity.AddAccessRule(New FileSystemAccessRule _
-          (New SecurityIdentifier(WellKnownSidType.WorldSid, Nothing), _
-            FileSystemRights.FullControl, _
+          (New SecurityIdentifier(WellKnownSidType.BuiltinUsersSid, Nothing), _
+            FileSystemRights.Modify, _
             InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, _
             PropagationFlags.NoPropagateInherit, AccessControlType.Allow))
             eDDirectoryInfo.SetAccessControl(eDDirectorySecurity)
@@ -442,9 +457,9 @@ Module eDPanelSGlobal
             If eDAppFile.Exists = False Then
                 Throw New ArgumentException(eDDestinationLocation + "\dradaRio\lorviNor.exe", "applicationFile")
             End If
-            'Associate the extension with its file type description
+            'Associate the extension with its program id
             My.Computer.Registry.ClassesRoot.CreateSubKey(eDFileExtension).SetValue("",
-                                                          "dradaRio Project Tools",
+                                                          eDProgId,
                                                           Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.ClassesRoot.CreateSubKey("lorviNor Project Files\shell\open\command").SetValue("",
                        eDAppFile.FullName + " ""%l"" ",

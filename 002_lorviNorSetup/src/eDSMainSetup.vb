@@ -28,9 +28,9 @@ Public Class eDSMainSetup
                                     "NoCommandButton", "NoCheckBox", False, "Import File For Installation. Contact Software Administrator", "www.velmenia.example", MessageBoxIcon.Information)
             End
         End If
-        ' On 32-bit Windows the ProgramFiles(x86) variable does not exist, so the call returns
-        ' Nothing and the default becomes just "\VELMENIA".
-        eDInstallLocationT.Text = System.Environment.GetEnvironmentVariable("ProgramFiles(x86)") & "\VELMENIA"
+        ' On 32-bit Windows the ProgramFiles(x86) variable does not exist; ProgramFiles is the
+        ' programs' folder there.
+        eDInstallLocationT.Text = If(System.Environment.GetEnvironmentVariable("ProgramFiles(x86)"), System.Environment.GetEnvironmentVariable("ProgramFiles")) & "\VELMENIA"
         eDBackUpLocationT.Text = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\VELMENIA"
 
         'Check For Application Zip Files
@@ -198,18 +198,14 @@ Public Class eDSMainSetup
 #Region "dradaRio-Setup_Custom Button Click"
 
     Private Sub eDInstallLocationT_ButtonCustomClick(sender As Object, e As EventArgs) Handles eDInstallLocationT.ButtonCustomClick
-        eDOpenFolder.SelectedPath = System.Environment.GetEnvironmentVariable("ProgramFiles(x86)")
-        ' The text is set to the dialog's start folder before the dialog opens. Cancel therefore
-        ' leaves the box holding the Program Files (x86) root, not the earlier choice.
-        eDInstallLocationT.Text = eDOpenFolder.SelectedPath
+        eDOpenFolder.SelectedPath = If(System.Environment.GetEnvironmentVariable("ProgramFiles(x86)"), System.Environment.GetEnvironmentVariable("ProgramFiles"))
+        ' Cancel leaves the earlier choice in the box.
         If eDOpenFolder.ShowDialog() = DialogResult.OK Then eDInstallLocationT.Text = eDOpenFolder.SelectedPath
     End Sub
 
     Private Sub eDBackUpLocationT_ButtonCustomClick(sender As Object, e As EventArgs) Handles eDBackUpLocationT.ButtonCustomClick
         eDOpenFolder.SelectedPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-        ' As with the install box, Cancel or the rejection below leaves the box holding the My
-        ' Documents root.
-        eDBackUpLocationT.Text = eDOpenFolder.SelectedPath
+        ' As with the install box, Cancel or the rejection below leaves the earlier choice in the box.
         If eDOpenFolder.ShowDialog() = DialogResult.OK Then
             ' On one line, everything after Then belongs to the If, so Exit Sub runs only when the
             ' paths match. The match is an exact string compare, so a difference in case or a
@@ -484,6 +480,7 @@ Public Class eDSMainSetup
             dradaRioSplitDataBase(eDInstallLocationT.Text & "\lorviNor")
             Return True
         Catch ex As Exception
+            If dradaRioMainConnection IsNot Nothing Then dradaRioMainConnection.Close()
             Return False
         End Try
     End Function

@@ -1,10 +1,11 @@
 ' Stand-in for the Windows folder ACLs of System.IO.DirectoryInfo (GetAccessControl and
 ' SetAccessControl), which throw PlatformNotSupportedException on Mono: only the members lorviNorSetup
 ' calls, written from its caller. Declared in source, it shadows System.IO.DirectoryInfo in the setup.
-' The rules of a DirectorySecurity become Unix permission bits through Mono.Posix: a rule for Everyone
-' (the World SID) sets or, when it denies, clears the group and other bits for its read, write and
-' execute rights; an inheriting rule does the same to the folder's current subfolders and files (one
-' level with NoPropagateInherit). Unix has no inheritance, so files made later get the umask's bits.
+' The rules of a DirectorySecurity become Unix permission bits through Mono.Posix: a rule for the local
+' Users group (all local users, as group and other are on Unix) sets or, when it denies, clears the
+' group and other bits for its read, write and execute rights; an inheriting rule does the same to the
+' folder's current subfolders and files (one level with NoPropagateInherit). Unix has no inheritance,
+' so files made later get the umask's bits.
 Imports System.Security.AccessControl
 Imports System.Security.Principal
 Imports Mono.Unix
@@ -27,7 +28,7 @@ Namespace Global.System.IO
 
         Public Sub SetAccessControl(ByVal directorySecurity As DirectorySecurity)
             For Each eDRule As FileSystemAccessRule In directorySecurity.GetAccessRules(True, False, GetType(SecurityIdentifier))
-                If Not CType(eDRule.IdentityReference, SecurityIdentifier).IsWellKnown(WellKnownSidType.WorldSid) Then Continue For
+                If Not CType(eDRule.IdentityReference, SecurityIdentifier).IsWellKnown(WellKnownSidType.BuiltinUsersSid) Then Continue For
                 Dim eDRights = eDRule.FileSystemRights
                 Dim eDBits = CType(If((eDRights And FileSystemRights.ReadData) <> 0, &O44, 0) Or If((eDRights And FileSystemRights.WriteData) <> 0, &O22, 0) Or
                                    If((eDRights And FileSystemRights.ExecuteFile) <> 0, &O11, 0), FileAccessPermissions)

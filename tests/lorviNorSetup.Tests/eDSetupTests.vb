@@ -169,8 +169,8 @@ Public Class eDSetupTests
                  Assert.Equal("0000-0000-0000-0000-0000", eDLicensee("SrNo"))
                  Dim eDShortcut = File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("XDG_DESKTOP_DIR"), "lorviNor.lnk"))
                  Assert.Contains("Exec=" & eDProgram & "/lorviNor.exe", eDShortcut)
-                 Assert.Equal("dradaRio Project Tools", Registry.ClassesRoot.OpenSubKey(".eDPanel").GetValue(""))
-                 Assert.Contains(eDProgram, Registry.ClassesRoot.OpenSubKey("lorviNor Project Files\shell\open\command").GetValue("").ToString.Replace("\", "/"))
+                 ' The extension names the program id whose open command starts the program.
+                 Assert.Contains(eDProgram, Registry.ClassesRoot.OpenSubKey(Registry.ClassesRoot.OpenSubKey(".eDPanel").GetValue("") & "\shell\open\command").GetValue("").ToString.Replace("\", "/"))
                  For Each eDName In {"lorviNor.eDB.1.bak", "lorviNor.eDB.2.bak", "lorviNor.bak", "dradaRioProjectPanelGA.bak"}
                      Assert.True(File.Exists(Path.Combine(eDBackUp, "lorviNor", eDName)), eDName)
                  Next
