@@ -36,7 +36,7 @@ Partial Public Class eDKProjectPanelGAF
 
             ' Only the first row matching the Panel ID is used; if there is no match, the user is
             ' told the panel is missing.
-            dradaRioRecordRow = dradaRioProjectPanelGATable.Select("[Panel ID] = '" & ProjectPanelListDG.SelectedRows(0).Cells("PanelIDGD").Value & "'")
+            dradaRioRecordRow = dradaRioProjectPanelGATable.Select("[Panel ID] = '" & Replace(ProjectPanelListDG.SelectedRows(0).Cells("PanelIDGD").Value, "'", "''") & "'")
 
             If dradaRioRecordRow.Count > 0 Then
 
@@ -182,7 +182,7 @@ Partial Public Class eDKProjectPanelGAF
 
         Else
 
-            dradaRioRecordRow = dradaRioProjectPanelGATable.Select("[Panel ID] = '" & ProjectPanelListDG.SelectedRows(0).Cells("PanelIDGD").Value & "'")
+            dradaRioRecordRow = dradaRioProjectPanelGATable.Select("[Panel ID] = '" & Replace(ProjectPanelListDG.SelectedRows(0).Cells("PanelIDGD").Value, "'", "''") & "'")
 
             If dradaRioRecordRow.Count > 0 Then
 
@@ -224,7 +224,7 @@ Partial Public Class eDKProjectPanelGAF
 
         Else
 
-            dradaRioRecordRow = dradaRioProjectPanelGATable.Select("[Panel ID] = '" & eDPanelName.ExtraText & "'")
+            dradaRioRecordRow = dradaRioProjectPanelGATable.Select("[Panel ID] = '" & Replace(eDPanelName.ExtraText, "'", "''") & "'")
 
             If dradaRioRecordRow.Count > 0 Then
 
@@ -233,6 +233,12 @@ Partial Public Class eDKProjectPanelGAF
                                           "NoCommandButton", "NoCheckBox", False, Nothing, eDPanelName.ExtraText, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                     Exit Sub
                 End If
+
+            Else
+
+                ' The panel was deleted while open: there is no record to store into.
+                dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Panel Data Is Not Available In Project Data", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)
+                Exit Sub
 
             End If
 
@@ -351,7 +357,7 @@ Partial Public Class eDKProjectPanelGAF
 
         Else
 
-            dradaRioRecordRow = dradaRioProjectPanelGATable.Select("[Panel ID] = '" & ProjectPanelListDG.SelectedRows(0).Cells("PanelIDGD").Value & "'")
+            dradaRioRecordRow = dradaRioProjectPanelGATable.Select("[Panel ID] = '" & Replace(ProjectPanelListDG.SelectedRows(0).Cells("PanelIDGD").Value, "'", "''") & "'")
 
             If dradaRioRecordRow.Count > 0 Then
 

@@ -296,10 +296,10 @@ Partial Public Class eDKProjectPanelGAF
         End If
     End Sub
     Private Sub eDBOMAddRows_Click(sender As Object, e As EventArgs) Handles eDBOMAddRows.Click
-        Dim i As Integer
-        If IsNumeric(eDBOMAddRowsValue.Text) = True Then
-            ' IsNumeric gates the count. Zero or a negative number adds no rows.
-            For i = 1 To Convert.ToInt32(eDBOMAddRowsValue.Text)
+        Dim i, eDRowCount As Integer
+        If Integer.TryParse(eDBOMAddRowsValue.Text, eDRowCount) = True Then
+            ' A whole number gates the count; a decimal or text adds none, as do zero and negatives.
+            For i = 1 To eDRowCount
                 eDRowInfo = eDPanelBOMDG.Rows.NewRow
                 eDPanelBOMDG.Rows.Add(eDRowInfo)
             Next

@@ -387,7 +387,11 @@ Module eDPanelGlobal
 
 
         ' The three shared Command objects close the dialog with User1 to User3. The result
-        ' mapping below turns those into Yes, No and Cancel.
+        ' mapping below turns those into Yes, No and Cancel. Each is attached once, however often the
+        ' dialog is shown.
+        RemoveHandler dradaRioCommand1.Executed, AddressOf dradaRioComm1_Executed
+        RemoveHandler dradaRioCommand2.Executed, AddressOf dradaRioComm2_Executed
+        RemoveHandler dradaRioCommand3.Executed, AddressOf dradaRioComm3_Executed
         AddHandler dradaRioCommand1.Executed, AddressOf dradaRioComm1_Executed
         AddHandler dradaRioCommand2.Executed, AddressOf dradaRioComm2_Executed
         AddHandler dradaRioCommand3.Executed, AddressOf dradaRioComm3_Executed
@@ -1581,7 +1585,7 @@ Module eDPanelGlobal
             End If
 
             'Creates the Regestry Entry
-            My.Computer.Registry.ClassesRoot.CreateSubKey(eDfileKey).SetValue("", "dradaRio Project Tools", Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.ClassesRoot.CreateSubKey(eDfileKey).SetValue("", "dradaRio PanelGA", Microsoft.Win32.RegistryValueKind.String)
             ' %l passes the long path of the opened file to the program.
             My.Computer.Registry.ClassesRoot.CreateSubKey("dradaRio PanelGA\shell\open\command").SetValue("", eDapplicationFile.FullName & " ""%l"" ", Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.ClassesRoot.CreateSubKey("dradaRio PanelGA").SetValue("", eDapplicationName)

@@ -282,6 +282,12 @@ Public Class eDPanelGAEditingTests
                  OpenPanel(eDForm, "P2")
                  SavePanel(eDForm, "Yes", "Ok", "Ok")
                  Saw("No (Panel BOM) Data To Store")
+                 ' P2, still open, deleted from the list: Save finds no record to store into.
+                 Pick(eDForm.ProjectPanelListDG, "P2")
+                 Answer("Yes", "Ok")
+                 Click(eDForm.DeletePanelB)
+                 Click(eDForm.eDPanelSaveB)
+                 Saw("Panel Data Is Not Available In Project Data")
                  OpenPanel(eDForm, "P1")
                  InsertCubicle(eDForm, "", 1, "Ok")
                  Saw("Enter Cubicle ID")

@@ -132,7 +132,8 @@ Public Class eDStartTests
                  RaiseClick(eDMain.eDKRGBFileRegistryB)
                  Saw("File Extension Registered Successfully")
                  Saw("Already Registered")
-                 Assert.Equal("dradaRio Project Tools", Registry.ClassesRoot.OpenSubKey(".eDPanel").GetValue(""))
+                 ' The extension names the program id whose open command starts the program.
+                 Assert.Contains("lorviNor.exe", Registry.ClassesRoot.OpenSubKey(Registry.ClassesRoot.OpenSubKey(".eDPanel").GetValue("") & "\shell\open\command").GetValue("").ToString)
                  Finish()
              End Sub)
     End Sub
