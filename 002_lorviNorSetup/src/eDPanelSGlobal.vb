@@ -333,8 +333,8 @@ Module eDPanelSGlobal
             dradaRioStreamReader.Close()
         Finally
             ' An IO error on the way leaves neither file open.
-            If dradaRioStreamWriter IsNot Nothing Then dradaRioStreamWriter.Close()
             If dradaRioStreamReader IsNot Nothing Then dradaRioStreamReader.Close()
+            If dradaRioStreamWriter IsNot Nothing Then dradaRioStreamWriter.Close()
         End Try
         File.Delete(eDDestinationPath + "\lorviNor.eDB")
     End Sub
@@ -356,8 +356,8 @@ Module eDPanelSGlobal
             dradaRioStreamWriter.Close()
         Finally
             ' An IO error on the way leaves neither file open.
-            If dradaRioStreamWriter IsNot Nothing Then dradaRioStreamWriter.Close()
             If dradaRioStreamReader IsNot Nothing Then dradaRioStreamReader.Close()
+            If dradaRioStreamWriter IsNot Nothing Then dradaRioStreamWriter.Close()
         End Try
         File.Delete(eDDestinationPath + "\lorviNor.eDB.1")
         File.Delete(eDDestinationPath + "\lorviNor.eDB.2")
