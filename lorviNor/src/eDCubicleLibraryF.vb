@@ -4,10 +4,10 @@ Imports System.Windows
 Imports System.Data
 Imports System.IO
 Imports DevComponents.DotNetBar
-Imports eDTreeColumnView.Controls.Tree
-Imports eDTreeColumnView.Controls.Tree.NodeControls
+Imports Aga.Controls.Tree
+Imports Aga.Controls.Tree.NodeControls
 Imports unvell.ReoGrid
-Imports eDTreeColumnView
+Imports Aga.Controls
 
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -54,28 +54,28 @@ Partial Public Class eDCubicleLibraryF
     Friend WithEvents eDKCMPageSetup As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
     Friend WithEvents eDKCMExit As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents eDPIDTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDIDTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDFeederIDTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDFeederRatingTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDFeederNameTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDDeviceSpecificationTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDDeviceMakeTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDDeviceCatNoTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDQtyTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDPriceTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDPIDNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeIntegerTextBox
-    Friend WithEvents eDIDNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeIntegerTextBox
-    Friend WithEvents eDFeederIDNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederRatingNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederNameNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederSpecificationNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederMakeNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederCatNoNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDQtyNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeIntegerTextBox
-    Friend WithEvents eDPriceNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeIntegerTextBox
-    Friend WithEvents eDFeederParentNameTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDFeederParentNameNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDPIDTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDIDTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDFeederIDTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDFeederRatingTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDFeederNameTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDDeviceSpecificationTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDDeviceMakeTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDDeviceCatNoTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDQtyTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDPriceTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDPIDNode As Aga.Controls.Tree.NodeControls.NodeIntegerTextBox
+    Friend WithEvents eDIDNode As Aga.Controls.Tree.NodeControls.NodeIntegerTextBox
+    Friend WithEvents eDFeederIDNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederRatingNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederNameNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederSpecificationNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederMakeNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederCatNoNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDQtyNode As Aga.Controls.Tree.NodeControls.NodeIntegerTextBox
+    Friend WithEvents eDPriceNode As Aga.Controls.Tree.NodeControls.NodeIntegerTextBox
+    Friend WithEvents eDFeederParentNameTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDFeederParentNameNode As Aga.Controls.Tree.NodeControls.NodeTextBox
     Friend WithEvents T2 As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents eDCubicalTable As DevComponents.DotNetBar.PanelEx
     Friend WithEvents eDCubicalFlyout As DevComponents.DotNetBar.Controls.Flyout

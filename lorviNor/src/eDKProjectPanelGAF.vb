@@ -70,28 +70,28 @@ Partial Public Class eDKProjectPanelGAF
     Friend WithEvents KryptonLabel7 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents KryptonLabel9 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents eDPIDTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDIDTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDFeederIDTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDFeederRatingTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDFeederNameTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDDeviceSpecificationTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDDeviceMakeTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDDeviceCatNoTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDQtyTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDPriceTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDPIDNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeIntegerTextBox
-    Friend WithEvents eDIDNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeIntegerTextBox
-    Friend WithEvents eDFeederIDNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederRatingNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederNameNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederSpecificationNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederMakeNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDFeederCatNoNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
-    Friend WithEvents eDQtyNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeIntegerTextBox
-    Friend WithEvents eDPriceNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeIntegerTextBox
-    Friend WithEvents eDFeederParentNameTC As eDTreeColumnView.Controls.Tree.TreeColumn
-    Friend WithEvents eDFeederParentNameNode As eDTreeColumnView.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDPIDTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDIDTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDFeederIDTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDFeederRatingTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDFeederNameTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDDeviceSpecificationTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDDeviceMakeTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDDeviceCatNoTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDQtyTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDPriceTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDPIDNode As Aga.Controls.Tree.NodeControls.NodeIntegerTextBox
+    Friend WithEvents eDIDNode As Aga.Controls.Tree.NodeControls.NodeIntegerTextBox
+    Friend WithEvents eDFeederIDNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederRatingNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederNameNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederSpecificationNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederMakeNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDFeederCatNoNode As Aga.Controls.Tree.NodeControls.NodeTextBox
+    Friend WithEvents eDQtyNode As Aga.Controls.Tree.NodeControls.NodeIntegerTextBox
+    Friend WithEvents eDPriceNode As Aga.Controls.Tree.NodeControls.NodeIntegerTextBox
+    Friend WithEvents eDFeederParentNameTC As Aga.Controls.Tree.TreeColumn
+    Friend WithEvents eDFeederParentNameNode As Aga.Controls.Tree.NodeControls.NodeTextBox
     Friend WithEvents eDKLRemarks As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents eDKLEquipmentID As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents eDKLDesignedBy As ComponentFactory.Krypton.Toolkit.KryptonLabel

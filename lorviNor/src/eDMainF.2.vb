@@ -24,7 +24,7 @@ Partial Public Class eDMainF
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDMainF))
-        Dim Animation1 As dradaRioAnimations.Animation = New dradaRioAnimations.Animation()
+        Dim Animation1 As AnimatorNS.Animation = New AnimatorNS.Animation()
         Me.eDKRibbon = New ComponentFactory.Krypton.Ribbon.KryptonRibbon()
         Me.eDKBAbout = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
         Me.eDKBSupport = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
@@ -147,7 +147,7 @@ Partial Public Class eDMainF
         Me.eDFlyOut = New DevComponents.DotNetBar.Controls.Flyout(Me.components)
         Me.eDTabImageList = New System.Windows.Forms.ImageList(Me.components)
         Me.ButtonItem1 = New DevComponents.DotNetBar.ButtonItem()
-        Me.eDAnimator = New dradaRioAnimations.eDAnimator(Me.components)
+        Me.eDAnimator = New AnimatorNS.Animator(Me.components)
         Me.eDSuperTooltip = New DevComponents.DotNetBar.SuperTooltip()
         Me.eDCheckImageList = New System.Windows.Forms.ImageList(Me.components)
         Me.eDDeviceLibraryImgList = New System.Windows.Forms.ImageList(Me.components)
@@ -179,7 +179,7 @@ Partial Public Class eDMainF
         Me.eDKRibbon.AllowButtonSpecToolTips = True
         Me.eDKRibbon.AllowFormIntegrate = False
         Me.eDKRibbon.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.eDKBAbout, Me.eDKBSupport})
-        Me.eDAnimator.SetDecoration(Me.eDKRibbon, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKRibbon, AnimatorNS.DecorationType.None)
         Me.eDKRibbon.InDesignHelperMode = True
         Me.eDKRibbon.Name = "eDKRibbon"
         Me.eDKRibbon.QATButtons.AddRange(New System.ComponentModel.Component() {Me.eDKQANew, Me.eDKQAOpen, Me.eDKQAClose, Me.eDKQASave})
@@ -322,7 +322,7 @@ Partial Public Class eDMainF
         '
         'eDKCMNOpenProject
         '
-        Me.eDAnimator.SetDecoration(Me.eDKCMNOpenProject, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKCMNOpenProject, AnimatorNS.DecorationType.None)
         Me.eDKCMNOpenProject.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.eDKCMNOpenProject.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.eDKOpenPanelGA})
         Me.eDKCMNOpenProject.Name = "eDOpenContextMenuStrip"
@@ -694,7 +694,7 @@ Partial Public Class eDMainF
         '
         Me.eDMainNavigator.Button.CloseButtonDisplay = ComponentFactory.Krypton.Navigator.ButtonDisplay.Hide
         Me.eDMainNavigator.Button.ContextButtonDisplay = ComponentFactory.Krypton.Navigator.ButtonDisplay.Hide
-        Me.eDAnimator.SetDecoration(Me.eDMainNavigator, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDMainNavigator, AnimatorNS.DecorationType.None)
         Me.eDMainNavigator.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDMainNavigator.Location = New System.Drawing.Point(0, 115)
         Me.eDMainNavigator.Name = "eDMainNavigator"
@@ -717,7 +717,7 @@ Partial Public Class eDMainF
         Me.eDMainPanel.Controls.Add(Me.eDKLVelmeNia)
         Me.eDMainPanel.Controls.Add(Me.eDKLdradaRio)
         Me.eDMainPanel.Controls.Add(Me.eDKLWhatsNew)
-        Me.eDAnimator.SetDecoration(Me.eDMainPanel, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDMainPanel, AnimatorNS.DecorationType.None)
         Me.eDMainPanel.Flags = 65534
         Me.eDMainPanel.LastVisibleSet = True
         Me.eDMainPanel.MinimumSize = New System.Drawing.Size(50, 50)
@@ -741,7 +741,7 @@ Partial Public Class eDMainF
         '
         Me.ePMAkeInIndia.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.ePMAkeInIndia.BackColor = System.Drawing.Color.Transparent
-        Me.eDAnimator.SetDecoration(Me.ePMAkeInIndia, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.ePMAkeInIndia, AnimatorNS.DecorationType.None)
         Me.ePMAkeInIndia.Image = CType(resources.GetObject("ePMAkeInIndia.Image"), System.Drawing.Image)
         Me.ePMAkeInIndia.Location = New System.Drawing.Point(780, 520)
         Me.ePMAkeInIndia.Name = "ePMAkeInIndia"
@@ -753,7 +753,7 @@ Partial Public Class eDMainF
         'eDWhatNew
         '
         Me.eDWhatNew.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        Me.eDAnimator.SetDecoration(Me.eDWhatNew, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDWhatNew, AnimatorNS.DecorationType.None)
         Me.eDWhatNew.Location = New System.Drawing.Point(230, 100)
         Me.eDWhatNew.Name = "eDWhatNew"
         Me.eDWhatNew.Size = New System.Drawing.Size(650, 410)
@@ -770,7 +770,7 @@ Partial Public Class eDMainF
         Me.eDKToolsShortCut.Button.ContextButtonDisplay = ComponentFactory.Krypton.Navigator.ButtonDisplay.Hide
         Me.eDKToolsShortCut.Button.NextButtonDisplay = ComponentFactory.Krypton.Navigator.ButtonDisplay.Hide
         Me.eDKToolsShortCut.Button.PreviousButtonDisplay = ComponentFactory.Krypton.Navigator.ButtonDisplay.Hide
-        Me.eDAnimator.SetDecoration(Me.eDKToolsShortCut, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKToolsShortCut, AnimatorNS.DecorationType.None)
         Me.eDKToolsShortCut.Dock = System.Windows.Forms.DockStyle.Right
         Me.eDKToolsShortCut.Header.HeaderPositionBar = ComponentFactory.Krypton.Toolkit.VisualOrientation.Bottom
         Me.eDKToolsShortCut.Header.HeaderStyleBar = ComponentFactory.Krypton.Toolkit.HeaderStyle.Primary
@@ -798,7 +798,7 @@ Partial Public Class eDMainF
         Me.eDKCalculator.AutoHiddenSlideSize = New System.Drawing.Size(200, 200)
         Me.eDKCalculator.Controls.Add(Me.eDKNPowerCalculator)
         Me.eDKCalculator.Controls.Add(Me.eDCalculator)
-        Me.eDAnimator.SetDecoration(Me.eDKCalculator, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKCalculator, AnimatorNS.DecorationType.None)
         Me.eDKCalculator.Flags = 65534
         Me.eDKCalculator.ImageLarge = CType(resources.GetObject("eDKCalculator.ImageLarge"), System.Drawing.Image)
         Me.eDKCalculator.ImageMedium = CType(resources.GetObject("eDKCalculator.ImageMedium"), System.Drawing.Image)
@@ -822,7 +822,7 @@ Partial Public Class eDMainF
         Me.eDKNPowerCalculator.Bar.ItemAlignment = ComponentFactory.Krypton.Toolkit.RelativePositionAlign.Far
         Me.eDKNPowerCalculator.Button.ButtonDisplayLogic = ComponentFactory.Krypton.Navigator.ButtonDisplayLogic.None
         Me.eDKNPowerCalculator.Button.CloseButtonDisplay = ComponentFactory.Krypton.Navigator.ButtonDisplay.Hide
-        Me.eDAnimator.SetDecoration(Me.eDKNPowerCalculator, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKNPowerCalculator, AnimatorNS.DecorationType.None)
         Me.eDKNPowerCalculator.Location = New System.Drawing.Point(10, 313)
         Me.eDKNPowerCalculator.Name = "eDKNPowerCalculator"
         Me.eDKNPowerCalculator.NavigatorMode = ComponentFactory.Krypton.Navigator.NavigatorMode.Panel
@@ -835,7 +835,7 @@ Partial Public Class eDMainF
         'eDKP
         '
         Me.eDKP.AutoHiddenSlideSize = New System.Drawing.Size(200, 200)
-        Me.eDAnimator.SetDecoration(Me.eDKP, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKP, AnimatorNS.DecorationType.None)
         Me.eDKP.Flags = 65534
         Me.eDKP.LastVisibleSet = True
         Me.eDKP.MinimumSize = New System.Drawing.Size(50, 50)
@@ -849,7 +849,7 @@ Partial Public Class eDMainF
         '
         Me.eDCalculator.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.eDCalculator.AutoSize = True
-        Me.eDAnimator.SetDecoration(Me.eDCalculator, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDCalculator, AnimatorNS.DecorationType.None)
         Me.eDCalculator.Location = New System.Drawing.Point(90, 96)
         Me.eDCalculator.Name = "eDCalculator"
         Me.eDCalculator.Size = New System.Drawing.Size(190, 211)
@@ -865,7 +865,7 @@ Partial Public Class eDMainF
         Me.eDKRecentProjects.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         Me.eDKRecentProjects.CheckStateMember = Nothing
         Me.eDKRecentProjects.ContainerControlProcessDialogKey = True
-        Me.eDAnimator.SetDecoration(Me.eDKRecentProjects, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKRecentProjects, AnimatorNS.DecorationType.None)
         Me.eDKRecentProjects.DragDropSupport = True
         Me.eDKRecentProjects.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.eDKRecentProjects.Images = Me.eDLibraryImgList
@@ -895,7 +895,7 @@ Partial Public Class eDMainF
         Me.eDFlyPanel.Controls.Add(Me.eDFlyTextHeader)
         Me.eDFlyPanel.Controls.Add(Me.eDFlyHeaderText)
         Me.eDFlyPanel.Controls.Add(Me.eDFlyClose)
-        Me.eDAnimator.SetDecoration(Me.eDFlyPanel, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDFlyPanel, AnimatorNS.DecorationType.None)
         Me.eDFlyPanel.Location = New System.Drawing.Point(560, 0)
         Me.eDFlyPanel.Margin = New System.Windows.Forms.Padding(2)
         Me.eDFlyPanel.Name = "eDFlyPanel"
@@ -905,7 +905,7 @@ Partial Public Class eDMainF
         '
         'eDFlyTextBody
         '
-        Me.eDAnimator.SetDecoration(Me.eDFlyTextBody, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDFlyTextBody, AnimatorNS.DecorationType.None)
         Me.eDFlyTextBody.Location = New System.Drawing.Point(20, 50)
         Me.eDFlyTextBody.Name = "eDFlyTextBody"
         Me.eDFlyTextBody.Size = New System.Drawing.Size(34, 18)
@@ -918,7 +918,7 @@ Partial Public Class eDMainF
         '
         'eDFlyTextHeader
         '
-        Me.eDAnimator.SetDecoration(Me.eDFlyTextHeader, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDFlyTextHeader, AnimatorNS.DecorationType.None)
         Me.eDFlyTextHeader.Location = New System.Drawing.Point(20, 30)
         Me.eDFlyTextHeader.Name = "eDFlyTextHeader"
         Me.eDFlyTextHeader.Size = New System.Drawing.Size(38, 18)
@@ -929,7 +929,7 @@ Partial Public Class eDMainF
         '
         'eDFlyHeaderText
         '
-        Me.eDAnimator.SetDecoration(Me.eDFlyHeaderText, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDFlyHeaderText, AnimatorNS.DecorationType.None)
         Me.eDFlyHeaderText.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.TitleControl
         Me.eDFlyHeaderText.Location = New System.Drawing.Point(1, 2)
         Me.eDFlyHeaderText.Name = "eDFlyHeaderText"
@@ -942,7 +942,7 @@ Partial Public Class eDMainF
         'eDFlyClose
         '
         Me.eDFlyClose.ButtonStyle = ComponentFactory.Krypton.Toolkit.ButtonStyle.BreadCrumb
-        Me.eDAnimator.SetDecoration(Me.eDFlyClose, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDFlyClose, AnimatorNS.DecorationType.None)
         Me.eDFlyClose.Location = New System.Drawing.Point(183, 1)
         Me.eDFlyClose.Name = "eDFlyClose"
         Me.eDFlyClose.Size = New System.Drawing.Size(25, 25)
@@ -962,7 +962,7 @@ Partial Public Class eDMainF
         Me.eDWeb.AllowNavigation = False
         Me.eDWeb.AllowWebBrowserDrop = False
         Me.eDWeb.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        Me.eDAnimator.SetDecoration(Me.eDWeb, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDWeb, AnimatorNS.DecorationType.None)
         Me.eDWeb.IsWebBrowserContextMenuEnabled = False
         Me.eDWeb.Location = New System.Drawing.Point(360, 0)
         Me.eDWeb.MinimumSize = New System.Drawing.Size(20, 20)
@@ -977,7 +977,7 @@ Partial Public Class eDMainF
         '
         'eDKLRecentProjects
         '
-        Me.eDAnimator.SetDecoration(Me.eDKLRecentProjects, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKLRecentProjects, AnimatorNS.DecorationType.None)
         Me.eDKLRecentProjects.Location = New System.Drawing.Point(20, 70)
         Me.eDKLRecentProjects.Name = "eDKLRecentProjects"
         Me.eDKLRecentProjects.Size = New System.Drawing.Size(105, 20)
@@ -989,7 +989,7 @@ Partial Public Class eDMainF
         'eDKLVelmeNia
         '
         Me.eDKLVelmeNia.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
-        Me.eDAnimator.SetDecoration(Me.eDKLVelmeNia, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKLVelmeNia, AnimatorNS.DecorationType.None)
         Me.eDKLVelmeNia.Location = New System.Drawing.Point(20, 528)
         Me.eDKLVelmeNia.Name = "eDKLVelmeNia"
         Me.eDKLVelmeNia.Size = New System.Drawing.Size(185, 56)
@@ -1001,7 +1001,7 @@ Partial Public Class eDMainF
         '
         'eDKLdradaRio
         '
-        Me.eDAnimator.SetDecoration(Me.eDKLdradaRio, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKLdradaRio, AnimatorNS.DecorationType.None)
         Me.eDKLdradaRio.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.TitleControl
         Me.eDKLdradaRio.Location = New System.Drawing.Point(20, 10)
         Me.eDKLdradaRio.Name = "eDKLdradaRio"
@@ -1014,7 +1014,7 @@ Partial Public Class eDMainF
         '
         'eDKLWhatsNew
         '
-        Me.eDAnimator.SetDecoration(Me.eDKLWhatsNew, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKLWhatsNew, AnimatorNS.DecorationType.None)
         Me.eDKLWhatsNew.Location = New System.Drawing.Point(230, 70)
         Me.eDKLWhatsNew.Name = "eDKLWhatsNew"
         Me.eDKLWhatsNew.Size = New System.Drawing.Size(89, 20)
@@ -1025,7 +1025,7 @@ Partial Public Class eDMainF
         '
         'eDCMOpenScratchProject
         '
-        Me.eDAnimator.SetDecoration(Me.eDCMOpenScratchProject, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDCMOpenScratchProject, AnimatorNS.DecorationType.None)
         Me.eDCMOpenScratchProject.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.eDCMOpenScratchProject.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.eDOpenToolsB})
         Me.eDCMOpenScratchProject.Name = "eDCM"
@@ -1041,7 +1041,7 @@ Partial Public Class eDMainF
         '
         'eDKCMNewProject
         '
-        Me.eDAnimator.SetDecoration(Me.eDKCMNewProject, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKCMNewProject, AnimatorNS.DecorationType.None)
         Me.eDKCMNewProject.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.eDKCMNewProject.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.eDKNewPanelGA})
         Me.eDKCMNewProject.Name = "eDOpenContextMenuStrip"
@@ -1057,7 +1057,7 @@ Partial Public Class eDMainF
         '
         'eDKCMTray
         '
-        Me.eDAnimator.SetDecoration(Me.eDKCMTray, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDKCMTray, AnimatorNS.DecorationType.None)
         Me.eDKCMTray.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.eDKCMTray.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.eDTrayAbout, Me.eDTrayS2, Me.eDTrayShow, Me.eDTrayS3, Me.eDTrayExit})
         Me.eDKCMTray.Name = "eDOpenContextMenuStrip"
@@ -1119,7 +1119,7 @@ Partial Public Class eDMainF
         'eDPanelCubicleLoading
         '
         Me.eDPanelCubicleLoading.AutoSize = False
-        Me.eDAnimator.SetDecoration(Me.eDPanelCubicleLoading, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDPanelCubicleLoading, AnimatorNS.DecorationType.None)
         Me.eDPanelCubicleLoading.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDPanelCubicleLoading.Location = New System.Drawing.Point(1142, 3)
         Me.eDPanelCubicleLoading.Name = "eDPanelCubicleLoading"
@@ -1158,7 +1158,7 @@ Partial Public Class eDMainF
         Me.eDBarStatus.Controls.Add(Me.eDSBUser, 2, 0)
         Me.eDBarStatus.Controls.Add(Me.eDSBLogInTime, 5, 0)
         Me.eDBarStatus.Controls.Add(Me.eDPanelCubicleLoading, 9, 0)
-        Me.eDAnimator.SetDecoration(Me.eDBarStatus, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDBarStatus, AnimatorNS.DecorationType.None)
         Me.eDBarStatus.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.eDBarStatus.Location = New System.Drawing.Point(0, 707)
         Me.eDBarStatus.Name = "eDBarStatus"
@@ -1170,7 +1170,7 @@ Partial Public Class eDMainF
         'eDProjectPanelGALoading
         '
         Me.eDProjectPanelGALoading.AutoSize = False
-        Me.eDAnimator.SetDecoration(Me.eDProjectPanelGALoading, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDProjectPanelGALoading, AnimatorNS.DecorationType.None)
         Me.eDProjectPanelGALoading.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDProjectPanelGALoading.Location = New System.Drawing.Point(1173, 3)
         Me.eDProjectPanelGALoading.Name = "eDProjectPanelGALoading"
@@ -1185,7 +1185,7 @@ Partial Public Class eDMainF
         'eDSpentTime
         '
         Me.eDSpentTime.AccessibleName = "eDSpentTime"
-        Me.eDAnimator.SetDecoration(Me.eDSpentTime, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDSpentTime, AnimatorNS.DecorationType.None)
         Me.eDSpentTime.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDSpentTime.Location = New System.Drawing.Point(1204, 3)
         Me.eDSpentTime.Name = "eDSpentTime"
@@ -1200,7 +1200,7 @@ Partial Public Class eDMainF
         '
         'eDSBLogInDate
         '
-        Me.eDAnimator.SetDecoration(Me.eDSBLogInDate, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDSBLogInDate, AnimatorNS.DecorationType.None)
         Me.eDSBLogInDate.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDSBLogInDate.Location = New System.Drawing.Point(987, 3)
         Me.eDSBLogInDate.Name = "eDSBLogInDate"
@@ -1214,7 +1214,7 @@ Partial Public Class eDMainF
         '
         'eDSBUserType
         '
-        Me.eDAnimator.SetDecoration(Me.eDSBUserType, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDSBUserType, AnimatorNS.DecorationType.None)
         Me.eDSBUserType.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDSBUserType.Location = New System.Drawing.Point(915, 3)
         Me.eDSBUserType.Name = "eDSBUserType"
@@ -1229,7 +1229,7 @@ Partial Public Class eDMainF
         'eDSBReady
         '
         Me.eDSBReady.AutoSize = False
-        Me.eDAnimator.SetDecoration(Me.eDSBReady, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDSBReady, AnimatorNS.DecorationType.None)
         Me.eDSBReady.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDSBReady.Location = New System.Drawing.Point(3, 3)
         Me.eDSBReady.Name = "eDSBReady"
@@ -1244,7 +1244,7 @@ Partial Public Class eDMainF
         'eDSBProgress
         '
         Me.eDSBProgress.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
-        Me.eDAnimator.SetDecoration(Me.eDSBProgress, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDSBProgress, AnimatorNS.DecorationType.None)
         Me.eDSBProgress.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDSBProgress.Location = New System.Drawing.Point(668, 3)
         Me.eDSBProgress.MaximumSize = New System.Drawing.Size(200, 20)
@@ -1255,7 +1255,7 @@ Partial Public Class eDMainF
         '
         'eDSBUser
         '
-        Me.eDAnimator.SetDecoration(Me.eDSBUser, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDSBUser, AnimatorNS.DecorationType.None)
         Me.eDSBUser.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDSBUser.Location = New System.Drawing.Point(874, 3)
         Me.eDSBUser.Name = "eDSBUser"
@@ -1269,7 +1269,7 @@ Partial Public Class eDMainF
         '
         'eDSBLogInTime
         '
-        Me.eDAnimator.SetDecoration(Me.eDSBLogInTime, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me.eDSBLogInTime, AnimatorNS.DecorationType.None)
         Me.eDSBLogInTime.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDSBLogInTime.Location = New System.Drawing.Point(1064, 3)
         Me.eDSBLogInTime.Name = "eDSBLogInTime"
@@ -1308,7 +1308,7 @@ Partial Public Class eDMainF
         '
         'eDAnimator
         '
-        Me.eDAnimator.AnimationType = dradaRioAnimations.AnimationType.Transparent
+        Me.eDAnimator.AnimationType = AnimatorNS.AnimationType.Transparent
         Me.eDAnimator.Cursor = Nothing
         Animation1.AnimateOnlyDifferences = True
         Animation1.BlindCoeff = CType(resources.GetObject("Animation1.BlindCoeff"), System.Drawing.PointF)
@@ -1451,7 +1451,7 @@ Partial Public Class eDMainF
         Me.Controls.Add(Me.eDMainNavigator)
         Me.Controls.Add(Me.eDBarStatus)
         Me.Controls.Add(Me.eDKRibbon)
-        Me.eDAnimator.SetDecoration(Me, dradaRioAnimations.DecorationType.None)
+        Me.eDAnimator.SetDecoration(Me, AnimatorNS.DecorationType.None)
         Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "eDMainF"

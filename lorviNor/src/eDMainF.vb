@@ -116,7 +116,7 @@ Partial Public Class eDMainF
     ''' </summary>
     Friend WithEvents eDWeb As System.Windows.Forms.WebBrowser
     Friend WithEvents eDFlyHeaderText As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents eDAnimator As dradaRioAnimations.eDAnimator
+    Friend WithEvents eDAnimator As AnimatorNS.Animator
     Friend WithEvents eDSuperTooltip As DevComponents.DotNetBar.SuperTooltip
     Friend WithEvents eDKNPowerCalculator As ComponentFactory.Krypton.Navigator.KryptonNavigator
     Friend WithEvents eDKP As ComponentFactory.Krypton.Navigator.KryptonPage

@@ -1,8 +1,8 @@
-' Stand-in for dradaRioAnimations (a control-animation component), which no package registry serves:
+' Stand-in for AnimatorNS (the Animator control-animation component), which no package registry serves:
 ' only the members lorviNor calls or its main-form designer sets, written from them. Nothing is
 ' animated: BeginUpdate/EndUpdate hold the control's layout and then show its new state at once.
 
-Namespace dradaRioAnimations
+Namespace AnimatorNS
 
     Public Enum DecorationType
         None
@@ -31,7 +31,7 @@ Namespace dradaRioAnimations
         Public Property TransparencyCoeff As Single
     End Class
 
-    Public Class eDAnimator
+    Public Class Animator
         Inherits Component
         Public Property AnimationType As AnimationType
         Public Property Cursor As Cursor

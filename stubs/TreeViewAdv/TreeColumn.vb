@@ -1,8 +1,8 @@
-' Stand-in for eDTreeColumnView (a tree-with-columns view), which no package registry serves: only
+' Stand-in for TreeViewAdv (Aga.Controls, a tree-with-columns view), which no package registry serves: only
 ' the members lorviNor's designers set, written from them. The designers make the columns and node
 ' controls but put them in no tree view, so these are settings holders and nothing is drawn.
 
-Namespace eDTreeColumnView.Controls.Tree
+Namespace Aga.Controls.Tree
 
     Public Class TreeColumn
         Inherits Component
@@ -15,7 +15,7 @@ Namespace eDTreeColumnView.Controls.Tree
 
 End Namespace
 
-Namespace eDTreeColumnView.Controls.Tree.NodeControls
+Namespace Aga.Controls.Tree.NodeControls
 
     Public Class NodeTextBox
         Inherits Component
