@@ -83,8 +83,8 @@ Partial Public Class eDMainF
     ''' both labels say it.
     ''' </summary>
     Private Sub eDProcessTimer_Tick(sender As System.Object, e As System.EventArgs) Handles eDProcessTimer.Tick
-        If eDPanelGlobal.dradaRioPanelCubicalTableLoaded = True Then
-            eDPanelGlobal.dradaRioPanelCubicalTableLoaded = False
+        If eDPanelGlobal.dradaRioPanelCubicleTableLoaded = True Then
+            eDPanelGlobal.dradaRioPanelCubicleTableLoaded = False
             eDPanelCubicleLoading.Values.Image = eDImageList.Images("ProcessCOMPLETE.ico")
             eDPanelCubicleLoading.Text = "Loaded"
         End If

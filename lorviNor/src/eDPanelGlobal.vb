@@ -29,7 +29,7 @@ Module eDPanelGlobal
     Public dradaRioProjectPanelGATable As New DataTable
     Public dradaRioProjectPanelGADatasetLoaded As Boolean = False
     Public dradaRioPanelCubicleTable As New DataTable
-    Public dradaRioPanelCubicalTableLoaded As Boolean = False
+    Public dradaRioPanelCubicleTableLoaded As Boolean = False
 
     Public dradaRioProjectName As String = "New Project"
 
@@ -63,7 +63,7 @@ Module eDPanelGlobal
     Public dradaRioDBCommand As OleDb.OleDbCommand
     Public dradaRioRecordRow() As DataRow
     Public dradaRioCommandbuilder As OleDb.OleDbCommandBuilder
-    Public dradaRioLisenseeTable As DataTable
+    Public dradaRioLicenseeTable As DataTable
     Public dradaRioPWTable As DataTable
     Public dradaRioDirectoryTable As DataTable
     Public dradaRioLogInDetailsTable As DataTable
@@ -138,7 +138,7 @@ Module eDPanelGlobal
         End If
 
         Try
-            dradaRioLisenseeTable = dradaRioDataTableRead("Licensee", dradaRioMDBConnection)
+            dradaRioLicenseeTable = dradaRioDataTableRead("Licensee", dradaRioMDBConnection)
             dradaRioPWTable = dradaRioDataTableRead("PW", dradaRioMDBConnection)
             dradaRioDirectoryTable = dradaRioDataTableRead("Options", dradaRioMDBConnection)
             dradaRioLogInDetailsTable = dradaRioDataTableRead("LogInData", dradaRioMDBConnection)
@@ -146,12 +146,12 @@ Module eDPanelGlobal
 
             ' Row 0 must exist in Licensee and Options. An empty table throws here and goes to the
             ' Catch below.
-            dradaRioLicenseeName = dradaRioLisenseeTable.Rows(0).Item("Licensee")
-            dradaRioLicenseKey = dradaRioLisenseeTable.Rows(0).Item("SrNo")
-            dradaRioContactNo = dradaRioLisenseeTable.Rows(0).Item("ContactNo")
-            dradaRioAddress = dradaRioLisenseeTable.Rows(0).Item("Address")
-            dradaRioCity = dradaRioLisenseeTable.Rows(0).Item("City")
-            dradaRioEmailID = dradaRioLisenseeTable.Rows(0).Item("EmailID")
+            dradaRioLicenseeName = dradaRioLicenseeTable.Rows(0).Item("Licensee")
+            dradaRioLicenseKey = dradaRioLicenseeTable.Rows(0).Item("SrNo")
+            dradaRioContactNo = dradaRioLicenseeTable.Rows(0).Item("ContactNo")
+            dradaRioAddress = dradaRioLicenseeTable.Rows(0).Item("Address")
+            dradaRioCity = dradaRioLicenseeTable.Rows(0).Item("City")
+            dradaRioEmailID = dradaRioLicenseeTable.Rows(0).Item("EmailID")
 
             ' Any row whose Type is not exactly "Administrator" is taken as the guest account.
             ' With several such rows, the last one wins.
@@ -265,7 +265,7 @@ Module eDPanelGlobal
 
         Dim eDFlag As Boolean = True
 
-        If dradaRioLisenseeTable.Rows(0).Item("FirstRun") = True Then
+        If dradaRioLicenseeTable.Rows(0).Item("FirstRun") = True Then
 
             eDMainF.eDNIconTray.Visible = True
             DesktopAlert.Show("<b>First Time Running</b> <br/> Pl. Wait....Checking", eAlertPosition.BottomRight, eDWelcomeF)
@@ -311,14 +311,14 @@ Module eDPanelGlobal
 
             ' These assignments change only the in-memory row. Nothing in this method writes the
             ' table back.
-            dradaRioLisenseeTable.Rows(0).Item("FirstRun") = False
-            dradaRioLisenseeTable.Rows(0).Item("OperationCount") = 0
+            dradaRioLicenseeTable.Rows(0).Item("FirstRun") = False
+            dradaRioLicenseeTable.Rows(0).Item("OperationCount") = 0
 
             DesktopAlert.Show("<b>First Time Running</b> <br/> Ready", eAlertPosition.BottomRight, eDWelcomeF)
 
 
             ' OperationCount was just set to 0, so on a first run the Tag is 25 - 0 = 25.
-            eDMainF.eDSpentTime.Tag = (25 - dradaRioLisenseeTable.Rows(0).Item("OperationCount"))
+            eDMainF.eDSpentTime.Tag = (25 - dradaRioLicenseeTable.Rows(0).Item("OperationCount"))
 
         Else
 
@@ -380,7 +380,7 @@ Module eDPanelGlobal
     ''' </summary>
     Public Function dradaRioTaskDLG(ByVal eDMSGHeader As String, ByVal eDPMSG As String, ByVal eDIcon As MessageBoxIcon, ByVal eDOkB As String, ByVal eDYesB As String, ByVal eDNoB As String, ByVal eDCancelB As String, ByVal eDCloseB As String, ByVal eDRetryB As String, ByVal eDRadioB As String, ByVal eDCommandButton As String, ByVal eDChBoxText As String, ByVal eDChBoxState As Boolean, ByVal eDFooterText As String, ByVal eDFooterTextHL As String, eDFooterIcon As MessageBoxIcon) As DialogResult
 
-        Dim eDTaksButton As eTaskDialogButton
+        Dim eDTaskButton As eTaskDialogButton
         Dim eDlgInfo As New TaskDialogInfo()
         Dim eDStyleManager As New StyleManager()
         Dim eDTaskResult As eTaskDialogResult
@@ -401,30 +401,30 @@ Module eDPanelGlobal
         eDlgInfo.TopMost = True
 
 
-        ' eDTaksButton starts at zero, meaning no buttons, and each requested button is OR-ed in
+        ' eDTaskButton starts at zero, meaning no buttons, and each requested button is OR-ed in
         ' as a flag.
         If eDOkB = "Ok" Then
-            eDTaksButton = eDTaksButton Or eTaskDialogButton.Ok
+            eDTaskButton = eDTaskButton Or eTaskDialogButton.Ok
         End If
 
         If eDYesB = "Yes" Then
-            eDTaksButton = eDTaksButton Or eTaskDialogButton.Yes
+            eDTaskButton = eDTaskButton Or eTaskDialogButton.Yes
         End If
 
         If eDNoB = "No" Then
-            eDTaksButton = eDTaksButton Or eTaskDialogButton.No
+            eDTaskButton = eDTaskButton Or eTaskDialogButton.No
         End If
 
         If eDCancelB = "Cancel" Then
-            eDTaksButton = eDTaksButton Or eTaskDialogButton.Cancel
+            eDTaskButton = eDTaskButton Or eTaskDialogButton.Cancel
         End If
 
         If eDCloseB = "Close" Then
-            eDTaksButton = eDTaksButton Or eTaskDialogButton.Close
+            eDTaskButton = eDTaskButton Or eTaskDialogButton.Close
         End If
 
         If eDRetryB = "Retry" Then
-            eDTaksButton = eDTaksButton Or eTaskDialogButton.Retry
+            eDTaskButton = eDTaskButton Or eTaskDialogButton.Retry
         End If
 
         If eDChBoxState = False Then
@@ -437,28 +437,27 @@ Module eDPanelGlobal
         eDlgInfo.Text = eDPMSG
 
         ' Stop has the same value as Error, so it gets the red security bar from the Error branch.
-        Dim Bi As MessageBoxIcon = eDIcon
-        If Bi = MessageBoxIcon.Question Then
+        If eDIcon = MessageBoxIcon.Question Then
             eDlgInfo.TaskDialogIcon = eTaskDialogIcon.SecurityQuestionBar
-        ElseIf Bi = MessageBoxIcon.Warning Then
+        ElseIf eDIcon = MessageBoxIcon.Warning Then
             eDlgInfo.TaskDialogIcon = eTaskDialogIcon.SecurityWarningYellowBar
-        ElseIf Bi = MessageBoxIcon.Error Then
+        ElseIf eDIcon = MessageBoxIcon.Error Then
             eDlgInfo.TaskDialogIcon = eTaskDialogIcon.SecurityErrorRedBar
-        ElseIf Bi = MessageBoxIcon.Information Then
+        ElseIf eDIcon = MessageBoxIcon.Information Then
             eDlgInfo.TaskDialogIcon = eTaskDialogIcon.SecurityShieldBlueBar
-        ElseIf Bi = MessageBoxIcon.None Then
+        ElseIf eDIcon = MessageBoxIcon.None Then
             eDlgInfo.TaskDialogIcon = eTaskDialogIcon.None
-        ElseIf Bi = MessageBoxIcon.Stop Then
+        ElseIf eDIcon = MessageBoxIcon.Stop Then
             eDlgInfo.TaskDialogIcon = eTaskDialogIcon.SecurityError
-        ElseIf Bi = MessageBoxIcon.Error Then
+        ElseIf eDIcon = MessageBoxIcon.Error Then
             eDlgInfo.TaskDialogIcon = eTaskDialogIcon.SecurityError
-        ElseIf Bi = MessageBoxIcon.Warning Then
+        ElseIf eDIcon = MessageBoxIcon.Warning Then
             eDlgInfo.TaskDialogIcon = eTaskDialogIcon.SecurityWarning
-        ElseIf Bi = MessageBoxIcon.Information Then
+        ElseIf eDIcon = MessageBoxIcon.Information Then
             eDlgInfo.TaskDialogIcon = eTaskDialogIcon.Information
         End If
 
-        eDlgInfo.DialogButtons = eDTaksButton
+        eDlgInfo.DialogButtons = eDTaskButton
 
         ' When only one footer part is Nothing, it concatenates as an empty string and leaves a
         ' blank line.
@@ -471,24 +470,23 @@ Module eDPanelGlobal
         ' In MessageBoxIcon, Asterisk has the same value as Information, and Hand and Stop share
         ' Error's value. The first branch for a value decides, so callers passing Asterisk get
         ' Images(1).
-        Dim Fi As MessageBoxIcon = eDFooterIcon
-        If Fi = MessageBoxIcon.Information Then
+        If eDFooterIcon = MessageBoxIcon.Information Then
             eDlgInfo.FooterImage = eDMainF.eDMsgBoxIcon.Images(1)
-        ElseIf Fi = MessageBoxIcon.Error Then
+        ElseIf eDFooterIcon = MessageBoxIcon.Error Then
             eDlgInfo.FooterImage = eDMainF.eDMsgBoxIcon.Images(2)
-        ElseIf Fi = MessageBoxIcon.Warning Then
+        ElseIf eDFooterIcon = MessageBoxIcon.Warning Then
             eDlgInfo.FooterImage = eDMainF.eDMsgBoxIcon.Images(3)
-        ElseIf Fi = MessageBoxIcon.Error Then
+        ElseIf eDFooterIcon = MessageBoxIcon.Error Then
             eDlgInfo.FooterImage = eDMainF.eDMsgBoxIcon.Images(4)
-        ElseIf Fi = MessageBoxIcon.Information Then
+        ElseIf eDFooterIcon = MessageBoxIcon.Information Then
             eDlgInfo.FooterImage = eDMainF.eDMsgBoxIcon.Images(0)
-        ElseIf Fi = MessageBoxIcon.None Then
+        ElseIf eDFooterIcon = MessageBoxIcon.None Then
             eDlgInfo.FooterImage = Nothing
-        ElseIf Fi = MessageBoxIcon.Question Then
+        ElseIf eDFooterIcon = MessageBoxIcon.Question Then
             eDlgInfo.FooterImage = eDMainF.eDMsgBoxIcon.Images(5)
-        ElseIf Fi = MessageBoxIcon.Error Then
+        ElseIf eDFooterIcon = MessageBoxIcon.Error Then
             eDlgInfo.FooterImage = eDMainF.eDMsgBoxIcon.Images(6)
-        ElseIf Fi = MessageBoxIcon.Warning Then
+        ElseIf eDFooterIcon = MessageBoxIcon.Warning Then
             eDlgInfo.FooterImage = eDMainF.eDMsgBoxIcon.Images(7)
         End If
 
@@ -820,7 +818,7 @@ Module eDPanelGlobal
 
         ' The flag is set only after the table has been filled. A True value therefore means the
         ' data is complete.
-        dradaRioPanelCubicalTableLoaded = True
+        dradaRioPanelCubicleTableLoaded = True
 
     End Sub
 
@@ -913,7 +911,7 @@ Module eDPanelGlobal
 
     End Sub
 
-    Public Sub dradaRioDataSetRead(ByVal eDProjectConnection As OleDb.OleDbConnection, ByVal eDFileName As String, ByRef eDDataSet As DataSet, ByVal eDProcessBar As Boolean)
+    Public Sub dradaRioDataSetRead(ByVal eDProjectConnection As OleDb.OleDbConnection, ByVal eDFileName As String, ByRef eDDataSet As DataSet, ByVal eDShowProgress As Boolean)
 
         Dim eDAdapter As New OleDb.OleDbDataAdapter
         Dim eDTables As DataTable = Nothing
@@ -935,7 +933,7 @@ Module eDPanelGlobal
 
             For eDX = 0 To eDTables.Rows.Count - 1
 
-                If eDProcessBar Then
+                If eDShowProgress Then
 
                     ' With 3 tables the bar reads 33, 67 and then 100. The Double result is
                     ' rounded into the integer Value.
@@ -954,7 +952,7 @@ Module eDPanelGlobal
 
             Next
 
-            If eDProcessBar Then
+            If eDShowProgress Then
                 eDMainF.eDSBProgress.TextVisible = False
                 eDMainF.eDSBReady.Text = "Ready"
             End If
@@ -974,8 +972,7 @@ Module eDPanelGlobal
     ''' </summary>
     Public Function dradaRioGetDistinctTableColumnData(ByVal eDCombo As ComboBoxEx, ByVal eDDataTable As DataTable, ByVal eDColumnName As String) As Boolean
 
-        Dim eDView As DataView = eDDataTable.DefaultView
-        Dim eDDistinctValues As DataTable = eDView.ToTable(True, eDColumnName)
+        Dim eDDistinctValues As DataTable = eDDataTable.DefaultView.ToTable(True, eDColumnName)
 
         ' Distinct rows whose columns are all Nothing, DBNull or "" are removed, so blanks never
         ' reach the combo.
@@ -1278,7 +1275,7 @@ Module eDPanelGlobal
             ' unknown name gives Nothing and returns False.
             dradaRioReportStream = [Assembly].GetExecutingAssembly().GetManifestResourceStream(eDReportXLS)
             If dradaRioReportStream IsNot Nothing Then
-                Using FileStream = dradaRioReportStream
+                Using dradaRioReportStream
                     Dim eDFile(CInt(dradaRioReportStream.Length)) As Byte
                     dradaRioReportStream.Read(eDFile, 0, eDFile.Length)
                     ' WriteAllBytes replaces any existing report file of that name.
@@ -1392,7 +1389,6 @@ Module eDPanelGlobal
     Public Function dradaRioPopulateChildControlList(ByVal eDFormControl As Control) As List(Of Control)
 
         Dim eDChildControl As Control
-        Dim eDRecrVar As List(Of Control)
         Dim eDControlList As New List(Of Control)
 
         ' Depth-first order: each control comes directly before its own descendants.
@@ -1400,9 +1396,7 @@ Module eDPanelGlobal
 
             eDControlList.Add(eDChildControl)
 
-            eDRecrVar = dradaRioPopulateChildControlList(eDChildControl)
-
-            eDControlList.AddRange(eDRecrVar)
+            eDControlList.AddRange(dradaRioPopulateChildControlList(eDChildControl))
 
         Next
 
@@ -1466,9 +1460,7 @@ Module eDPanelGlobal
 
         Catch eDEx As Exception
 
-            Dim eDEr As Exception = eDEx
-
-            dradaRioTaskDLG(dradaRioErrorMsgHeader(0), eDEr.Message & " >> " & eDFileName, MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", Nothing, "Encryption Error : Contact Software Administrator", "www.velmenia.com", MessageBoxIcon.Asterisk)
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(0), eDEx.Message & " >> " & eDFileName, MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", Nothing, "Encryption Error : Contact Software Administrator", "www.velmenia.com", MessageBoxIcon.Asterisk)
             End
 
         End Try
@@ -1497,8 +1489,7 @@ Module eDPanelGlobal
             File.Delete(eDTempFileName)
 
         Catch eDEx As Exception
-            Dim eDEr As Exception = eDEx
-            dradaRioTaskDLG(dradaRioErrorMsgHeader(0), eDEr.Message & " >> " & eDFileName, MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", Nothing, "Decryption Error : Contact Software Administrator", "www.velmenia.com", MessageBoxIcon.Asterisk)
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(0), eDEx.Message & " >> " & eDFileName, MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", Nothing, "Decryption Error : Contact Software Administrator", "www.velmenia.com", MessageBoxIcon.Asterisk)
             End
         End Try
 
