@@ -124,23 +124,23 @@ Module eDPanelSGlobal
         eDTDInfo.Text = eDPMSG
         Select Case eDIcon
             Case MessageBoxIcon.Question
-                eDTDInfo.TaskDialogIcon = CType(10, eTaskDialogIcon)
+                eDTDInfo.TaskDialogIcon = eTaskDialogIcon.SecurityQuestionBar
             Case MessageBoxIcon.Exclamation
-                eDTDInfo.TaskDialogIcon = CType(7, eTaskDialogIcon)
+                eDTDInfo.TaskDialogIcon = eTaskDialogIcon.SecurityWarningYellowBar
             Case MessageBoxIcon.Error
-                eDTDInfo.TaskDialogIcon = CType(9, eTaskDialogIcon)
+                eDTDInfo.TaskDialogIcon = eTaskDialogIcon.SecurityErrorRedBar
             Case MessageBoxIcon.Asterisk
-                eDTDInfo.TaskDialogIcon = CType(11, eTaskDialogIcon)
+                eDTDInfo.TaskDialogIcon = eTaskDialogIcon.SecurityShieldBlueBar
             Case MessageBoxIcon.None
-                eDTDInfo.TaskDialogIcon = CType(0, eTaskDialogIcon)
+                eDTDInfo.TaskDialogIcon = eTaskDialogIcon.None
             Case MessageBoxIcon.Stop
-                eDTDInfo.TaskDialogIcon = CType(18, eTaskDialogIcon)
+                eDTDInfo.TaskDialogIcon = eTaskDialogIcon.SecurityError
             Case MessageBoxIcon.Error
-                eDTDInfo.TaskDialogIcon = CType(18, eTaskDialogIcon)
+                eDTDInfo.TaskDialogIcon = eTaskDialogIcon.SecurityError
             Case MessageBoxIcon.Exclamation
-                eDTDInfo.TaskDialogIcon = CType(3, eTaskDialogIcon)
+                eDTDInfo.TaskDialogIcon = eTaskDialogIcon.SecurityWarning
             Case MessageBoxIcon.Information
-                eDTDInfo.TaskDialogIcon = CType(13, eTaskDialogIcon)
+                eDTDInfo.TaskDialogIcon = eTaskDialogIcon.Information
         End Select
         eDTDInfo.DialogButtons = eDTaskButton
         If (eDFooterText Is Nothing) And (eDFooterTextHL Is Nothing) Then
@@ -207,8 +207,8 @@ Module eDPanelSGlobal
                 eDTDInfo.RadioButtons = eDButtons
         End Select
         eDSMainSetup.Focus()
-        eDTDInfo.DialogColor = CType(1, DevComponents.DotNetBar.eTaskDialogBackgroundColor)
-        eDStyleM.ManagerStyle = CType(4, eStyle)
+        eDTDInfo.DialogColor = eTaskDialogBackgroundColor.White
+        eDStyleM.ManagerStyle = eStyle.Office2010Silver
         eDResult = TaskDialog.Show(eDTDInfo)
         Select Case eDResult
             Case eTaskDialogResult.Cancel
@@ -225,11 +225,11 @@ Module eDPanelSGlobal
                 Return System.Windows.Forms.DialogResult.Retry
             Case eTaskDialogResult.Yes
                 Return System.Windows.Forms.DialogResult.Yes
-            Case CType(7, eTaskDialogResult)
+            Case eTaskDialogResult.User1
                 Return System.Windows.Forms.DialogResult.Yes
-            Case CType(8, eTaskDialogResult)
+            Case eTaskDialogResult.User2
                 Return System.Windows.Forms.DialogResult.No
-            Case CType(9, eTaskDialogResult)
+            Case eTaskDialogResult.User3
                 Return System.Windows.Forms.DialogResult.Cancel
             Case Else
                 Return System.Windows.Forms.DialogResult.Cancel
@@ -238,19 +238,19 @@ Module eDPanelSGlobal
 
 #Region "dradaRioComm1_Executed"
     Public Sub dradaRioComm1_Executed()
-        TaskDialog.Close(CType(7, eTaskDialogResult))
+        TaskDialog.Close(eTaskDialogResult.User1)
     End Sub
 #End Region
 
 #Region "dradaRioComm2_Executed"
     Public Sub dradaRioComm2_Executed()
-        TaskDialog.Close(CType(8, eTaskDialogResult))
+        TaskDialog.Close(eTaskDialogResult.User2)
     End Sub
 #End Region
 
 #Region "dradaRioComm3_Executed"
     Public Sub dradaRioComm3_Executed()
-        TaskDialog.Close(CType(9, eTaskDialogResult))
+        TaskDialog.Close(eTaskDialogResult.User3)
     End Sub
 #End Region
 
@@ -383,12 +383,7 @@ Module eDPanelSGlobal
     Public Function dradaRioDotNetFrameWorkCheck() As Boolean
         Using Key As RegistryKey = RegistryKey.OpenBaseKey(RegistryHive.LocalMachine,
                                  RegistryView.Registry32).OpenSubKey("SOFTWARE\Microsoft\NET Framework Setup\NDP\v4\Full\")
-            Dim eDReleaseVersion As Integer
-            eDReleaseVersion = If(Key IsNot Nothing AndAlso Key.GetValue("Release") IsNot Nothing, 1, 0)
-            If eDReleaseVersion Then
-                Return True
-            End If
-            Return False
+            Return Key IsNot Nothing AndAlso Key.GetValue("Release") IsNot Nothing
         End Using
     End Function
 #End Region
@@ -423,14 +418,14 @@ Module eDPanelSGlobal
         For Each eDSubKeyName In Microsoft.Win32.Registry.ClassesRoot.GetSubKeyNames
             If String.IsNullOrEmpty(eDSubKeyName) = True Then
                 Continue For
-            ElseIf String.Compare(eDSubKeyName, "." + eDfileExtension, True) = Nothing Then
-                If Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString.Length = Nothing Then
+            ElseIf String.Compare(eDSubKeyName, "." + eDfileExtension, True) = 0 Then
+                If Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString.Length = 0 Then
                     Exit For
-                ElseIf eDExtensionResult.Length = Nothing Then
+                ElseIf eDExtensionResult.Length = 0 Then
                     eDExtensionResult = Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString
                     eDfileExtension = eDExtensionResult
                     Return eDExtensionResult
-                ElseIf Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString.Length = Nothing Then
+                ElseIf Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString.Length = 0 Then
                     eDExtensionResult = Registry.ClassesRoot.OpenSubKey(eDSubKeyName).GetValue("").ToString
                 End If
                 Exit For

@@ -69,7 +69,7 @@ Public Class eDSMainSetup
     ''' <summary>
     ''' Exit ends the process directly, without the FormClosing prompt.
     ''' </summary>
-    Private Sub CloseB_Click(sender As Object, e As EventArgs) Handles eDExitB.Click
+    Private Sub eDExitB_Click(sender As Object, e As EventArgs) Handles eDExitB.Click
         End
     End Sub
 

@@ -14,7 +14,6 @@ Namespace DevComponents.DotNetBar
         Retry = 32
     End Enum
 
-    ' User1 to User3 are 7 to 9: lorviNorSetup casts those numbers.
     Public Enum eTaskDialogResult
         None
         Ok
@@ -28,7 +27,6 @@ Namespace DevComponents.DotNetBar
         User3
     End Enum
 
-    ' The numbers are the ones lorviNorSetup casts for the same MessageBoxIcon cases.
     Public Enum eTaskDialogIcon
         None = 0
         SecurityWarning = 3
