@@ -37,7 +37,7 @@ Partial Public Class eDACDCPowerCalculatorF
                             eDAnswerT.Text = "AC Power (Watt) = "
                         End If
 
-                    Case "eDKPACCurentT"
+                    Case "eDKPACCurrentT"
                         If Not InputValidityCheck(eDKNACPower.SelectedPage) Then
                             eDAnswerT.Text = "#Input Error"
                             eDKP.Text = 0
@@ -153,7 +153,7 @@ Partial Public Class eDACDCPowerCalculatorF
                 End If
             Case "eDKPDCPower"
                 Select Case eDKNDCPower().SelectedPage.Name
-                    Case "eDKPDCVoltageTT"
+                    Case "eDKPDCPowerT"
                         If Not InputValidityCheck(eDKNDCPower.SelectedPage) Then
                             eDAnswerT.Text = "#Input Error"
                             eDKP.Text = 0

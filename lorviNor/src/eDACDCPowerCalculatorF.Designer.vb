@@ -37,12 +37,12 @@ Partial Class eDACDCPowerCalculatorF
         Me.eDKPACPower = New ComponentFactory.Krypton.Navigator.KryptonPage()
         Me.eDKNACPower = New ComponentFactory.Krypton.Navigator.KryptonNavigator()
         Me.eDACPowerTT = New ComponentFactory.Krypton.Navigator.KryptonPage()
-        Me.eDKPACCurentT = New ComponentFactory.Krypton.Navigator.KryptonPage()
+        Me.eDKPACCurrentT = New ComponentFactory.Krypton.Navigator.KryptonPage()
         Me.eDKPACPFT = New ComponentFactory.Krypton.Navigator.KryptonPage()
         Me.eDKPACVoltageT = New ComponentFactory.Krypton.Navigator.KryptonPage()
         Me.eDKPDCPower = New ComponentFactory.Krypton.Navigator.KryptonPage()
         Me.eDKNDCPower = New ComponentFactory.Krypton.Navigator.KryptonNavigator()
-        Me.eDKPDCVoltageTT = New ComponentFactory.Krypton.Navigator.KryptonPage()
+        Me.eDKPDCPowerT = New ComponentFactory.Krypton.Navigator.KryptonPage()
         Me.eDKPDCCurrentT = New ComponentFactory.Krypton.Navigator.KryptonPage()
         Me.eDKPDCVoltageT = New ComponentFactory.Krypton.Navigator.KryptonPage()
         Me.eDL1 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
@@ -249,7 +249,7 @@ Partial Class eDACDCPowerCalculatorF
         Me.eDKNACPower.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDKNACPower.Name = "eDKNACPower"
         Me.eDKNACPower.NavigatorMode = ComponentFactory.Krypton.Navigator.NavigatorMode.BarCheckButtonGroupOutside
-        Me.eDKNACPower.Pages.AddRange(New ComponentFactory.Krypton.Navigator.KryptonPage() {Me.eDACPowerTT, Me.eDKPACCurentT, Me.eDKPACPFT, Me.eDKPACVoltageT})
+        Me.eDKNACPower.Pages.AddRange(New ComponentFactory.Krypton.Navigator.KryptonPage() {Me.eDACPowerTT, Me.eDKPACCurrentT, Me.eDKPACPFT, Me.eDKPACVoltageT})
         Me.eDKNACPower.SelectedIndex = 0
         '
         'eDACPowerTT
@@ -267,20 +267,20 @@ Partial Class eDACDCPowerCalculatorF
         Me.eDACPowerTT.Name = "eDACPowerTT"
         Me.eDACPowerTT.Text = "Power"
         '
-        'eDKPACCurentT
+        'eDKPACCurrentT
         '
-        Me.eDKPACCurentT.Controls.Add(Me.eDL6)
-        Me.eDKPACCurentT.Controls.Add(Me.ACI_PH)
-        Me.eDKPACCurentT.Controls.Add(Me.eDL7)
-        Me.eDKPACCurentT.Controls.Add(Me.ACI_V)
-        Me.eDKPACCurentT.Controls.Add(Me.ACI_V_Unit)
-        Me.eDKPACCurentT.Controls.Add(Me.eDL9)
-        Me.eDKPACCurentT.Controls.Add(Me.ACI_P)
-        Me.eDKPACCurentT.Controls.Add(Me.ACI_P_Unit)
-        Me.eDKPACCurentT.Controls.Add(Me.eDL10)
-        Me.eDKPACCurentT.Controls.Add(Me.ACI_PF)
-        Me.eDKPACCurentT.Name = "eDKPACCurentT"
-        Me.eDKPACCurentT.Text = "Current"
+        Me.eDKPACCurrentT.Controls.Add(Me.eDL6)
+        Me.eDKPACCurrentT.Controls.Add(Me.ACI_PH)
+        Me.eDKPACCurrentT.Controls.Add(Me.eDL7)
+        Me.eDKPACCurrentT.Controls.Add(Me.ACI_V)
+        Me.eDKPACCurrentT.Controls.Add(Me.ACI_V_Unit)
+        Me.eDKPACCurrentT.Controls.Add(Me.eDL9)
+        Me.eDKPACCurrentT.Controls.Add(Me.ACI_P)
+        Me.eDKPACCurrentT.Controls.Add(Me.ACI_P_Unit)
+        Me.eDKPACCurrentT.Controls.Add(Me.eDL10)
+        Me.eDKPACCurrentT.Controls.Add(Me.ACI_PF)
+        Me.eDKPACCurrentT.Name = "eDKPACCurrentT"
+        Me.eDKPACCurrentT.Text = "Current"
         '
         'eDKPACPFT
         '
@@ -326,20 +326,20 @@ Partial Class eDACDCPowerCalculatorF
         Me.eDKNDCPower.Dock = System.Windows.Forms.DockStyle.Fill
         Me.eDKNDCPower.Name = "eDKNDCPower"
         Me.eDKNDCPower.NavigatorMode = ComponentFactory.Krypton.Navigator.NavigatorMode.BarCheckButtonGroupOutside
-        Me.eDKNDCPower.Pages.AddRange(New ComponentFactory.Krypton.Navigator.KryptonPage() {Me.eDKPDCVoltageTT, Me.eDKPDCCurrentT, Me.eDKPDCVoltageT})
+        Me.eDKNDCPower.Pages.AddRange(New ComponentFactory.Krypton.Navigator.KryptonPage() {Me.eDKPDCPowerT, Me.eDKPDCCurrentT, Me.eDKPDCVoltageT})
         Me.eDKNDCPower.SelectedIndex = 0
         '
-        'eDKPDCVoltageTT
+        'eDKPDCPowerT
         '
-        Me.eDKPDCVoltageTT.Controls.Add(Me.eDL21)
-        Me.eDKPDCVoltageTT.Controls.Add(Me.DCP_V)
-        Me.eDKPDCVoltageTT.Controls.Add(Me.DCP_V_Unit)
-        Me.eDKPDCVoltageTT.Controls.Add(Me.eDL22)
-        Me.eDKPDCVoltageTT.Controls.Add(Me.DCP_I)
-        Me.eDKPDCVoltageTT.Controls.Add(Me.eDL44)
-        Me.eDKPDCVoltageTT.Controls.Add(Me.KryptonLabel14)
-        Me.eDKPDCVoltageTT.Name = "eDKPDCVoltageTT"
-        Me.eDKPDCVoltageTT.Text = "Power"
+        Me.eDKPDCPowerT.Controls.Add(Me.eDL21)
+        Me.eDKPDCPowerT.Controls.Add(Me.DCP_V)
+        Me.eDKPDCPowerT.Controls.Add(Me.DCP_V_Unit)
+        Me.eDKPDCPowerT.Controls.Add(Me.eDL22)
+        Me.eDKPDCPowerT.Controls.Add(Me.DCP_I)
+        Me.eDKPDCPowerT.Controls.Add(Me.eDL44)
+        Me.eDKPDCPowerT.Controls.Add(Me.KryptonLabel14)
+        Me.eDKPDCPowerT.Name = "eDKPDCPowerT"
+        Me.eDKPDCPowerT.Text = "Power"
         '
         'eDKPDCCurrentT
         '
@@ -1127,12 +1127,12 @@ Partial Class eDACDCPowerCalculatorF
     Friend WithEvents eDKPACPower As ComponentFactory.Krypton.Navigator.KryptonPage
     Friend WithEvents eDKNACPower As ComponentFactory.Krypton.Navigator.KryptonNavigator
     Friend WithEvents eDACPowerTT As ComponentFactory.Krypton.Navigator.KryptonPage
-    Friend WithEvents eDKPACCurentT As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents eDKPACCurrentT As ComponentFactory.Krypton.Navigator.KryptonPage
     Friend WithEvents eDKPACPFT As ComponentFactory.Krypton.Navigator.KryptonPage
     Friend WithEvents eDKPACVoltageT As ComponentFactory.Krypton.Navigator.KryptonPage
     Friend WithEvents eDKPDCPower As ComponentFactory.Krypton.Navigator.KryptonPage
     Friend WithEvents eDKNDCPower As ComponentFactory.Krypton.Navigator.KryptonNavigator
-    Friend WithEvents eDKPDCVoltageTT As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents eDKPDCPowerT As ComponentFactory.Krypton.Navigator.KryptonPage
     Friend WithEvents eDKPDCCurrentT As ComponentFactory.Krypton.Navigator.KryptonPage
     Friend WithEvents eDKPDCVoltageT As ComponentFactory.Krypton.Navigator.KryptonPage
     Friend WithEvents eDL1 As ComponentFactory.Krypton.Toolkit.KryptonLabel

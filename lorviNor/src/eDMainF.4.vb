@@ -144,7 +144,7 @@ Partial Public Class eDMainF
         eDNIconTray.Visible = False
     End Sub
 
-    Private Sub eDKRGBChangePassWordB_Click(sender As System.Object, e As System.EventArgs) Handles eDKRGBLogInManagerB.Click
+    Private Sub eDKRGBLogInManagerB_Click(sender As System.Object, e As System.EventArgs) Handles eDKRGBLogInManagerB.Click
 
     End Sub
 

@@ -147,7 +147,7 @@ Partial Public Class eDMainF
                 eDMainPanel.Controls.Add(eDKProjectPanelGAF.eDKDWPanelGA)
                 ' Records which view is open, so closing knows which control to remove and whether
                 ' to offer a save.
-                eDPanelOrCubicleOpem = "PanelGA"
+                eDPanelOrCubicleOpen = "PanelGA"
                 eDKProjectPanelGAF.eDKDWPanelGA.BringToFront()
                 eDMainNavigator.NavigatorMode = NavigatorMode.Panel
         End Select
@@ -234,7 +234,7 @@ Partial Public Class eDMainF
     ''' removed without any prompt.
     ''' </summary>
     Private Sub eDKRGBClose_Click(sender As Object, e As EventArgs) Handles eDKQAClose.Click, eDKCMClose.Click
-        If eDPanelOrCubicleOpem = "PanelGA" Then
+        If eDPanelOrCubicleOpen = "PanelGA" Then
             If eDKProjectPanelGAF.eDKDWPanelGA.Tag = "*" Then
                 If dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Drawing Is Modified. Save && Exit...?", MessageBoxIcon.Information,
                    "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox",
@@ -243,7 +243,7 @@ Partial Public Class eDMainF
                 End If
             End If
             eDMainPanel.Controls.Remove(eDKProjectPanelGAF.eDKDWPanelGA)
-        ElseIf eDPanelOrCubicleOpem = "CubicleGA" Then
+        ElseIf eDPanelOrCubicleOpen = "CubicleGA" Then
             eDMainPanel.Controls.Remove(eDCubicleLibraryF.eDKDWCubicleGA)
         End If
         If eDKRibbon.MinimizedMode Then eDKRibbon.MinimizedMode = False
@@ -346,7 +346,7 @@ Partial Public Class eDMainF
         eDKRibbon.MinimizedMode = True
         eDCubicleLibraryF.eDCubicleLibraryF_Load()
         eDMainPanel.Controls.Add(eDCubicleLibraryF.eDKDWCubicleGA)
-        eDPanelOrCubicleOpem = "CubicleGA"
+        eDPanelOrCubicleOpen = "CubicleGA"
         eDCubicleLibraryF.eDKDWCubicleGA.BringToFront()
         eDMainNavigator.NavigatorMode = NavigatorMode.Panel
         ' Cubicle library maintenance has no project file, so the project name is cleared.

@@ -46,7 +46,7 @@ Partial Public Class eDMainF
     ''' This starts as an empty string rather than Nothing, so string members can be called on it
     ''' before it is first set.
     ''' </summary>
-    Dim eDPanelOrCubicleOpem As String = ""
+    Dim eDPanelOrCubicleOpen As String = ""
 
     ''' <summary>
     ''' InitializeComponent must stay the first call here. Every WithEvents control below is Nothing

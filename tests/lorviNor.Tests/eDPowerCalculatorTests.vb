@@ -33,7 +33,7 @@ Public Class eDPowerCalculatorTests
                Sub(f)
                    Assert.Equal("AC Power (Watt) = 1840", Calc(f, f.ACP_V, 230, f.ACP_I, 10, f.ACP_PF, 0.8))
                    Assert.Equal("AC Power (KW) = 5.750409", Calc(f, f.ACP_PH, 1, f.ACP_V, 0.415, f.ACP_V_Unit, 1))
-                   f.eDKNACPower.SelectedPage = f.eDKPACCurentT
+                   f.eDKNACPower.SelectedPage = f.eDKPACCurrentT
                    Assert.Equal("AC Current (Amp) = 17.39", Calc(f, f.ACI_PH, 1, f.ACI_V, 415, f.ACI_P, 10000, f.ACI_PF, 0.8))
                    Assert.Equal("AC Current (Amp) = 17.39", Calc(f, f.ACI_V, 0.415, f.ACI_V_Unit, 1))
                    Assert.Equal("AC Current (Amp) = 17.39", Calc(f, f.ACI_P, 10, f.ACI_P_Unit, 1))
