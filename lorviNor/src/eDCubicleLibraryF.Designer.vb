@@ -35,9 +35,9 @@ Partial Class eDCubicleLibraryF
         Me.eDBOMDeleteRows = New System.Windows.Forms.ToolStripMenuItem()
         Me.eDSpreadSheet = New unvell.ReoGrid.ReoGridControl()
         Me.eDDummy = New DevComponents.DotNetBar.ButtonX()
-        Me.eDCubicalPanel = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
+        Me.eDCubiclePanel = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
         Me.eDCubicleOpenBSB = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
-        Me.eDCubicalTable = New DevComponents.DotNetBar.PanelEx()
+        Me.eDCubicleTable = New DevComponents.DotNetBar.PanelEx()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.eDCubicleNameListDG = New DevComponents.DotNetBar.Controls.DataGridViewX()
         Me.eDCubicleNameGD = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -73,7 +73,7 @@ Partial Class eDCubicleLibraryF
         Me.eDPriceNode = New Aga.Controls.Tree.NodeControls.NodeIntegerTextBox()
         Me.eDFeederParentNameNode = New Aga.Controls.Tree.NodeControls.NodeTextBox()
         Me.T2 = New DevComponents.DotNetBar.Controls.TextBoxX()
-        Me.eDCubicalFlyout = New DevComponents.DotNetBar.Controls.Flyout(Me.components)
+        Me.eDCubicleFlyout = New DevComponents.DotNetBar.Controls.Flyout(Me.components)
         Me.DummyB = New DevComponents.DotNetBar.ButtonItem()
         Me.eDKDWCubicleGA = New ComponentFactory.Krypton.Navigator.KryptonNavigator()
         Me.eDCubicleName = New ComponentFactory.Krypton.Navigator.ButtonSpecNavigator()
@@ -96,11 +96,11 @@ Partial Class eDCubicleLibraryF
         Me.eDBOM.Panel.SuspendLayout()
         Me.eDBOM.SuspendLayout()
         Me.eDKCMSpreadSheet.SuspendLayout()
-        CType(Me.eDCubicalPanel, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.eDCubicalPanel.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.eDCubicalPanel.Panel.SuspendLayout()
-        Me.eDCubicalPanel.SuspendLayout()
-        Me.eDCubicalTable.SuspendLayout()
+        CType(Me.eDCubiclePanel, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.eDCubiclePanel.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.eDCubiclePanel.Panel.SuspendLayout()
+        Me.eDCubiclePanel.SuspendLayout()
+        Me.eDCubicleTable.SuspendLayout()
         Me.TableLayoutPanel1.SuspendLayout()
         CType(Me.eDCubicleNameListDG, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.eDKCMCubicleList.SuspendLayout()
@@ -291,37 +291,37 @@ Partial Class eDCubicleLibraryF
         Me.eDDummy.TabIndex = 10270
         Me.eDDummy.Text = "Dummy"
         '
-        'eDCubicalPanel
+        'eDCubiclePanel
         '
-        Me.eDCubicalPanel.AllowButtonSpecToolTips = True
-        Me.eDCubicalPanel.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.eDCubicleOpenBSB})
-        Me.eDCubicalPanel.Dock = System.Windows.Forms.DockStyle.Left
-        Me.eDCubicalPanel.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.PanelAlternate
-        Me.eDCubicalPanel.HeaderVisibleSecondary = False
-        Me.eDCubicalPanel.Location = New System.Drawing.Point(0, 0)
-        Me.eDCubicalPanel.Name = "eDCubicalPanel"
+        Me.eDCubiclePanel.AllowButtonSpecToolTips = True
+        Me.eDCubiclePanel.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.eDCubicleOpenBSB})
+        Me.eDCubiclePanel.Dock = System.Windows.Forms.DockStyle.Left
+        Me.eDCubiclePanel.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.PanelAlternate
+        Me.eDCubiclePanel.HeaderVisibleSecondary = False
+        Me.eDCubiclePanel.Location = New System.Drawing.Point(0, 0)
+        Me.eDCubiclePanel.Name = "eDCubiclePanel"
         '
-        'eDCubicalPanel.Panel
+        'eDCubiclePanel.Panel
         '
-        Me.eDCubicalPanel.Panel.Controls.Add(Me.eDCubicalTable)
-        Me.eDCubicalPanel.Size = New System.Drawing.Size(268, 624)
-        Me.eDCubicalPanel.StateCommon.HeaderPrimary.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.eDCubicalPanel.StateNormal.HeaderPrimary.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.eDCubiclePanel.Panel.Controls.Add(Me.eDCubicleTable)
+        Me.eDCubiclePanel.Size = New System.Drawing.Size(268, 624)
+        Me.eDCubiclePanel.StateCommon.HeaderPrimary.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.eDCubiclePanel.StateNormal.HeaderPrimary.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
-        Me.eDCubicalPanel.StateNormal.HeaderPrimary.Border.Rounding = 0
-        Me.eDCubicalPanel.StateNormal.HeaderPrimary.Border.Width = 1
-        Me.eDCubicalPanel.StateNormal.HeaderPrimary.Content.LongText.Color1 = System.Drawing.Color.Blue
-        Me.eDCubicalPanel.StateNormal.HeaderPrimary.Content.LongText.Color2 = System.Drawing.Color.Blue
-        Me.eDCubicalPanel.StateNormal.HeaderPrimary.Content.LongText.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.eDCubicalPanel.StateNormal.HeaderPrimary.Content.ShortText.Color1 = System.Drawing.Color.Blue
-        Me.eDCubicalPanel.StateNormal.HeaderPrimary.Content.ShortText.Color2 = System.Drawing.Color.Blue
-        Me.eDCubicalPanel.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.eDCubicalPanel.TabIndex = 10268
-        Me.eDCubicalPanel.Tag = ""
-        Me.eDCubicalPanel.ValuesPrimary.Heading = "Cubicle Data"
-        Me.eDCubicalPanel.ValuesPrimary.Image = CType(resources.GetObject("eDCubicalPanel.ValuesPrimary.Image"), System.Drawing.Image)
-        Me.eDCubicalPanel.ValuesSecondary.Heading = ""
+        Me.eDCubiclePanel.StateNormal.HeaderPrimary.Border.Rounding = 0
+        Me.eDCubiclePanel.StateNormal.HeaderPrimary.Border.Width = 1
+        Me.eDCubiclePanel.StateNormal.HeaderPrimary.Content.LongText.Color1 = System.Drawing.Color.Blue
+        Me.eDCubiclePanel.StateNormal.HeaderPrimary.Content.LongText.Color2 = System.Drawing.Color.Blue
+        Me.eDCubiclePanel.StateNormal.HeaderPrimary.Content.LongText.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.eDCubiclePanel.StateNormal.HeaderPrimary.Content.ShortText.Color1 = System.Drawing.Color.Blue
+        Me.eDCubiclePanel.StateNormal.HeaderPrimary.Content.ShortText.Color2 = System.Drawing.Color.Blue
+        Me.eDCubiclePanel.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.eDCubiclePanel.TabIndex = 10268
+        Me.eDCubiclePanel.Tag = ""
+        Me.eDCubiclePanel.ValuesPrimary.Heading = "Cubicle Data"
+        Me.eDCubiclePanel.ValuesPrimary.Image = CType(resources.GetObject("eDCubiclePanel.ValuesPrimary.Image"), System.Drawing.Image)
+        Me.eDCubiclePanel.ValuesSecondary.Heading = ""
         '
         'eDCubicleOpenBSB
         '
@@ -331,23 +331,23 @@ Partial Class eDCubicleLibraryF
         Me.eDCubicleOpenBSB.UniqueName = "A99E1211A26C4FE67EB6F37BF5913B87"
         Me.eDCubicleOpenBSB.Visible = False
         '
-        'eDCubicalTable
+        'eDCubicleTable
         '
-        Me.eDCubicalTable.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.eDCubicalTable.Controls.Add(Me.TableLayoutPanel1)
-        Me.eDCubicalTable.DisabledBackColor = System.Drawing.Color.Empty
-        Me.eDCubicalTable.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.eDCubicalTable.Location = New System.Drawing.Point(0, 0)
-        Me.eDCubicalTable.Name = "eDCubicalTable"
-        Me.eDCubicalTable.Size = New System.Drawing.Size(266, 595)
-        Me.eDCubicalTable.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.eDCubicalTable.Style.BackColor1.Color = System.Drawing.Color.White
-        Me.eDCubicalTable.Style.BackColor2.Color = System.Drawing.Color.White
-        Me.eDCubicalTable.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.eDCubicalTable.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.eDCubicalTable.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.eDCubicalTable.Style.GradientAngle = 90
-        Me.eDCubicalTable.TabIndex = 10245
+        Me.eDCubicleTable.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.eDCubicleTable.Controls.Add(Me.TableLayoutPanel1)
+        Me.eDCubicleTable.DisabledBackColor = System.Drawing.Color.Empty
+        Me.eDCubicleTable.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.eDCubicleTable.Location = New System.Drawing.Point(0, 0)
+        Me.eDCubicleTable.Name = "eDCubicleTable"
+        Me.eDCubicleTable.Size = New System.Drawing.Size(266, 595)
+        Me.eDCubicleTable.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.eDCubicleTable.Style.BackColor1.Color = System.Drawing.Color.White
+        Me.eDCubicleTable.Style.BackColor2.Color = System.Drawing.Color.White
+        Me.eDCubicleTable.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.eDCubicleTable.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.eDCubicleTable.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.eDCubicleTable.Style.GradientAngle = 90
+        Me.eDCubicleTable.TabIndex = 10245
         '
         'TableLayoutPanel1
         '
@@ -709,12 +709,12 @@ Partial Class eDCubicleLibraryF
         Me.T2.Size = New System.Drawing.Size(747, 21)
         Me.T2.TabIndex = 10221
         '
-        'eDCubicalFlyout
+        'eDCubicleFlyout
         '
-        Me.eDCubicalFlyout.DisplayMode = DevComponents.DotNetBar.Controls.eFlyoutDisplayMode.Manual
-        Me.eDCubicalFlyout.DropShadow = False
-        Me.eDCubicalFlyout.PointerSide = DevComponents.DotNetBar.Controls.ePointerSide.Left
-        Me.eDCubicalFlyout.TargetControl = Me.eDDummy
+        Me.eDCubicleFlyout.DisplayMode = DevComponents.DotNetBar.Controls.eFlyoutDisplayMode.Manual
+        Me.eDCubicleFlyout.DropShadow = False
+        Me.eDCubicleFlyout.PointerSide = DevComponents.DotNetBar.Controls.ePointerSide.Left
+        Me.eDCubicleFlyout.TargetControl = Me.eDDummy
         '
         'DummyB
         '
@@ -883,7 +883,7 @@ Partial Class eDCubicleLibraryF
         Me.eDSHOWB.AutoHiddenSlideSize = New System.Drawing.Size(200, 200)
         Me.eDSHOWB.Controls.Add(Me.eDSpreadSheetShow)
         Me.eDSHOWB.Controls.Add(Me.eDDrawingPanelShow)
-        Me.eDSHOWB.Controls.Add(Me.eDCubicalPanel)
+        Me.eDSHOWB.Controls.Add(Me.eDCubiclePanel)
         Me.eDSHOWB.Flags = 65534
         Me.eDSHOWB.ImageSmall = CType(resources.GetObject("eDSHOWB.ImageSmall"), System.Drawing.Image)
         Me.eDSHOWB.LastVisibleSet = True
@@ -978,11 +978,11 @@ Partial Class eDCubicleLibraryF
         Me.eDBOM.ResumeLayout(False)
         Me.eDKCMSpreadSheet.ResumeLayout(False)
         Me.eDKCMSpreadSheet.PerformLayout()
-        CType(Me.eDCubicalPanel.Panel, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.eDCubicalPanel.Panel.ResumeLayout(False)
-        CType(Me.eDCubicalPanel, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.eDCubicalPanel.ResumeLayout(False)
-        Me.eDCubicalTable.ResumeLayout(False)
+        CType(Me.eDCubiclePanel.Panel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.eDCubiclePanel.Panel.ResumeLayout(False)
+        CType(Me.eDCubiclePanel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.eDCubiclePanel.ResumeLayout(False)
+        Me.eDCubicleTable.ResumeLayout(False)
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()
         CType(Me.eDCubicleNameListDG, System.ComponentModel.ISupportInitialize).EndInit()

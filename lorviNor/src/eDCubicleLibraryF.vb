@@ -77,9 +77,9 @@ Partial Public Class eDCubicleLibraryF
     Friend WithEvents eDFeederParentNameTC As Aga.Controls.Tree.TreeColumn
     Friend WithEvents eDFeederParentNameNode As Aga.Controls.Tree.NodeControls.NodeTextBox
     Friend WithEvents T2 As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents eDCubicalTable As DevComponents.DotNetBar.PanelEx
-    Friend WithEvents eDCubicalFlyout As DevComponents.DotNetBar.Controls.Flyout
-    Friend WithEvents eDCubicalPanel As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents eDCubicleTable As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents eDCubicleFlyout As DevComponents.DotNetBar.Controls.Flyout
+    Friend WithEvents eDCubiclePanel As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
     Friend WithEvents eDBOM As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
     Friend WithEvents KryptonLabel5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents eDCubicleCategoryT As DevComponents.DotNetBar.Controls.ComboBoxEx

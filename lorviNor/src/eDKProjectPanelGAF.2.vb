@@ -7,7 +7,7 @@ Partial Public Class eDKProjectPanelGAF
 
     Private WithEvents PanelIDT As DevComponents.DotNetBar.Controls.TextBoxX
 
-#Region "Panel Calculation & Editing"
+#Region "Panel Editing"
 
     ''' <summary>
     ''' Opens the panel selected in the list: the drawing goes into the pad and the BOM into
@@ -93,8 +93,8 @@ Partial Public Class eDKProjectPanelGAF
 
                         eDPanelBOMDG.Rows.Clear()
                         eDArrangeExcel(1, "PanelGA")
-                        eDDrawingByteData = dradaRioRecordRow(0).Item("Panel BOM")
-                        File.WriteAllBytes(dradaRioDefaultProgramDir + "\eDPanelGATemp.xlsx", eDDrawingByteData)
+                        eDSpreadsheetByteData = dradaRioRecordRow(0).Item("Panel BOM")
+                        File.WriteAllBytes(dradaRioDefaultProgramDir + "\eDPanelGATemp.xlsx", eDSpreadsheetByteData)
 
                         If System.IO.File.Exists(dradaRioDefaultProgramDir + "\eDPanelGATemp.xlsx") Then
 
@@ -198,7 +198,7 @@ Partial Public Class eDKProjectPanelGAF
                 dradaRioDataTableStore(dradaRioProjectPanelGATable, dradaRioProjectPanelGAMDBConnection)
                 dradaRioProjectPanelGATable = dradaRioDataTableRead("Panel GA", dradaRioProjectPanelGAMDBConnection)
 
-                eDProjectCalculationRetrieve()
+                eDProjectPanelListRetrieve()
                 eDPanelListFlyout.Show()
 
                 eDKDWPanelGA.Tag = "*"
@@ -310,7 +310,7 @@ Partial Public Class eDKProjectPanelGAF
             dradaRioDataTableStore(dradaRioProjectPanelGATable, dradaRioProjectPanelGAMDBConnection)
             dradaRioProjectPanelGATable = dradaRioDataTableRead("Panel GA", dradaRioProjectPanelGAMDBConnection)
 
-            eDProjectCalculationRetrieve()
+            eDProjectPanelListRetrieve()
 
             ' The unsaved mark is cleared only after the store has run.
             eDKDWPanelGA.Tag = ""
@@ -346,7 +346,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' Exports the BOM as stored in the database to a chosen .xlsx file. Edits in the grid that
     ''' have not been saved are not included.
     ''' </summary>
-    Private Sub eDExportToExcelB_Click(sender As System.Object, e As System.EventArgs) Handles ExportToExcelPanelB.Click
+    Private Sub ExportToExcelPanelB_Click(sender As System.Object, e As System.EventArgs) Handles ExportToExcelPanelB.Click
 
         'No Database Table Data
 
@@ -373,10 +373,10 @@ Partial Public Class eDKProjectPanelGAF
 
                     Try
 
-                        eDDrawingByteData = dradaRioRecordRow(0).Item("Panel BOM")
+                        eDSpreadsheetByteData = dradaRioRecordRow(0).Item("Panel BOM")
                         ' The target path is taken from eDMainF.eDOpenDlg.Tag after the dialog
                         ' returns.
-                        File.WriteAllBytes(eDMainF.eDOpenDlg.Tag, eDDrawingByteData)
+                        File.WriteAllBytes(eDMainF.eDOpenDlg.Tag, eDSpreadsheetByteData)
 
                         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Panel Material (BOM) Data Is Saved Successfully", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton",
                                            "NoCommandButton", "NoCheckBox", False, Nothing, eDMainF.eDOpenDlg.Tag, MessageBoxIcon.Information)

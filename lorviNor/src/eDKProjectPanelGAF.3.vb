@@ -29,7 +29,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' <summary>
     ''' Writes the panel's stored drawing bytes unchanged to a file the user picks.
     ''' </summary>
-    Private Sub eDExportToDWGB_Click(sender As Object, e As EventArgs) Handles ExportToDWGPanelB.Click
+    Private Sub ExportToDWGPanelB_Click(sender As Object, e As EventArgs) Handles ExportToDWGPanelB.Click
         If ProjectPanelListDG.SelectedRows.Count <= 0 Then
             eDPanelGlobal.dradaRioTaskDLG(eDPanelGlobal.dradaRioErrorMsgHeader(2), "Select Panel ID", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)
             Exit Sub
@@ -63,7 +63,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' </summary>
     Private Sub eDInsertCubicleB_Click(sender As Object, e As EventArgs) Handles eDInsertCubicleB.Click
         eDKDWPanelGA.SelectedPage = eDDRGB
-        Dim eDCubicleSelectForServer As String
+        Dim eDSelectedCubicleName As String
         Dim iCount As Integer
         Dim i As Integer
         If eDCubicleIDT.Text = "" Then
@@ -85,9 +85,9 @@ Partial Public Class eDKProjectPanelGAF
             eDPanelGlobal.dradaRioTaskDLG(eDPanelGlobal.dradaRioErrorMsgHeader(3), "Select Cubicle To Add", MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Error)
             Exit Sub
         End If
-        eDCubicleSelectForServer = eDCubicleNameListDG.SelectedRows(0).Cells("eDCubicleNameGD").Value
+        eDSelectedCubicleName = eDCubicleNameListDG.SelectedRows(0).Cells("eDCubicleNameGD").Value
         ' Only the first row found for the cubicle name is used.
-        eDPanelGlobal.dradaRioRecordRow = eDPanelGlobal.dradaRioPanelCubicleTable.Select("[Cubicle Name]='" & Replace(eDCubicleSelectForServer, "'", "''") & "'")
+        eDPanelGlobal.dradaRioRecordRow = eDPanelGlobal.dradaRioPanelCubicleTable.Select("[Cubicle Name]='" & Replace(eDSelectedCubicleName, "'", "''") & "'")
         If Enumerable.Count(eDPanelGlobal.dradaRioRecordRow) > 0 Then
             If IsDBNull(eDPanelGlobal.dradaRioRecordRow(0).Item("Cubicle Image")) = False Then
                 Try
@@ -166,18 +166,18 @@ Partial Public Class eDKProjectPanelGAF
     End Sub
 #End Region
 #Region "Create Cubicle Blocks In Drawing"
-    Private Sub eDCreateCubicleBlocksInDrawing(ByVal eDString As String)
-        eDDrawingPad.eDBBlock = Lcad.DrwGetObjectByName(eDDrawingPad.eDBDraw, 10, eDString)
+    Private Sub eDCreateCubicleBlocksInDrawing(ByVal eDBlockName As String)
+        eDDrawingPad.eDBBlock = Lcad.DrwGetObjectByName(eDDrawingPad.eDBDraw, 10, eDBlockName)
         Call eDBlockScale(eDDrawingPad.eDBBlock)
         Call Lcad.BlockSelectEnt(eDDrawingPad.eDBBlock, eDDrawingPad.eDBBlock, -1)
         Call Lcad.PropPutHandle(0, 5531, eDDrawingPad.eDBBlock)
         ' Both branches close the flyout before running the insert command. Otherwise the command
         ' runs once per unit of quantity.
         If eDCubicleQtyT.Value = 1 Then
-            eDCubicalFlyout.Close()
+            eDCubicleFlyout.Close()
             Call Lcad.WndExeCommand(eDDrawingPad.eDBWind, 216, 2)
         Else
-            eDCubicalFlyout.Close()
+            eDCubicleFlyout.Close()
             ' With a Double counter the loop runs for 0, 1, ... up to Value - 1. A quantity of 3
             ' inserts three times, and a quantity of 0 inserts nothing.
             For iCount As Double = 0 To eDCubicleQtyT.Value - 1
@@ -196,8 +196,8 @@ Partial Public Class eDKProjectPanelGAF
     Private Sub eDBlockScale(ByVal eDBBlock As IntPtr)
         Dim eDLScale As Double
         Dim eDHScale As Double
-        Dim eDCubicleLengthTemp As Double
-        Dim eDCubicleHeightTemp As Double
+        Dim eDLengthRatio As Double
+        Dim eDHeightRatio As Double
         eDLScale = Lcad.PropGetFloat(eDBBlock, 4801)
         eDHScale = Lcad.PropGetFloat(eDBBlock, 4802)
         eDCDExistingL.Value = Lcad.PropGetFloat(eDBBlock, 4837)
@@ -211,12 +211,12 @@ Partial Public Class eDKProjectPanelGAF
         ' read.
         eDPopUpForm.ShowDialog(Me)
         If eDCubicleDimensionChange = True Then
-            eDCubicleLengthTemp = eDCDNewL.Value / eDCDExistingL.Value
-            eDCubicleHeightTemp = eDCDNewH.Value / eDCDExistingH.Value
-            If eDCubicleLengthTemp < eDCubicleHeightTemp Then
-                Call Lcad.BlockScale(eDBBlock, eDLScale, eDHScale, eDCubicleHeightTemp, -1)
+            eDLengthRatio = eDCDNewL.Value / eDCDExistingL.Value
+            eDHeightRatio = eDCDNewH.Value / eDCDExistingH.Value
+            If eDLengthRatio < eDHeightRatio Then
+                Call Lcad.BlockScale(eDBBlock, eDLScale, eDHScale, eDHeightRatio, -1)
             Else
-                Call Lcad.BlockScale(eDBBlock, eDLScale, eDHScale, eDCubicleLengthTemp, -1)
+                Call Lcad.BlockScale(eDBBlock, eDLScale, eDHScale, eDLengthRatio, -1)
             End If
         End If
     End Sub
@@ -251,24 +251,24 @@ Partial Public Class eDKProjectPanelGAF
 
     End Sub
 #End Region
-#Region "Cubical Library Flyout"
-    Private Sub eDCubicleLibHG_Click(sender As Object, e As EventArgs) Handles eDCubicleLibraryB.Click
-        eDCubicalFlyout.Show()
+#Region "Cubicle Library Flyout"
+    Private Sub eDCubicleLibraryB_Click(sender As Object, e As EventArgs) Handles eDCubicleLibraryB.Click
+        eDCubicleFlyout.Show()
     End Sub
-    Private Sub eDCubicalFlyPanelClose_Click(sender As Object, e As EventArgs) Handles eDCubicalFlyPanelClose.Click
-        eDCubicalFlyout.Close()
+    Private Sub eDCubicleFlyPanelClose_Click(sender As Object, e As EventArgs) Handles eDCubicleFlyPanelClose.Click
+        eDCubicleFlyout.Close()
     End Sub
 #End Region
 #Region "Panel List Flyout"
-    Private Sub eDPanelListB_Click(sender As Object, e As EventArgs) Handles eDPanelOpenB.Click
+    Private Sub eDPanelOpenB_Click(sender As Object, e As EventArgs) Handles eDPanelOpenB.Click
         eDPanelListFlyout.Show()
     End Sub
-    Private Sub eDPanelListFlyPanelClose_Click(sender As Object, e As EventArgs) Handles eDCancelPanelB.Click
+    Private Sub eDCancelPanelB_Click(sender As Object, e As EventArgs) Handles eDCancelPanelB.Click
         eDPanelListFlyout.Close()
     End Sub
 #End Region
-#Region "Cubicle Catagory Select Index Changed"
-    Private Sub FeederCatagoryT_SelectedIndexChanged(sender As Object, e As EventArgs) Handles eDCubicleCategoryT.SelectedIndexChanged
+#Region "Cubicle Category Select Index Changed"
+    Private Sub eDCubicleCategoryT_SelectedIndexChanged(sender As Object, e As EventArgs) Handles eDCubicleCategoryT.SelectedIndexChanged
         Dim eDRecordCount As Integer
         If eDCubicleCategoryT.Text = "" Then Exit Sub
         eDPanelGlobal.dradaRioRecordRow = eDPanelGlobal.dradaRioPanelCubicleTable.Select("[Cubicle Category]='" & Replace(eDCubicleCategoryT.Text, "'", "''") & "'")
@@ -305,7 +305,7 @@ Partial Public Class eDKProjectPanelGAF
             Next
         End If
     End Sub
-    Private Sub eDBOMFlyPanelDeleteRows_Click(sender As Object, e As EventArgs) Handles eDBOMDeleteAllRows.Click
+    Private Sub eDBOMDeleteAllRows_Click(sender As Object, e As EventArgs) Handles eDBOMDeleteAllRows.Click
         If eDPanelGlobal.dradaRioTaskDLG(eDPanelGlobal.dradaRioErrorMsgHeader(8), "Delete All Rows ?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             eDPanelBOMDG.Rows.Clear()
         End If
@@ -341,7 +341,6 @@ Partial Public Class eDKProjectPanelGAF
     ''' </summary>
     Private Sub eDBOMPasteFromExcel_Click(sender As Object, e As EventArgs) Handles eDBOMPasteFromExcel.Click
         Try
-            Dim eDStr As String
             Dim eDCellRows() As String
             Dim eDcellCols() As String
             Dim eDcellRowCount As Integer
@@ -349,16 +348,15 @@ Partial Public Class eDKProjectPanelGAF
             Dim eDLoadRowCount As Integer
             Dim eDRowAddColIndex As Integer
 
-            eDStr = Clipboard.GetText
-            eDCellRows = eDStr.Split(vbCrLf.ToCharArray)
+            eDCellRows = Clipboard.GetText.Split(vbCrLf.ToCharArray)
             For eDcellRowCount = 0 To eDCellRows.Length - 1
                 If eDCellRows(eDcellRowCount) <> "" Then
                     eDcellCols = eDCellRows(eDcellRowCount).Split(vbTab)
                     eDcellColCount = eDRowAddColIndex
-                    For eDcellRowTempCount As Integer = 0 To eDcellCols.Length - 1
+                    For eDcellColIndex As Integer = 0 To eDcellCols.Length - 1
                         If eDcellColCount > eDPanelBOMDG.ColumnCount - 1 Then Exit For
                         If eDLoadRowCount > eDPanelBOMDG.Rows.Count - 1 Then Exit Sub
-                        eDPanelBOMDG.Rows(eDLoadRowCount).Cells(eDcellColCount).Value = eDcellCols(eDcellRowTempCount)
+                        eDPanelBOMDG.Rows(eDLoadRowCount).Cells(eDcellColCount).Value = eDcellCols(eDcellColIndex)
                         eDcellColCount = eDcellColCount + 1
                     Next
                     eDLoadRowCount = eDLoadRowCount + 1
@@ -375,19 +373,19 @@ Partial Public Class eDKProjectPanelGAF
     ''' </summary>
     Private Sub eDPanelBOMDG_ViewCellFormatting(sender As Object, e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles eDPanelBOMDG.ViewCellFormatting
         If TypeOf e.CellElement Is Telerik.WinControls.UI.GridHeaderCellElement Then
-            CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawBorder = True
-            CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-            CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).GradientStyle = Telerik.WinControls.GradientStyles.Solid
-            CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.LightGray
-            CType(e.CellElement, Telerik.WinControls.VisualElement).ForeColor = Color.Maroon
-            CType(e.CellElement, Telerik.WinControls.VisualElement).Font = New Font("Tahoma", 11, FontStyle.Bold)
+            e.CellElement.DrawBorder = True
+            e.CellElement.DrawFill = True
+            e.CellElement.GradientStyle = Telerik.WinControls.GradientStyles.Solid
+            e.CellElement.BackColor = Color.LightGray
+            e.CellElement.ForeColor = Color.Maroon
+            e.CellElement.Font = New Font("Tahoma", 11, FontStyle.Bold)
         Else
-            CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawBorder = True
-            CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-            CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).GradientStyle = Telerik.WinControls.GradientStyles.Solid
-            CType(e.CellElement, Telerik.WinControls.VisualElement).BackColor = Color.White
-            CType(e.CellElement, Telerik.WinControls.VisualElement).ForeColor = Color.Blue
-            CType(e.CellElement, Telerik.WinControls.VisualElement).Font = New Font("Tahoma", 10, FontStyle.Regular)
+            e.CellElement.DrawBorder = True
+            e.CellElement.DrawFill = True
+            e.CellElement.GradientStyle = Telerik.WinControls.GradientStyles.Solid
+            e.CellElement.BackColor = Color.White
+            e.CellElement.ForeColor = Color.Blue
+            e.CellElement.Font = New Font("Tahoma", 10, FontStyle.Regular)
         End If
 
     End Sub

@@ -11,7 +11,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' scale pop-up. The form lives on between projects, so each step can run again.
     ''' </summary>
     Public Sub eDKWPanel_Load()
-        eDProjectCalculationRetrieve()
+        eDProjectPanelListRetrieve()
         If Not eDDrawingPanel.Controls.Contains(eDDrawingPad) Then
             eDDrawingPanel.Controls.Add(eDDrawingPad)
             AddHandler eDDrawingPad.eDBlockDeleted, AddressOf eDDeletedCubicleBlockLocal
@@ -34,7 +34,7 @@ Partial Public Class eDKProjectPanelGAF
     ''' <summary>
     ''' Lists the project's panels, one row a panel.
     ''' </summary>
-    Private Sub eDProjectCalculationRetrieve()
+    Private Sub eDProjectPanelListRetrieve()
         ProjectPanelListDG.Rows.Clear()
         For Each eDPanelRow As DataRow In dradaRioProjectPanelGATable.Rows
             ProjectPanelListDG.Rows.Add(eDPanelRow("Panel ID"), eDPanelRow("Design By"), eDPanelRow("Revision No"), eDPanelRow("Revision Date"))
@@ -65,7 +65,7 @@ Partial Public Class eDKProjectPanelGAF
         eDPanelSaveB.Visible = False
         eDPanelEditCancelB.Visible = False
         eDCubicleLibraryB.Visible = False
-        eDCubicalFlyout.Close()
+        eDCubicleFlyout.Close()
         eDKDWPanelGA.SelectedPage = eDDRGB
         eDPanelListFlyout.Show()
     End Sub
@@ -96,7 +96,7 @@ Partial Public Class eDKProjectPanelGAF
         dradaRioProjectPanelGATable.Rows.Add(eDPanelRow)
         dradaRioDataTableStore(dradaRioProjectPanelGATable, dradaRioProjectPanelGAMDBConnection)
         dradaRioProjectPanelGATable = dradaRioDataTableRead("Panel GA", dradaRioProjectPanelGAMDBConnection)
-        eDProjectCalculationRetrieve()
+        eDProjectPanelListRetrieve()
         PanelIDT.Text = ""
     End Sub
 
@@ -109,7 +109,7 @@ Partial Public Class eDKProjectPanelGAF
         eDMainF.BeginInvoke(New Action(Sub()
                                            If eDKDWPanelGA.Parent IsNot Nothing Then Exit Sub
                                            eDPanelListFlyout.Close()
-                                           eDCubicalFlyout.Close()
+                                           eDCubicleFlyout.Close()
                                        End Sub))
     End Sub
 

@@ -46,7 +46,7 @@ Partial Class eDKProjectPanelGAF
         Me.eDKRGBSaveProject = New ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton()
         Me.eDKRGBSaveAsProject = New ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton()
         Me.eDKRGBCloseProject = New ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton()
-        Me.eDCubicalTable = New DevComponents.DotNetBar.PanelEx()
+        Me.eDCubicleTable = New DevComponents.DotNetBar.PanelEx()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.eDCubicleNameListDG = New DevComponents.DotNetBar.Controls.DataGridViewX()
         Me.eDCubicleNameGD = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -116,10 +116,10 @@ Partial Class eDKProjectPanelGAF
         Me.DesignByDG = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.RevisionNoGD = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.RevisionDateGD = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.eDCubicalFlyout = New DevComponents.DotNetBar.Controls.Flyout(Me.components)
-        Me.eDCubicalFlyPanel = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
+        Me.eDCubicleFlyout = New DevComponents.DotNetBar.Controls.Flyout(Me.components)
+        Me.eDCubicleFlyPanel = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
         Me.eDInsertCubicleB = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
-        Me.eDCubicalFlyPanelClose = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
+        Me.eDCubicleFlyPanelClose = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
         Me.eDDummy = New DevComponents.DotNetBar.ButtonX()
         Me.eDBOM = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
         Me.eDPanelBOMDG = New Telerik.WinControls.UI.RadGridView()
@@ -169,16 +169,16 @@ Partial Class eDKProjectPanelGAF
         Me.eDBOMPanel = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
         Me.eDImgList = New System.Windows.Forms.ImageList(Me.components)
         Me.eDSuperTooltip = New DevComponents.DotNetBar.SuperTooltip()
-        Me.eDCubicalTable.SuspendLayout()
+        Me.eDCubicleTable.SuspendLayout()
         Me.TableLayoutPanel1.SuspendLayout()
         CType(Me.eDCubicleNameListDG, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.eDCubicleQtyT, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RevisionDateT, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ProjectPanelListDG, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.eDCubicalFlyPanel, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.eDCubicalFlyPanel.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.eDCubicalFlyPanel.Panel.SuspendLayout()
-        Me.eDCubicalFlyPanel.SuspendLayout()
+        CType(Me.eDCubicleFlyPanel, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.eDCubicleFlyPanel.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.eDCubicleFlyPanel.Panel.SuspendLayout()
+        Me.eDCubicleFlyPanel.SuspendLayout()
         CType(Me.eDBOM, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.eDBOM.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.eDBOM.Panel.SuspendLayout()
@@ -246,22 +246,22 @@ Partial Class eDKProjectPanelGAF
         Me.eDKRGBCloseProject.ImageLarge = Nothing
         Me.eDKRGBCloseProject.ImageSmall = Nothing
         Me.eDKRGBCloseProject.TextLine1 = "Close Project"
-        'eDCubicalTable
-        Me.eDCubicalTable.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.eDCubicalTable.Controls.Add(Me.TableLayoutPanel1)
-        Me.eDCubicalTable.DisabledBackColor = System.Drawing.Color.Empty
-        Me.eDCubicalTable.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.eDCubicalTable.Location = New System.Drawing.Point(0, 0)
-        Me.eDCubicalTable.Name = "eDCubicalTable"
-        Me.eDCubicalTable.Size = New System.Drawing.Size(266, 521)
-        Me.eDCubicalTable.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.eDCubicalTable.Style.BackColor1.Color = System.Drawing.Color.White
-        Me.eDCubicalTable.Style.BackColor2.Color = System.Drawing.Color.White
-        Me.eDCubicalTable.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.eDCubicalTable.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.eDCubicalTable.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.eDCubicalTable.Style.GradientAngle = 90
-        Me.eDCubicalTable.TabIndex = 10245
+        'eDCubicleTable
+        Me.eDCubicleTable.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.eDCubicleTable.Controls.Add(Me.TableLayoutPanel1)
+        Me.eDCubicleTable.DisabledBackColor = System.Drawing.Color.Empty
+        Me.eDCubicleTable.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.eDCubicleTable.Location = New System.Drawing.Point(0, 0)
+        Me.eDCubicleTable.Name = "eDCubicleTable"
+        Me.eDCubicleTable.Size = New System.Drawing.Size(266, 521)
+        Me.eDCubicleTable.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.eDCubicleTable.Style.BackColor1.Color = System.Drawing.Color.White
+        Me.eDCubicleTable.Style.BackColor2.Color = System.Drawing.Color.White
+        Me.eDCubicleTable.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.eDCubicleTable.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.eDCubicleTable.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.eDCubicleTable.Style.GradientAngle = 90
+        Me.eDCubicleTable.TabIndex = 10245
         'TableLayoutPanel1
         Me.TableLayoutPanel1.BackColor = System.Drawing.Color.White
         Me.TableLayoutPanel1.ColumnCount = 2
@@ -762,38 +762,38 @@ Partial Class eDKProjectPanelGAF
         Me.RevisionDateGD.Name = "RevisionDateGD"
         Me.RevisionDateGD.ReadOnly = True
         Me.RevisionDateGD.Width = 60
-        'eDCubicalFlyout
-        Me.eDCubicalFlyout.Content = Me.eDCubicalFlyPanel
-        Me.eDCubicalFlyout.DisplayMode = DevComponents.DotNetBar.Controls.eFlyoutDisplayMode.Manual
-        Me.eDCubicalFlyout.DropShadow = False
-        Me.eDCubicalFlyout.PointerSide = DevComponents.DotNetBar.Controls.ePointerSide.Left
-        Me.eDCubicalFlyout.TargetControl = Me.eDDummy
-        'eDCubicalFlyPanel
-        Me.eDCubicalFlyPanel.AllowButtonSpecToolTips = True
-        Me.eDCubicalFlyPanel.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.eDInsertCubicleB, Me.eDCubicalFlyPanelClose})
-        Me.eDCubicalFlyPanel.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GridDataCellSheet
-        Me.eDCubicalFlyPanel.HeaderVisibleSecondary = False
-        Me.eDCubicalFlyPanel.Location = New System.Drawing.Point(11, 9)
-        Me.eDCubicalFlyPanel.Name = "eDCubicalFlyPanel"
-        Me.eDCubicalFlyPanel.Panel.Controls.Add(Me.eDCubicalTable)
-        Me.eDCubicalFlyPanel.Size = New System.Drawing.Size(268, 550)
-        Me.eDCubicalFlyPanel.StateCommon.HeaderPrimary.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.eDCubicalFlyPanel.StateNormal.HeaderPrimary.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        'eDCubicleFlyout
+        Me.eDCubicleFlyout.Content = Me.eDCubicleFlyPanel
+        Me.eDCubicleFlyout.DisplayMode = DevComponents.DotNetBar.Controls.eFlyoutDisplayMode.Manual
+        Me.eDCubicleFlyout.DropShadow = False
+        Me.eDCubicleFlyout.PointerSide = DevComponents.DotNetBar.Controls.ePointerSide.Left
+        Me.eDCubicleFlyout.TargetControl = Me.eDDummy
+        'eDCubicleFlyPanel
+        Me.eDCubicleFlyPanel.AllowButtonSpecToolTips = True
+        Me.eDCubicleFlyPanel.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.eDInsertCubicleB, Me.eDCubicleFlyPanelClose})
+        Me.eDCubicleFlyPanel.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GridDataCellSheet
+        Me.eDCubicleFlyPanel.HeaderVisibleSecondary = False
+        Me.eDCubicleFlyPanel.Location = New System.Drawing.Point(11, 9)
+        Me.eDCubicleFlyPanel.Name = "eDCubicleFlyPanel"
+        Me.eDCubicleFlyPanel.Panel.Controls.Add(Me.eDCubicleTable)
+        Me.eDCubicleFlyPanel.Size = New System.Drawing.Size(268, 550)
+        Me.eDCubicleFlyPanel.StateCommon.HeaderPrimary.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.eDCubicleFlyPanel.StateNormal.HeaderPrimary.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
-        Me.eDCubicalFlyPanel.StateNormal.HeaderPrimary.Border.Rounding = 0
-        Me.eDCubicalFlyPanel.StateNormal.HeaderPrimary.Border.Width = 1
-        Me.eDCubicalFlyPanel.StateNormal.HeaderPrimary.Content.LongText.Color1 = System.Drawing.Color.Blue
-        Me.eDCubicalFlyPanel.StateNormal.HeaderPrimary.Content.LongText.Color2 = System.Drawing.Color.Blue
-        Me.eDCubicalFlyPanel.StateNormal.HeaderPrimary.Content.LongText.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.eDCubicalFlyPanel.StateNormal.HeaderPrimary.Content.ShortText.Color1 = System.Drawing.Color.Blue
-        Me.eDCubicalFlyPanel.StateNormal.HeaderPrimary.Content.ShortText.Color2 = System.Drawing.Color.Blue
-        Me.eDCubicalFlyPanel.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.eDCubicalFlyPanel.TabIndex = 10268
-        Me.eDCubicalFlyPanel.Tag = ""
-        Me.eDCubicalFlyPanel.ValuesPrimary.Heading = "Cubicle List"
-        Me.eDCubicalFlyPanel.ValuesPrimary.Image = CType(resources.GetObject("eDCubicalFlyPanel.ValuesPrimary.Image"), System.Drawing.Image)
-        Me.eDCubicalFlyPanel.ValuesSecondary.Heading = ""
+        Me.eDCubicleFlyPanel.StateNormal.HeaderPrimary.Border.Rounding = 0
+        Me.eDCubicleFlyPanel.StateNormal.HeaderPrimary.Border.Width = 1
+        Me.eDCubicleFlyPanel.StateNormal.HeaderPrimary.Content.LongText.Color1 = System.Drawing.Color.Blue
+        Me.eDCubicleFlyPanel.StateNormal.HeaderPrimary.Content.LongText.Color2 = System.Drawing.Color.Blue
+        Me.eDCubicleFlyPanel.StateNormal.HeaderPrimary.Content.LongText.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.eDCubicleFlyPanel.StateNormal.HeaderPrimary.Content.ShortText.Color1 = System.Drawing.Color.Blue
+        Me.eDCubicleFlyPanel.StateNormal.HeaderPrimary.Content.ShortText.Color2 = System.Drawing.Color.Blue
+        Me.eDCubicleFlyPanel.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.eDCubicleFlyPanel.TabIndex = 10268
+        Me.eDCubicleFlyPanel.Tag = ""
+        Me.eDCubicleFlyPanel.ValuesPrimary.Heading = "Cubicle List"
+        Me.eDCubicleFlyPanel.ValuesPrimary.Image = CType(resources.GetObject("eDCubicleFlyPanel.ValuesPrimary.Image"), System.Drawing.Image)
+        Me.eDCubicleFlyPanel.ValuesSecondary.Heading = ""
         'eDInsertCubicleB
         Me.eDInsertCubicleB.Image = CType(resources.GetObject("eDInsertCubicleB.Image"), System.Drawing.Image)
         Me.eDInsertCubicleB.ToolTipBody = "Insert Cubicle Drawing In Panel GA Drawing"
@@ -801,13 +801,13 @@ Partial Class eDKProjectPanelGAF
         Me.eDInsertCubicleB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDInsertCubicleB.ToolTipTitle = "dradaRio - PanelGA"
         Me.eDInsertCubicleB.UniqueName = "6C3611326D22414552BE61D13EA8EA6F"
-        'eDCubicalFlyPanelClose
-        Me.eDCubicalFlyPanelClose.Image = CType(resources.GetObject("eDCubicalFlyPanelClose.Image"), System.Drawing.Image)
-        Me.eDCubicalFlyPanelClose.ToolTipBody = "Close This"
-        Me.eDCubicalFlyPanelClose.ToolTipImage = CType(resources.GetObject("eDCubicalFlyPanelClose.ToolTipImage"), System.Drawing.Image)
-        Me.eDCubicalFlyPanelClose.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
-        Me.eDCubicalFlyPanelClose.ToolTipTitle = "dradaRio - PanelGA"
-        Me.eDCubicalFlyPanelClose.UniqueName = "4DBFDF2B14D647556F822B9848736665"
+        'eDCubicleFlyPanelClose
+        Me.eDCubicleFlyPanelClose.Image = CType(resources.GetObject("eDCubicleFlyPanelClose.Image"), System.Drawing.Image)
+        Me.eDCubicleFlyPanelClose.ToolTipBody = "Close This"
+        Me.eDCubicleFlyPanelClose.ToolTipImage = CType(resources.GetObject("eDCubicleFlyPanelClose.ToolTipImage"), System.Drawing.Image)
+        Me.eDCubicleFlyPanelClose.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
+        Me.eDCubicleFlyPanelClose.ToolTipTitle = "dradaRio - PanelGA"
+        Me.eDCubicleFlyPanelClose.UniqueName = "4DBFDF2B14D647556F822B9848736665"
         'eDDummy
         Me.eDDummy.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.eDDummy.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
@@ -1143,7 +1143,7 @@ Partial Class eDKProjectPanelGAF
         Me.eDTitleB.AutoHiddenSlideSize = New System.Drawing.Size(200, 200)
         Me.eDTitleB.Controls.Add(Me.eDCubicleScalePanel)
         Me.eDTitleB.Controls.Add(Me.eDPanelListFlyPanel)
-        Me.eDTitleB.Controls.Add(Me.eDCubicalFlyPanel)
+        Me.eDTitleB.Controls.Add(Me.eDCubicleFlyPanel)
         Me.eDTitleB.Flags = 65534
         Me.eDTitleB.ImageSmall = CType(resources.GetObject("eDTitleB.ImageSmall"), System.Drawing.Image)
         Me.eDTitleB.LastVisibleSet = True
@@ -1426,17 +1426,17 @@ Partial Class eDKProjectPanelGAF
         Me.StateActive.Header.Border.Rounding = 0
         Me.Text = " dradaRio - Panel GA"
         Me.TextExtra = ""
-        Me.eDCubicalTable.ResumeLayout(False)
+        Me.eDCubicleTable.ResumeLayout(False)
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.TableLayoutPanel1.PerformLayout()
         CType(Me.eDCubicleNameListDG, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.eDCubicleQtyT, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RevisionDateT, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ProjectPanelListDG, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.eDCubicalFlyPanel.Panel, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.eDCubicalFlyPanel.Panel.ResumeLayout(False)
-        CType(Me.eDCubicalFlyPanel, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.eDCubicalFlyPanel.ResumeLayout(False)
+        CType(Me.eDCubicleFlyPanel.Panel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.eDCubicleFlyPanel.Panel.ResumeLayout(False)
+        CType(Me.eDCubicleFlyPanel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.eDCubicleFlyPanel.ResumeLayout(False)
         CType(Me.eDBOM.Panel, System.ComponentModel.ISupportInitialize).EndInit()
         Me.eDBOM.Panel.ResumeLayout(False)
         CType(Me.eDBOM, System.ComponentModel.ISupportInitialize).EndInit()

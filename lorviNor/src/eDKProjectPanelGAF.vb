@@ -118,8 +118,8 @@ Partial Public Class eDKProjectPanelGAF
     Friend WithEvents DesignByT As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents RevisionDateT As DevComponents.Editors.DateTimeAdv.DateTimeInput
     Friend WithEvents RevisionNoT As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents eDCubicalTable As DevComponents.DotNetBar.PanelEx
-    Friend WithEvents eDCubicalFlyout As DevComponents.DotNetBar.Controls.Flyout
+    Friend WithEvents eDCubicleTable As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents eDCubicleFlyout As DevComponents.DotNetBar.Controls.Flyout
     Friend WithEvents eDPanelListFlyout As DevComponents.DotNetBar.Controls.Flyout
     Friend WithEvents eDPanelListFlyPanel As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
     Friend WithEvents OpenPanelB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
@@ -127,8 +127,8 @@ Partial Public Class eDKProjectPanelGAF
     Friend WithEvents ExportToDWGPanelB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
     Friend WithEvents ExportToExcelPanelB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
     Friend WithEvents eDCancelPanelB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
-    Friend WithEvents eDCubicalFlyPanel As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
-    Friend WithEvents eDCubicalFlyPanelClose As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents eDCubicleFlyPanel As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents eDCubicleFlyPanelClose As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
     Friend WithEvents eDInsertCubicleB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
     Friend WithEvents eDBOM As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
     Friend WithEvents eDSpreadSheet As unvell.ReoGrid.ReoGridControl
