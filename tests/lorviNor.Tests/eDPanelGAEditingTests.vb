@@ -1,7 +1,7 @@
 Imports unvell.ReoGrid
 
 ''' <summary>
-''' Panel GA editing (issue 5): a panel's drawing and BOM opened, saved, deleted, left, cubicles
+''' Panel GA editing: a panel's drawing and BOM opened, saved, deleted, left, cubicles
 ''' inserted and erased, BOM rows and exports, one short test per job through the form's own
 ''' handlers, then the refusals and the BOM round trip through the workbook.
 ''' </summary>

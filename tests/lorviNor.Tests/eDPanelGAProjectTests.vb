@@ -1,5 +1,5 @@
 ''' <summary>
-''' Panel GA projects (issue 4): new, open, recent, start with a path, close and the panel list,
+''' Panel GA projects: new, open, recent, start with a path, close and the panel list,
 ''' one short test per job through the program's own code, then the recent-list rules and the
 ''' refusals. Project files go to a new temporary folder per test.
 ''' </summary>

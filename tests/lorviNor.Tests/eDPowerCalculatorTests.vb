@@ -3,7 +3,7 @@ Imports ComponentFactory.Krypton.Navigator
 Imports DevComponents.Editors
 
 ''' <summary>
-''' The power calculator (issue 3): each job runs through eDCalculateB's own handler on the real
+''' The power calculator: each job runs through eDCalculateB's own handler on the real
 ''' form, with the pages selected and the inputs filled as a user would.
 ''' </summary>
 Public Class eDPowerCalculatorTests

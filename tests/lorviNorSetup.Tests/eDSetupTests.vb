@@ -2,7 +2,7 @@ Imports System.IO.Compression
 Imports Microsoft.Win32
 
 ''' <summary>
-''' The setup's jobs (issue 7) through the wizard's own handlers, the ones that end the process in a
+''' The setup's jobs through the wizard's own handlers, the ones that end the process in a
 ''' run of their own, then the refusals and the licensee round trip.
 ''' </summary>
 Public Class eDSetupTests
